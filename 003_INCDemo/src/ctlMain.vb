@@ -1,0 +1,6 @@
+''' <summary>
+''' All controls and layout come from InitializeComponent; this class adds no behavior.
+''' </summary>
+Public Class ctlMain
+
+End Class

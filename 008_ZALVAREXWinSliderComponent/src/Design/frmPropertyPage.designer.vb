@@ -1,0 +1,71 @@
+Namespace Design
+    Partial Class frmPropertyPage
+        Inherits System.Windows.Forms.Form
+
+        Friend WithEvents cmbCaptionAlignMode As System.Windows.Forms.ComboBox
+        Public WithEvents Label104 As System.Windows.Forms.Label
+        Friend WithEvents Label32 As System.Windows.Forms.Label
+        Friend WithEvents vscCaptionAngle As System.Windows.Forms.NumericUpDown
+        Friend WithEvents Label103 As System.Windows.Forms.Label
+        Friend WithEvents Label102 As System.Windows.Forms.Label
+        Friend WithEvents vscCaptionHeight As System.Windows.Forms.NumericUpDown
+        Friend WithEvents vscCaptionWidth As System.Windows.Forms.NumericUpDown
+        Friend WithEvents vscCaptionY As System.Windows.Forms.NumericUpDown
+        Friend WithEvents grpCaptionFont As System.Windows.Forms.GroupBox
+        Friend WithEvents lblCaptionFontExample As System.Windows.Forms.Label
+        Friend WithEvents Label31 As System.Windows.Forms.Label
+        Friend WithEvents Label30 As System.Windows.Forms.Label
+        Friend WithEvents Label29 As System.Windows.Forms.Label
+        Friend WithEvents cmdCaptionFont As System.Windows.Forms.Button
+        Friend WithEvents txtCaptionText As System.Windows.Forms.TextBox
+        Friend WithEvents vscCaptionX As System.Windows.Forms.NumericUpDown
+        Friend WithEvents pagCaptionAppearance As System.Windows.Forms.TabPage
+        Friend WithEvents Label115 As System.Windows.Forms.Label
+        Friend WithEvents vscCaptionColorAlpha As System.Windows.Forms.NumericUpDown
+        Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+        Friend WithEvents Label33 As System.Windows.Forms.Label
+        Friend WithEvents vscCaptionBackFillEndColorAlpha As System.Windows.Forms.NumericUpDown
+        Friend WithEvents Label50 As System.Windows.Forms.Label
+        Friend WithEvents vscCaptionBackFillStartColorAlpha As System.Windows.Forms.NumericUpDown
+        Friend WithEvents Label111 As System.Windows.Forms.Label
+        Friend WithEvents vscCaptionBackShadowWidth As System.Windows.Forms.NumericUpDown
+        Friend WithEvents cmbCaptionBackGradientMode As System.Windows.Forms.ComboBox
+        Public WithEvents Label108 As System.Windows.Forms.Label
+        Public WithEvents cmdCaptionBackFillEndColor As System.Windows.Forms.Button
+        Public WithEvents Label109 As System.Windows.Forms.Label
+        Public WithEvents cmdCaptionBackFillStartColor As System.Windows.Forms.Button
+        Public WithEvents Label110 As System.Windows.Forms.Label
+        Friend WithEvents Label105 As System.Windows.Forms.Label
+        Friend WithEvents vscCaptionShadowWidth As System.Windows.Forms.NumericUpDown
+        Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+        Friend WithEvents Label51 As System.Windows.Forms.Label
+        Friend WithEvents vscCaptionBorderColorAlpha As System.Windows.Forms.NumericUpDown
+        Public WithEvents cmdCaptionBorderColor As System.Windows.Forms.Button
+        Public WithEvents Label106 As System.Windows.Forms.Label
+        Friend WithEvents Label107 As System.Windows.Forms.Label
+        Friend WithEvents vscCaptionBorderWidth As System.Windows.Forms.NumericUpDown
+        Friend WithEvents cmbCaptionStyle As System.Windows.Forms.ComboBox
+        Public WithEvents Label122 As System.Windows.Forms.Label
+        Public WithEvents cmdCaptionColor As System.Windows.Forms.Button
+        Friend WithEvents Label52 As System.Windows.Forms.Label
+        Friend WithEvents lstCaptionCollection As System.Windows.Forms.ListBox
+        Friend WithEvents cmdCaptionRemove As System.Windows.Forms.Button
+        Friend WithEvents cmdCaptionAdd As System.Windows.Forms.Button
+        Friend WithEvents tabTicProperty As System.Windows.Forms.TabControl
+        Friend WithEvents pagTicGeneral As System.Windows.Forms.TabPage
+        Friend WithEvents txtTicMinNumber As System.Windows.Forms.TextBox
+        Public WithEvents Label21 As System.Windows.Forms.Label
+        Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+        Friend WithEvents txtTicNumberFormat As System.Windows.Forms.TextBox
+        Public WithEvents Label19 As System.Windows.Forms.Label
+        Public WithEvents cmdTicNumberFont As System.Windows.Forms.Button
+        Public WithEvents Label35 As System.Windows.Forms.Label
+        Friend WithEvents vscTicNumberPosition As System.Windows.Forms.NumericUpDown
+        Public WithEvents cmdTicNumberColor As System.Windows.Forms.Button
+        Public WithEvents Label36 As System.Windows.Forms.Label
+        Friend WithEvents chkTicNumerical As System.Windows.Forms.CheckBox
+        Friend WithEvents txtTicMaxNumber As System.Windows.Forms.TextBox
+        Friend WithEvents txtTicStopValue As System.Windows.Forms.TextBox
+        Public WithEvents Label23 As System.Windows.Forms.Label
+    End Class
+End Namespace

@@ -1,0 +1,74 @@
+Namespace Design
+Partial Class frmPropertyPage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmbEffect As System.Windows.Forms.ComboBox
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbBackGradientMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents cmdBackPicture As System.Windows.Forms.Button
+    Public WithEvents cmdBackFillEndColor As System.Windows.Forms.Button
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents cmdBackFillStartColor As System.Windows.Forms.Button
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents cmbGraphicSmooth As System.Windows.Forms.ComboBox
+    Public WithEvents Label34 As System.Windows.Forms.Label
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbBorderMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cmbBorderShape As System.Windows.Forms.ComboBox
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents cmbBorderGradientMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents vscBorderWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents vscInLineWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents vscOutLineWidth As System.Windows.Forms.NumericUpDown
+    Public WithEvents cmdBorderColor As System.Windows.Forms.Button
+    Public WithEvents cmdBorderShadow As System.Windows.Forms.Button
+    Public WithEvents cmdBorderLight As System.Windows.Forms.Button
+    Public WithEvents cmbInlineStyle As System.Windows.Forms.ComboBox
+    Public WithEvents cmbOutLineStyle As System.Windows.Forms.ComboBox
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents Label175 As System.Windows.Forms.Label
+    Public WithEvents Label176 As System.Windows.Forms.Label
+    Public WithEvents Label177 As System.Windows.Forms.Label
+    Public WithEvents Label178 As System.Windows.Forms.Label
+    Public WithEvents Label179 As System.Windows.Forms.Label
+    Public WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents tabBarPage As System.Windows.Forms.TabControl
+    Friend WithEvents pagBarGenral As System.Windows.Forms.TabPage
+    Friend WithEvents pagBarAppearance As System.Windows.Forms.TabPage
+    Friend WithEvents txtBarDigitalFormat As System.Windows.Forms.TextBox
+    Friend WithEvents chkBarPictureTransparent As System.Windows.Forms.CheckBox
+    Public WithEvents cmdBarPictureTransColor As System.Windows.Forms.Button
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents cmdBarPicture As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents vscBarFillEndColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents vscBarFillStartColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbBarGradientMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label24 As System.Windows.Forms.Label
+    Public WithEvents cmdBarFillEndColor As System.Windows.Forms.Button
+    Public WithEvents Label25 As System.Windows.Forms.Label
+    Public WithEvents cmdBarFillStartColor As System.Windows.Forms.Button
+    Public WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents vscBarBorderColorAlpha As System.Windows.Forms.NumericUpDown
+    Public WithEvents cmdBarBorderColor As System.Windows.Forms.Button
+    Public WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents vscBarBorderWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbAreaBackGradientMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label46 As System.Windows.Forms.Label
+    Public WithEvents cmdAreaBackFillEndColor As System.Windows.Forms.Button
+    Public WithEvents Label50 As System.Windows.Forms.Label
+    Public WithEvents cmdAreaBackFillStartColor As System.Windows.Forms.Button
+    Public WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+    Public WithEvents cmdOK As System.Windows.Forms.Button
+End Class
+End Namespace

@@ -1,0 +1,70 @@
+Namespace Design
+Partial Class frmPropertyPage
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmdLegendPictureTransColor As System.Windows.Forms.Button
+    Public WithEvents Label70 As System.Windows.Forms.Label
+    Public WithEvents cmdLegendPicture As System.Windows.Forms.Button
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents vscLegendFillEndColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents vscLegendFillStartColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents vscLegendShadowWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbLegendGradientMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label82 As System.Windows.Forms.Label
+    Public WithEvents cmdLegendFillEndColor As System.Windows.Forms.Button
+    Public WithEvents Label81 As System.Windows.Forms.Label
+    Public WithEvents cmdLegendFillStartColor As System.Windows.Forms.Button
+    Public WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents vscLegendBorderColorAlpha As System.Windows.Forms.NumericUpDown
+    Public WithEvents cmdLegendBorderColor As System.Windows.Forms.Button
+    Public WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents vscLegendBorderWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tabPortionPage As System.Windows.Forms.TabControl
+    Friend WithEvents pagPortionAppearance As System.Windows.Forms.TabPage
+    Friend WithEvents pagPortionDigital As System.Windows.Forms.TabPage
+    Public WithEvents cmdPortionPicture As System.Windows.Forms.Button
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents vscPortionFillEndColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents vscPortionFillStartColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbPortionGradientMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label43 As System.Windows.Forms.Label
+    Public WithEvents cmdPortionFillEndColor As System.Windows.Forms.Button
+    Public WithEvents Label44 As System.Windows.Forms.Label
+    Public WithEvents cmdPortionFillStartColor As System.Windows.Forms.Button
+    Public WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents chkPortionPictureTransparent As System.Windows.Forms.CheckBox
+    Public WithEvents cmdPortionPictureTransColor As System.Windows.Forms.Button
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents cmbEffect As System.Windows.Forms.ComboBox
+    Public WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbBackGradientMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label89 As System.Windows.Forms.Label
+    Public WithEvents cmdBackPicture As System.Windows.Forms.Button
+    Public WithEvents cmdBackFillEndColor As System.Windows.Forms.Button
+    Public WithEvents Label90 As System.Windows.Forms.Label
+    Public WithEvents cmdBackFillStartColor As System.Windows.Forms.Button
+    Public WithEvents Label91 As System.Windows.Forms.Label
+    Public WithEvents cmbGraphicSmooth As System.Windows.Forms.ComboBox
+    Public WithEvents Label34 As System.Windows.Forms.Label
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbBorderMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents cmbBorderShape As System.Windows.Forms.ComboBox
+    Public WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents cmbBorderGradientMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents vscBorderWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents vscInLineWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents vscOutLineWidth As System.Windows.Forms.NumericUpDown
+    Public WithEvents cmdBorderColor As System.Windows.Forms.Button
+    Public WithEvents cmdBorderShadow As System.Windows.Forms.Button
+    Public WithEvents cmdBorderLight As System.Windows.Forms.Button
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Design
+Partial Public Class frmPropertyPage
+    Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace

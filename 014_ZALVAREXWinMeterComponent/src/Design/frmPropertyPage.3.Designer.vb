@@ -1,0 +1,70 @@
+Namespace Design
+Partial Class frmPropertyPage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents vscCaptionHeight As System.Windows.Forms.NumericUpDown
+    Friend WithEvents vscCaptionWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents vscCaptionY As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbCaptionAlignMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbCaptionBackGradientMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label108 As System.Windows.Forms.Label
+    Public WithEvents cmdCaptionBackFillEndColor As System.Windows.Forms.Button
+    Public WithEvents Label109 As System.Windows.Forms.Label
+    Public WithEvents cmdCaptionBackFillStartColor As System.Windows.Forms.Button
+    Public WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionShadowWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Public WithEvents cmdCaptionBorderColor As System.Windows.Forms.Button
+    Public WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionBorderWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionBackShadowWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionBackFillStartColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionBackFillEndColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionBorderColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblHomePage As System.Windows.Forms.LinkLabel
+    Public WithEvents lblTitle5 As System.Windows.Forms.Label
+    Public WithEvents Frame2 As System.Windows.Forms.GroupBox
+    Public WithEvents lblTitle0 As System.Windows.Forms.Label
+    Public WithEvents lblTitle1 As System.Windows.Forms.Label
+    Public WithEvents lblTitle2 As System.Windows.Forms.Label
+    Public WithEvents imgIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents vscAnnularFillStartColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents vscAnnularFillEndColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents vscAnnularBorderColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents vscHandFillEndColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents vscHandFillStartColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents vscHandBorderColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents vscHandRotorFillEndColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents vscHandRotorFillStartColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents vscHandDigitalColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbHandRotorReflectionStyle As System.Windows.Forms.ComboBox
+    Public WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents cmbEffect As System.Windows.Forms.ComboBox
+    Public WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+    Public WithEvents cmdOK As System.Windows.Forms.Button
+    Friend WithEvents vscAnnularEndWidth As System.Windows.Forms.NumericUpDown
+    Public WithEvents lblEndWidth As System.Windows.Forms.Label
+End Class
+End Namespace

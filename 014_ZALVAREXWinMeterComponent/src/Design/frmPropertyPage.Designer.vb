@@ -1,0 +1,74 @@
+Namespace Design
+Partial Class frmPropertyPage
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents tabTicProperty As System.Windows.Forms.TabControl
+    Friend WithEvents pagTicGeneral As System.Windows.Forms.TabPage
+    Friend WithEvents pagTicTic As System.Windows.Forms.TabPage
+    Friend WithEvents tabTicNumber As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtTicNumberFormat As System.Windows.Forms.TextBox
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Public WithEvents cmdTicNumberFont As System.Windows.Forms.Button
+    Public WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents vscTicNumberRadius As System.Windows.Forms.NumericUpDown
+    Public WithEvents cmdTicNumberColor As System.Windows.Forms.Button
+    Public WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents chkTicNumerical As System.Windows.Forms.CheckBox
+    Friend WithEvents cmbTicDirection As System.Windows.Forms.ComboBox
+    Friend WithEvents vscTicLineLength As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents vscTicLineWidth As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Public WithEvents cmbTicLineShape As System.Windows.Forms.ComboBox
+    Public WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents txtTicLineNum As System.Windows.Forms.TextBox
+    Public WithEvents Label46 As System.Windows.Forms.Label
+    Public WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents vscTicLineRadius As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chkTicNumberRotateEnabled As System.Windows.Forms.CheckBox
+    Public WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents vscTicMajorTicNum As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chkTicMajorTicVisible As System.Windows.Forms.CheckBox
+    Friend WithEvents txtHandMax As System.Windows.Forms.TextBox
+    Friend WithEvents txtHandMin As System.Windows.Forms.TextBox
+    Friend WithEvents cmbHandDirection As System.Windows.Forms.ComboBox
+    Friend WithEvents vscHandSpanAngle As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents vscHandStartAngle As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents tabHandAppearance As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Public WithEvents Label79 As System.Windows.Forms.Label
+    Public WithEvents Label80 As System.Windows.Forms.Label
+    Public WithEvents Label81 As System.Windows.Forms.Label
+    Public WithEvents Label82 As System.Windows.Forms.Label
+    Public WithEvents Label26 As System.Windows.Forms.Label
+    Public WithEvents Label83 As System.Windows.Forms.Label
+    Public WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents cmbHandRotorGradientMode As System.Windows.Forms.ComboBox
+    Public WithEvents cmdHandRotorFillEndColor As System.Windows.Forms.Button
+    Public WithEvents cmdHandRotorFillStartColor As System.Windows.Forms.Button
+    Friend WithEvents cmbHandGradientMode As System.Windows.Forms.ComboBox
+    Public WithEvents cmdHandFillEndColor As System.Windows.Forms.Button
+    Public WithEvents cmdHandFillStartColor As System.Windows.Forms.Button
+    Public WithEvents cmdHandBorderColor As System.Windows.Forms.Button
+    Friend WithEvents vscHandBorderWidth As System.Windows.Forms.NumericUpDown
+    Public WithEvents cmbHandMarkShape As System.Windows.Forms.ComboBox
+    Friend WithEvents vscHandMarkLength As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents grpHandMark As System.Windows.Forms.GroupBox
+    Friend WithEvents grpHandNeedlePicture As System.Windows.Forms.GroupBox
+    Public WithEvents cmbHandShape As System.Windows.Forms.ComboBox
+    Public WithEvents lblHandShape As System.Windows.Forms.Label
+    Public WithEvents cmbHandType As System.Windows.Forms.ComboBox
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents tabTicAppearance As System.Windows.Forms.TabPage
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents vscTicShadowWidth As System.Windows.Forms.NumericUpDown
+End Class
+End Namespace

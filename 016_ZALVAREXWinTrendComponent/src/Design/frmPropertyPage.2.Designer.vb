@@ -1,0 +1,75 @@
+Namespace Design
+Partial Class frmPropertyPage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmdAnnotationFont As System.Windows.Forms.Button
+    Friend WithEvents tabXAxis As System.Windows.Forms.TabPage
+    Public WithEvents Label97 As System.Windows.Forms.Label
+    Public WithEvents Label98 As System.Windows.Forms.Label
+    Public WithEvents Label105 As System.Windows.Forms.Label
+    Public WithEvents Label106 As System.Windows.Forms.Label
+    Public WithEvents Label107 As System.Windows.Forms.Label
+    Public WithEvents Label108 As System.Windows.Forms.Label
+    Public WithEvents Label109 As System.Windows.Forms.Label
+    Public WithEvents Label110 As System.Windows.Forms.Label
+    Public WithEvents Label111 As System.Windows.Forms.Label
+    Public WithEvents Label115 As System.Windows.Forms.Label
+    Public WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents chkXLabelVisible As System.Windows.Forms.CheckBox
+    Friend WithEvents txtXLabelFormat As System.Windows.Forms.TextBox
+    Friend WithEvents cmbXLabelAlign As System.Windows.Forms.ComboBox
+    Friend WithEvents vscXLabelOffset As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmdXLabelFont As System.Windows.Forms.Button
+    Friend WithEvents txtXDisplayMax As System.Windows.Forms.TextBox
+    Friend WithEvents txtXDisplayMin As System.Windows.Forms.TextBox
+    Friend WithEvents txtXMax As System.Windows.Forms.TextBox
+    Friend WithEvents txtXMin As System.Windows.Forms.TextBox
+    Friend WithEvents chkXSliderVisible As System.Windows.Forms.CheckBox
+    Friend WithEvents vscXMinorTicNum As System.Windows.Forms.NumericUpDown
+    Friend WithEvents vscXMajorTicNum As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chkXGridVisible As System.Windows.Forms.CheckBox
+    Public WithEvents cmdXLabelColor As System.Windows.Forms.Button
+    Friend WithEvents cmbXDataType As System.Windows.Forms.ComboBox
+    Friend WithEvents tabXBand As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtXBandStopValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtXBandStartValue As System.Windows.Forms.TextBox
+    Public WithEvents Label112 As System.Windows.Forms.Label
+    Public WithEvents Label113 As System.Windows.Forms.Label
+    Public WithEvents cmdXBandPicture As System.Windows.Forms.Button
+    Public WithEvents cmdXBandColor As System.Windows.Forms.Button
+    Public WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents lstXBandCollection As System.Windows.Forms.ListBox
+    Friend WithEvents cmdXBandRemove As System.Windows.Forms.Button
+    Friend WithEvents cmdXBandAdd As System.Windows.Forms.Button
+    Friend WithEvents tabLegend As System.Windows.Forms.TabPage
+    Friend WithEvents tabVariablePage As System.Windows.Forms.TabControl
+    Friend WithEvents pagVaraibleGeneral As System.Windows.Forms.TabPage
+    Friend WithEvents pagVariablePoint As System.Windows.Forms.TabPage
+    Friend WithEvents tabCaptionPage As System.Windows.Forms.TabControl
+    Friend WithEvents pagCaptionGeneral As System.Windows.Forms.TabPage
+    Friend WithEvents cmbCaptionAlignMode As System.Windows.Forms.ComboBox
+    Public WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionHeight As System.Windows.Forms.NumericUpDown
+    Friend WithEvents vscCaptionWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents vscCaptionY As System.Windows.Forms.NumericUpDown
+    Friend WithEvents grpCaptionFont As System.Windows.Forms.GroupBox
+    Friend WithEvents lblCaptionFontExample As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents cmdCaptionFont As System.Windows.Forms.Button
+    Friend WithEvents txtCaptionText As System.Windows.Forms.TextBox
+    Friend WithEvents vscCaptionX As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pagCaptionAppearance As System.Windows.Forms.TabPage
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionColorAlpha As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents vscCaptionBackFillEndColorAlpha As System.Windows.Forms.NumericUpDown
+End Class
+End Namespace
