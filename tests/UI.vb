@@ -15,7 +15,7 @@ Module UI
     ''' <summary>
     ''' Runs an action that opens modal dialogs (message boxes, a property page) and closes each
     ''' dialog that appears, after handing it to the inspect action. Returns the titles and texts of
-    ''' the dialogs closed, in order.
+    ''' the dialogs closed (a message box gives its message), in order.
     ''' </summary>
     Function CloseDialogs(ByVal action As Action, Optional ByVal inspect As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
@@ -25,7 +25,9 @@ Module UI
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If Not before.Contains(f) AndAlso f.Visible AndAlso f.Modal Then
-                        seen.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                        ' Mono's message box draws its text itself and keeps it in msgbox_text.
+                        Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                        seen.Add(f.Text & ": " & If(text IsNot Nothing, CStr(text.GetValue(f)), String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text))))
                         If inspect IsNot Nothing Then inspect(f)
                         f.Close()
                     End If
