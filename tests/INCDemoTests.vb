@@ -33,3 +33,15 @@ Public Class INCDemoTreeTests
         End Using
     End Sub
 End Class
+
+Public Class INCDemoMenuTests
+    <Fact>
+    Sub FileExitClosesTheProgram()
+        Dim f As New INCDemo.frmMain()
+        f.Show()
+        Pump()
+        f.menuExit.PerformClick()
+        Pump()
+        Assert.True(f.IsDisposed)
+    End Sub
+End Class

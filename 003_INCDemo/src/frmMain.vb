@@ -126,6 +126,10 @@ Public Class frmMain
         Me.Cursor = Cursors.Default
     End Sub
 
+    Private Sub menuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menuExit.Click
+        Me.Close()
+    End Sub
+
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Call LoadMain()
     End Sub
