@@ -110,6 +110,9 @@ Public Class KnobTests
             Assert.Equal(0, k.Value)
             k.Value = 500
             Assert.Equal(200, k.Value)
+            ' An empty or partial entry on the page gives 0 turns, which the knob refuses.
+            k.ValuePerTurn = 0
+            Assert.Equal(50, k.ValuePerTurn)
         End Using
     End Sub
 
