@@ -78,15 +78,24 @@ Public Property Name() As String
 End Property
 
 
-Private m_Shape As Integer = 0
+''' <summary>
+''' The names the C# demo gives the shapes; the numbers are the page's: 0-Rectangle 1-Ellipse
+''' 2-RoundRectangle.
+''' </summary>
+Public Enum shapeStyle
+    RoundedSquare = 1
+    Hexagon = 2
+End Enum
+
+Private m_Shape As shapeStyle = 0
 
 
 <DefaultValue(0)> _
-Public Property Shape() As Integer
+Public Property Shape() As shapeStyle
     Get
         Return Me.m_Shape
     End Get
-    Set(ByVal value As Integer)
+    Set(ByVal value As shapeStyle)
         If Me.m_Shape = value Then
             Return
         End If

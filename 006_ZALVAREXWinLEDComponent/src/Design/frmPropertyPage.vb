@@ -13,7 +13,7 @@ Namespace Design
         ''' This is the control the dialog edits. It is passed in through the constructor and is not
         ''' disposed by this form's Dispose.
         ''' </summary>
-        Private defMyControl As ZALVAREX.Win.LEDComponent.Design.Led
+        Private defMyControl As ZALVAREX.Win.LEDComponent.Led
         ''' <summary>
         ''' Fields declared WithEvents bind their Handles-clause event handlers to whatever instance
         ''' the field currently holds. Assigning a new control to one of these fields moves its
