@@ -34,12 +34,12 @@ Friend Module Painter
         If rect.Width < 1 OrElse rect.Height < 1 Then Exit Sub
         Select Case GradientMode
             Case 1, 2, 4, 5, 6, 7
-                Dim m As LinearGradientMode
+                Dim m As Drawing2D.LinearGradientMode
                 Select Case GradientMode
-                    Case 1, 6 : m = LinearGradientMode.Horizontal
-                    Case 2, 7 : m = LinearGradientMode.Vertical
-                    Case 4 : m = LinearGradientMode.ForwardDiagonal
-                    Case Else : m = LinearGradientMode.BackwardDiagonal
+                    Case 1, 6 : m = Drawing2D.LinearGradientMode.Horizontal
+                    Case 2, 7 : m = Drawing2D.LinearGradientMode.Vertical
+                    Case 4 : m = Drawing2D.LinearGradientMode.ForwardDiagonal
+                    Case Else : m = Drawing2D.LinearGradientMode.BackwardDiagonal
                 End Select
                 Dim r As New RectangleF(rect.X - 1, rect.Y - 1, rect.Width + 2, rect.Height + 2)
                 Using br As New LinearGradientBrush(r, StartColor, EndColor, m)
@@ -154,7 +154,7 @@ Friend Module Painter
         If LineWidth <= 0 OrElse Style < 1 Then Exit Sub
         Dim rc As RectangleF = path.GetBounds()
         Dim c1 As Color = If(Style = 2, Shadow, Light), c2 As Color = If(Style = 2, Light, Shadow)
-        Using br As New LinearGradientBrush(New RectangleF(rc.X - 1, rc.Y - 1, rc.Width + 2, rc.Height + 2), c1, c2, LinearGradientMode.ForwardDiagonal)
+        Using br As New LinearGradientBrush(New RectangleF(rc.X - 1, rc.Y - 1, rc.Width + 2, rc.Height + 2), c1, c2, Drawing2D.LinearGradientMode.ForwardDiagonal)
             Using pen As New Pen(br, LineWidth)
                 g.DrawPath(pen, path)
             End Using
@@ -221,7 +221,7 @@ Friend Module Painter
         Dim sheen As New RectangleF(rc.X - rc.Width * 0.25F, rc.Y - rc.Height * 0.5F, rc.Width * 1.5F, rc.Height)
         Using ep As New GraphicsPath()
             ep.AddEllipse(sheen)
-            Using br As New LinearGradientBrush(New RectangleF(rc.X, rc.Y - 1, rc.Width, rc.Height / 2 + 2), Color.FromArgb(160, Color.White), Color.FromArgb(16, Color.White), LinearGradientMode.Vertical)
+            Using br As New LinearGradientBrush(New RectangleF(rc.X, rc.Y - 1, rc.Width, rc.Height / 2 + 2), Color.FromArgb(160, Color.White), Color.FromArgb(16, Color.White), Drawing2D.LinearGradientMode.Vertical)
                 g.FillPath(br, ep)
             End Using
         End Using
