@@ -121,7 +121,7 @@ Public Class LedTests
     End Sub
 
     <Fact>
-    Sub PageAddsALedStyleThatTheLedDraws()
+    Sub PageAddsALedAStyleAndACaption()
         Dim surface As DesignSurface = Nothing
         Dim designer = DesignHost.DesignHost.Design(GetType(Led), surface)
         Using surface
@@ -135,12 +135,15 @@ Public Class LedTests
                     Find(Of Button)(page, "cmdLedStyleAdd").PerformClick()
                     Assert.Equal("LedStyleItem1", Find(Of ListBox)(page, "lstLedStyleCollection").SelectedItem)
                     Find(Of ComboBox)(page, "cmbLedStyleShape").SelectedIndex = 1
+                    tabs.SelectedTab = Find(Of TabPage)(page, "tabCaption")
+                    Find(Of Button)(page, "cmdCaptionAdd").PerformClick()
                     Find(Of Button)(page, "cmdOK").PerformClick()
                 End Sub)
             Assert.Single(shown)
             Assert.Equal(1, l.LedStyles.Count)
             Assert.Equal(CType(1, LedStyleItem.shapeStyle), l.LedStyles(0).Shape)
             Assert.Same(l.LedStyles(0), surface.ComponentContainer.Components("LedStyleItem1"))
+            Assert.Equal("CaptionItem1", l.Captions(0).Text)
         End Using
     End Sub
 End Class
