@@ -188,7 +188,7 @@ Friend Module Painter
             Using ring As New GraphicsPath()
                 ring.AddPath(outer, False)
                 ring.AddPath(inner, False)
-                ring.FillMode = FillMode.Alternate
+                ring.FillMode = Drawing2D.FillMode.Alternate
                 If BorderMode = 1 Then
                     DrawGradientPath(g, ring, rect, BorderColor, BorderColor, 0)
                 Else
