@@ -505,10 +505,19 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
                     End If
                     path.AddPolygon(New PointF() {New PointF(a, yOut), New PointF(b, yOut), New PointF(b, yOut + (yIn - yOut) * fb), New PointF(a, yOut + (yIn - yOut) * fa)})
                 Case 5
-                    Dim r As Single = rc.Height / 2, cy As Single = rc.Y + r
-                    path.FillMode = Drawing2D.FillMode.Winding
-                    path.AddRectangle(New RectangleF(rc.X, cy - r / 2, rc.Width, r))
-                    path.AddEllipse(a - r, cy - r, 2 * r, 2 * r)
+                    ' One outline: the tube (half as thick as the bulb) leaves the bulb at 30 degrees.
+                    Dim r As Single = rc.Height / 2, tube As Single = Math.Abs(b - a)
+                    If tube > r * 0.866F Then
+                        path.AddLine(tube, -r / 2, r * 0.866F, -r / 2)
+                        path.AddArc(-r, -r, 2 * r, 2 * r, -30, -300)
+                        path.AddLine(r * 0.866F, r / 2, tube, r / 2)
+                        path.CloseFigure()
+                    Else
+                        path.AddEllipse(-r, -r, 2 * r, 2 * r)
+                    End If
+                    Using m As New Drawing2D.Matrix(If(b < a, -1, 1), 0, 0, 1, a, rc.Y + r)
+                        path.Transform(m)
+                    End Using
                 Case Else
                     path.Dispose()
                     Return Nothing
