@@ -73,14 +73,18 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
 #End Region
 
 #Region " Public Properties "
-        ''' <summary>When True, each change of a gauge property redraws the whole gauge.</summary>
+        ''' <summary>
+        ''' When True, the gauge is drawn whole at each paint, so that a change of its properties or
+        ''' of its items shows at once. When False, it shows the picture that cstRedraw and
+        ''' cstRedrawDynamic last made.
+        ''' </summary>
         <DefaultValue(True)> Public Property AutoRedraw() As Boolean
             Get
                 Return m_AutoRedraw
             End Get
             Set(ByVal Value As Boolean)
                 m_AutoRedraw = Value
-                Changed()
+                cstRedraw()
             End Set
         End Property
 
@@ -337,11 +341,11 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
         End Sub
 
         Private Sub Changed()
-            If m_AutoRedraw Then cstRedraw()
+            If m_AutoRedraw Then Invalidate()
         End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            If m_Buffer Is Nothing Then
+            If m_AutoRedraw OrElse m_Buffer Is Nothing Then
                 DrawStatic()
                 DrawDynamic()
             End If
