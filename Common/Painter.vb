@@ -311,4 +311,11 @@ Friend Module Painter
         g.Restore(state)
     End Sub
 
+    ''' <summary>Plays a .wav file, as an alarm or a switch does; a path that names no file plays nothing.</summary>
+    Public Sub PlaySound(ByVal File As String)
+        If String.IsNullOrEmpty(File) OrElse Not System.IO.File.Exists(File) Then Exit Sub
+        Dim player As New System.Media.SoundPlayer(File)
+        player.Play()
+    End Sub
+
 End Module

@@ -54,7 +54,7 @@ Friend Partial Class frmAbout
     End Property
 #End Region
 
-    Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
 
         Me.Close()
 

@@ -78,7 +78,7 @@ Partial Public Class frmPropertyPage
     ''' Friend keeps these fields reachable only inside this assembly, while WithEvents still lets
     ''' Handles clauses bind to their events.
     ''' </summary>
-    Friend WithEvents tabCST As System.Windows.Forms.TabPage
+    Friend WithEvents tabSELVENO As System.Windows.Forms.TabPage
     Friend WithEvents tabGeneral As System.Windows.Forms.TabPage
     Friend WithEvents tabBackground As System.Windows.Forms.TabPage
     Friend WithEvents tabCaption As System.Windows.Forms.TabPage
