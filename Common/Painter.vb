@@ -3,7 +3,7 @@ Imports System.Drawing.Imaging
 
 ''' <summary>
 ''' Drawing routines that the instrument controls share: fills by gradient mode, shapes,
-''' background and border, glass effect, pictures, 3D text and captions. Each part links this
+''' background and border, glass effect, pictures, 3D text and captions; and their sound. Each part links this
 ''' file, so the module is compiled into each control library under its root namespace.
 ''' The numbers follow the property pages' lists:
 ''' gradient mode 0-None 1-LeftRight 2-TopBottom 3-Center 4-DiagonalLeft 5-DiagonalRight
@@ -309,6 +309,13 @@ Friend Module Painter
         End Using
         Draw3DText(g, c.Text, c.Font, rc, c.Color, c.AlignMode, c.Style, c.ShadowWidth, Color.FromArgb(96, Color.Black))
         g.Restore(state)
+    End Sub
+
+    ''' <summary>Plays a .wav file, as an alarm or a switch does; a path that names no file plays nothing.</summary>
+    Public Sub PlaySound(ByVal File As String)
+        If String.IsNullOrEmpty(File) OrElse Not System.IO.File.Exists(File) Then Exit Sub
+        Dim player As New System.Media.SoundPlayer(File)
+        player.Play()
     End Sub
 
 End Module
