@@ -786,7 +786,7 @@ Editor(GetType(System.ComponentModel.Design.CollectionEditor), GetType(UITypeEdi
             mi_BeforeDataCursorImage = New Bitmap(Me.Width, Me.Height)
         End If
 
-        If DateToDouble(DateTime.Now) > 40000 Then selvenoShowAbout()
+        If DateToDouble(DateTime.Now) > 40000 Then cstShowAbout()
 
     End Sub
 

@@ -11,7 +11,7 @@ Partial Public Class Trend
     ''' </summary>
     Private Sub DrawXDisplaySld(ByVal g As Graphics)
         SetXDisplaySld()
-        If m_Orientation = orientation.Bottom Then
+        If m_Orientation = TrendOrientation.Landscape Then
             If (Not (mi_XDispSldUpPic Is Nothing)) Then
                 g.DrawIcon(mi_XDispSldUpPic, mi_rcLeftSld.Left, _
                 mi_rcLeftSld.Top)
@@ -68,7 +68,7 @@ Partial Public Class Trend
             GetTrackSep = 0
             GoTo sub_end
         End If
-        If m_Orientation = Trend.orientation.Bottom Then
+        If m_Orientation = TrendOrientation.Landscape Then
             For i = 1 To m_Tracks.Count - 1
                 r1 = m_Tracks(i - 1).Rect
                 r2 = m_Tracks(i).Rect
@@ -111,19 +111,19 @@ sub_end:
                 Cursor = Cursors.Hand
             ' Separators run across the tracks, so the split cursor flips with orientation.
             Case 4 '   cstChnSep,             '道间分隔线
-                If m_Orientation = orientation.Bottom Then
+                If m_Orientation = TrendOrientation.Landscape Then
                     Cursor = Cursors.HSplit
                 Else
                     Cursor = Cursors.VSplit
                 End If
             Case 6 '   cstXSldBetween,        '横向滑尺之间
-                If m_Orientation = orientation.Bottom Then
+                If m_Orientation = TrendOrientation.Landscape Then
                     Cursor = Cursors.SizeWE
                 Else
                     Cursor = Cursors.SizeNS
                 End If
             Case 7 '   cstYSldBetween,        '纵向滑尺之间
-                If m_Orientation = orientation.Bottom Then
+                If m_Orientation = TrendOrientation.Landscape Then
                     Cursor = Cursors.SizeNS
                 Else
                     Cursor = Cursors.SizeWE
@@ -179,7 +179,7 @@ sub_end:
         TotalArea.Y = Height * m_AreaTop
         TotalArea.Height = Height * m_AreaHeight
 
-        If m_Orientation = orientation.Bottom Then   '底部横向刻度
+        If m_Orientation = TrendOrientation.Landscape Then   '底部横向刻度
             Dim d As Integer
             d = Height * m_TrackSeparation
             ' The separator gap d is centred on the mouse, so the upper track ends at e.Y - d/2
@@ -526,7 +526,7 @@ sub_end:
                 trackrc = m_Tracks.Item(ao.TrackID).Rect
                 Y_Convert(m_Tracks.Item(ao.TrackID).Scales.Item(ao.ScaleID), True)
                 xLen = (mi_YDisplayMax - mi_YDisplayMin)
-                If m_Orientation = orientation.Bottom Then   '底部横向刻度
+                If m_Orientation = TrendOrientation.Landscape Then   '底部横向刻度
                     ' A scale occupies only the StartPos..StopPos band of its track. The swap
                     ' keeps the band ordered even when StartPos > StopPos.
                     old_y1 = trackrc.Top + CInt(m_Tracks.Item(ao.TrackID).Scales.Item(ao.ScaleID).StartPos * trackrc.Height)
@@ -546,7 +546,7 @@ sub_end:
                     trackrc.Width = old_y2 - old_y1
                 End If
 
-                If m_Orientation = orientation.Bottom Then   '底部横向刻度
+                If m_Orientation = TrendOrientation.Landscape Then   '底部横向刻度
                     If ao.XAlignMode = 0 Then  '左对齐
                         mark_x = mark_x
                     ElseIf ao.XAlignMode = 1 Then  '右对齐
@@ -682,7 +682,7 @@ sub_end:
                     trackrc = m_Tracks.Item(.TrackID).Rect
                     Y_Convert(m_Tracks.Item(.TrackID).Scales.Item(.ScaleID), True)
                     xLen = (mi_YDisplayMax - mi_YDisplayMin)
-                    If m_Orientation = orientation.Bottom Then   '底部横向刻度
+                    If m_Orientation = TrendOrientation.Landscape Then   '底部横向刻度
                         old_y1 = trackrc.Top + CInt(m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).StartPos * trackrc.Height)
                         old_y2 = trackrc.Top + CInt(m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).StopPos * trackrc.Height)
                         If old_y1 > old_y2 Then
@@ -700,7 +700,7 @@ sub_end:
                         trackrc.Width = old_y2 - old_y1
                     End If
 
-                    If m_Orientation = orientation.Bottom Then   '底部横向刻度
+                    If m_Orientation = TrendOrientation.Landscape Then   '底部横向刻度
                         If .XAlignMode = MarkAlignModeEnum.Start Then  '左对齐
                             markrc.X = mark_x
                         ElseIf .XAlignMode = MarkAlignModeEnum.Stop Then  '右对齐

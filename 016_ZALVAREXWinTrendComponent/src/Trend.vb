@@ -338,7 +338,7 @@ Partial Public Class Trend
         InitializeComponent()
 
         ' This runs after InitializeComponent has set the control's default font and name.
-        CstCtrl_Init()
+        SelvenoCtrl_Init()
     End Sub
 
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -346,7 +346,7 @@ Partial Public Class Trend
         ' False, goes straight to the base class.
         If disposing Then
             ' Control-specific cleanup runs before the designer components are disposed.
-            CstCtrl_Terminate()
+            SelvenoCtrl_Terminate()
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
