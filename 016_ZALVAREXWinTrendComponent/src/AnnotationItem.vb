@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 ''' <summary>
 ''' A text box drawn at (XValue, YValue) on a track's scale, aligned on the point by XAlignMode
 ''' and YAlignMode and moved by XOffset and YOffset. An empty Text draws nothing. Setters that

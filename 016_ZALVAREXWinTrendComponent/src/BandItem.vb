@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 ''' <summary>
 ''' A band from StartValue to StopValue, filled with Color or covered by Picture: on the X axis
 ''' (Trend.XBands) a strip across every track, on a scale (ScaleItem.Bands) a strip along its track.

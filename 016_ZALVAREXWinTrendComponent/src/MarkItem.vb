@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 ''' <summary>
 ''' A mark drawn at (XValue, YValue) on a track's scale: a shape (or a picture) of Width x Height
 ''' pixels, aligned on the point by XAlignMode and YAlignMode and moved by XOffset and YOffset.

@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 ''' <summary>
 ''' One Y scale of a track: the value range (Min..Max) and the part of it on show
 ''' (DisplayMin..DisplayMax, moved by the Y sliders and by panning), where it sits across the

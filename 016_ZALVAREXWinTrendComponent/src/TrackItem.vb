@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 ''' <summary>
 ''' One track of a Trend: a band of the plot area, from StartPos to StopPos (fractions of the
 ''' area, across the time axis), with its own back fill, X tics and Y scales. Rect and ClientRect

@@ -1,5 +1,3 @@
-Imports System.Drawing.Drawing2D
-
 ''' <summary>
 ''' The drawing steps and small helpers that the other parts of Trend call: background and frame,
 ''' glass effect, captions, bands, the static X and Y grids, resizing, and value conversions.

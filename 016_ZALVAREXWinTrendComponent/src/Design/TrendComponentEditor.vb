@@ -1,6 +1,3 @@
-Imports System.ComponentModel.Design
-Imports System.Windows.Forms.Design
-
 Namespace Design
 ''' <summary>
 ''' Opens the property page for a Trend and reports the edit of the Trend and of its items to the

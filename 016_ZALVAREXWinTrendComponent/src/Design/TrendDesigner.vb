@@ -1,6 +1,3 @@
-Imports System.Windows.Forms.Design
-Imports System.ComponentModel.Design
-
 Namespace Design
 ''' <summary>The Trend's designer: its verbs open the About box and the property page.</summary>
 Public Class TrendDesigner
