@@ -311,4 +311,32 @@ Friend Module Painter
         g.Restore(state)
     End Sub
 
+    ''' <summary>
+    ''' A filled shape: its shadow ShadowWidth pixels down and right, the gradient from StartColor to
+    ''' EndColor over its bounds, and a border of BorderWidth in BorderColor (none for 0).
+    ''' </summary>
+    Public Sub DrawShape(ByVal g As Graphics, ByVal path As GraphicsPath, ByVal StartColor As Color, ByVal EndColor As Color, ByVal GradientMode As Integer, ByVal BorderWidth As Integer, ByVal BorderColor As Color, ByVal ShadowWidth As Integer)
+        If ShadowWidth > 0 Then
+            Using sh As GraphicsPath = CType(path.Clone(), GraphicsPath), m As New Matrix(1, 0, 0, 1, ShadowWidth, ShadowWidth), br As New SolidBrush(Color.FromArgb(96, Color.Black))
+                sh.Transform(m)
+                g.FillPath(br, sh)
+            End Using
+        End If
+        DrawGradientPath(g, path, path.GetBounds(), StartColor, EndColor, GradientMode)
+        If BorderWidth > 0 Then
+            Using pen As New Pen(BorderColor, BorderWidth)
+                g.DrawPath(pen, path)
+            End Using
+        End If
+    End Sub
+
+    ''' <summary>Text centred on a point.</summary>
+    Public Sub DrawCenteredText(ByVal g As Graphics, ByVal Text As String, ByVal Font As Font, ByVal TextColor As Color, ByVal Center As PointF)
+        If String.IsNullOrEmpty(Text) OrElse Font Is Nothing Then Exit Sub
+        Dim size As SizeF = g.MeasureString(Text, Font)
+        Using br As New SolidBrush(TextColor)
+            g.DrawString(Text, Font, br, Center.X - size.Width / 2, Center.Y - size.Height / 2)
+        End Using
+    End Sub
+
 End Module

@@ -1055,22 +1055,6 @@ Public Class Slider
 #End Region
 
 #Region " Drawing "
-    ''' <summary>A filled shape with its shadow, gradient and border.</summary>
-    Private Sub DrawSymbol(ByVal g As Graphics, ByVal path As GraphicsPath, ByVal StartColor As Color, ByVal EndColor As Color, ByVal GradientMode As Integer, ByVal BorderWidth As Integer, ByVal BorderColor As Color, ByVal ShadowWidth As Integer)
-        If ShadowWidth > 0 Then
-            Using sh As GraphicsPath = CType(path.Clone(), GraphicsPath), m As New Matrix(1, 0, 0, 1, ShadowWidth, ShadowWidth), br As New SolidBrush(Color.FromArgb(96, Color.Black))
-                sh.Transform(m)
-                g.FillPath(br, sh)
-            End Using
-        End If
-        DrawGradientPath(g, path, path.GetBounds(), StartColor, EndColor, GradientMode)
-        If BorderWidth > 0 Then
-            Using pen As New Pen(BorderColor, BorderWidth)
-                g.DrawPath(pen, path)
-            End Using
-        End If
-    End Sub
-
     ''' <summary>
     ''' Each tic item puts Num + 1 tics from StartValue to StopValue; every MajorTicNum-th is a
     ''' major tic, which MajorTicVisible can hide and which carries its number (MinNumber to
@@ -1089,7 +1073,7 @@ Public Class Slider
                         Dim w As Single = If(major, t.Width, t.Width / 2.0F)
                         Using path As GraphicsPath = SymbolPath(t.Shape, New RectangleF(a - w / 2, c0, w, Math.Max(1, c1 - c0)))
                             path.Transform(m)
-                            DrawSymbol(g, path, t.FillStartColor, t.FillEndColor, t.GradientMode, t.BorderWidth, t.BorderColor, t.ShadowWidth)
+                            DrawShape(g, path, t.FillStartColor, t.FillEndColor, t.GradientMode, t.BorderWidth, t.BorderColor, t.ShadowWidth)
                         End Using
                     End If
                     If major AndAlso t.Numerical AndAlso t.NumberFont IsNot Nothing Then
@@ -1107,13 +1091,6 @@ Public Class Slider
         End If
         Return Format(Number, NumberFormat)
     End Function
-
-    Private Sub DrawCenteredText(ByVal g As Graphics, ByVal Text As String, ByVal Font As Font, ByVal TextColor As Color, ByVal Center As PointF)
-        Dim size As SizeF = g.MeasureString(Text, Font)
-        Using br As New SolidBrush(TextColor)
-            g.DrawString(Text, Font, br, Center.X - size.Width / 2, Center.Y - size.Height / 2)
-        End Using
-    End Sub
 
     ''' <summary>The bar's outline in the slider's own frame: 1-Rectangle 2-Ellipse 3-RoundRect 4-Triangle 5-Thermometer.</summary>
     Private Function GetBarPath(ByVal rc As RectangleF) As GraphicsPath
@@ -1209,7 +1186,7 @@ Public Class Slider
             ElseIf m_KnobShape > 0 Then
                 Using path As GraphicsPath = SymbolPath(m_KnobShape, rc)
                     path.Transform(m)
-                    DrawSymbol(g, path, m_KnobFillStartColor, m_KnobFillEndColor, m_KnobGradientMode, m_KnobBorderWidth, m_KnobBorderColor, m_KnobShadowWidth)
+                    DrawShape(g, path, m_KnobFillStartColor, m_KnobFillEndColor, m_KnobGradientMode, m_KnobBorderWidth, m_KnobBorderColor, m_KnobShadowWidth)
                 End Using
             End If
         End Using

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 Imports SELVENO.Win.Global.GlobalCostant
-Partial Friend Class frmPropertyPage
+Partial Public Class frmPropertyPage
     Inherits System.Windows.Forms.Form
 
     ''' <summary>

@@ -38,7 +38,7 @@ Partial Public Class frmPropertyPage
     ''' replacing a control at run time keeps its handlers working.
     ''' </summary>
     Friend WithEvents lblHomePage As LinkLabel
-    Friend WithEvents tabCST As TabPage
+    Friend WithEvents tabSELVENO As TabPage
     Friend WithEvents tabBackground As TabPage
     Friend WithEvents tabCaption As TabPage
     Friend WithEvents tabPropertyPages As TabControl

@@ -1,0 +1,26 @@
+Imports System.Windows.Forms.Design
+Imports System.ComponentModel.Design
+
+Namespace Global.ZALVAREX.Win.SelectorComponent.Design
+    ''' <summary>The Selector's designer: its verb opens the property page.</summary>
+    Public Class SelectorDesigner
+        Inherits ControlDesigner
+
+        Private m_Verbs As DesignerVerbCollection
+
+        Public Overrides ReadOnly Property Verbs() As System.ComponentModel.Design.DesignerVerbCollection
+            Get
+                If m_Verbs Is Nothing Then
+                    m_Verbs = New DesignerVerbCollection()
+                    m_Verbs.Add(New DesignerVerb("ShowPropertyPage", New System.EventHandler(AddressOf OnShowPropertyPage)))
+                End If
+                Return m_Verbs
+            End Get
+        End Property
+
+        Private Sub OnShowPropertyPage(ByVal sender As Object, ByVal args As EventArgs)
+            Dim editor As New SelectorComponentEditor()
+            editor.EditComponent(Component)
+        End Sub
+    End Class
+End Namespace
