@@ -54,6 +54,7 @@ Public Class SliderTests
         Dim surface As DesignSurface = Nothing
         Dim designer = DesignHost.DesignHost.Design(GetType(Slider), surface)
         Dim slider = CType(designer.Component, Slider)
+        slider.AutoRedraw = False
         Dim listed As String = Nothing
         CloseDialogs(Sub() DesignHost.DesignHost.Invoke(designer, "ShowPropertyPage"),
                      Sub(page)
@@ -64,7 +65,11 @@ Public Class SliderTests
                          listed = CStr(list.SelectedItem)
                          ' The new tic's editors show its values and edit it.
                          Find(Of TextBox)(page, "txtTicNum").Text = "4"
+                         ' The page draws as it edits, and OK gives the caller's AutoRedraw back.
+                         Assert.True(slider.AutoRedraw)
+                         Find(Of Button)(page, "cmdOK").PerformClick()
                      End Sub)
+        Assert.False(slider.AutoRedraw)
         Assert.Equal("TicItem1", listed)
         Assert.Equal(1, slider.Tics.Count)
         Assert.Equal(4, slider.Tics(0).Num)
