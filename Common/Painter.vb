@@ -311,4 +311,40 @@ Friend Module Painter
         g.Restore(state)
     End Sub
 
+    ''' <summary>
+    ''' Draws the legend items of a control in a client area of Width x Height: each has a box at
+    ''' X, Y (fractions of the area) of Width x Height pixels, filled from FillStartColor to
+    ''' FillEndColor by GradientMode or with its Picture, a BorderWidth border in BorderColor, a
+    ''' shadow of ShadowWidth pixels, and its Text in TextFont and TextColor on the right of the
+    ''' box (TextAlign 0) or on its left (1), moved by TextXOffset and TextYOffset. Taken late
+    ''' bound, as the captions are.
+    ''' </summary>
+    Public Sub PrintLegends(ByVal g As Graphics, ByVal Legends As IEnumerable, ByVal Width As Integer, ByVal Height As Integer)
+        If Legends Is Nothing Then Exit Sub
+        For Each l As Object In Legends
+            Dim box As New RectangleF(CSng(l.X * Width), CSng(l.Y * Height), l.Width, l.Height)
+            If l.ShadowWidth > 0 Then
+                Using br As New SolidBrush(Color.FromArgb(96, Color.Black))
+                    g.FillRectangle(br, box.X + l.ShadowWidth, box.Y + l.ShadowWidth, box.Width, box.Height)
+                End Using
+            End If
+            Using p As GraphicsPath = GetShapePath(0, box)
+                DrawGradientPath(g, p, box, l.FillStartColor, l.FillEndColor, l.GradientMode)
+            End Using
+            DrawPicture(g, l.Picture, box, True, l.PictureTransparent, l.PictureTransColor)
+            If l.BorderWidth > 0 Then
+                Using pen As New Pen(CType(l.BorderColor, Color), CSng(l.BorderWidth))
+                    g.DrawRectangle(pen, box.X, box.Y, box.Width, box.Height)
+                End Using
+            End If
+            If Not String.IsNullOrEmpty(l.Text) AndAlso l.TextFont IsNot Nothing Then
+                Dim size As SizeF = g.MeasureString(l.Text, l.TextFont)
+                Dim x As Single = If(l.TextAlign = 1, box.X - 3 - size.Width, box.Right + 3)
+                Using br As New SolidBrush(CType(l.TextColor, Color))
+                    g.DrawString(l.Text, l.TextFont, br, x + l.TextXOffset, box.Y + (box.Height - size.Height) / 2 + l.TextYOffset)
+                End Using
+            End If
+        Next
+    End Sub
+
 End Module
