@@ -132,7 +132,7 @@ Public Class PortionItem
     End Property
 
     Private m_Picture As System.Drawing.Image '图片
-    <Browsable(True), DefaultValue(Nothing)> _
+    <Browsable(True), DefaultValue(CStr(Nothing))> _
     Public Property Picture() As Image
         Get
             Return m_Picture

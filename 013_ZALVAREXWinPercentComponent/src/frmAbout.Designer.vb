@@ -1,0 +1,110 @@
+''' <summary>The About box of the Percent, shown by the designer's ShowAbout verb.</summary>
+Partial Friend Class frmAbout
+    Inherits System.Windows.Forms.Form
+
+    Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
+        If Disposing Then
+            If Not components Is Nothing Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(Disposing)
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    Public WithEvents imgIcon As System.Windows.Forms.PictureBox
+    Public WithEvents Frame2 As System.Windows.Forms.GroupBox
+    Public WithEvents cmdOK As System.Windows.Forms.Button
+    Friend WithEvents lblHomePage As System.Windows.Forms.LinkLabel
+    Public WithEvents lblTitle0 As System.Windows.Forms.Label
+    Public WithEvents lblTitle1 As System.Windows.Forms.Label
+    Public WithEvents lblTitle2 As System.Windows.Forms.Label
+    Public WithEvents lblTitle5 As System.Windows.Forms.Label
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmAbout))
+        Me.Frame2 = New System.Windows.Forms.GroupBox
+        Me.lblTitle0 = New System.Windows.Forms.Label
+        Me.lblTitle1 = New System.Windows.Forms.Label
+        Me.lblTitle2 = New System.Windows.Forms.Label
+        Me.imgIcon = New System.Windows.Forms.PictureBox
+        Me.cmdOK = New System.Windows.Forms.Button
+        Me.lblTitle5 = New System.Windows.Forms.Label
+        Me.lblHomePage = New System.Windows.Forms.LinkLabel
+        Me.Frame2.SuspendLayout()
+        CType(Me.imgIcon, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        Me.Frame2.Controls.Add(Me.lblTitle0)
+        Me.Frame2.Controls.Add(Me.lblTitle1)
+        Me.Frame2.Controls.Add(Me.lblTitle2)
+        Me.Frame2.Controls.Add(Me.imgIcon)
+        Me.Frame2.Location = New System.Drawing.Point(14, 10)
+        Me.Frame2.Name = "Frame2"
+        Me.Frame2.Size = New System.Drawing.Size(334, 102)
+        Me.Frame2.TabIndex = 1
+        Me.Frame2.TabStop = False
+        Me.lblTitle0.AutoSize = True
+        Me.lblTitle0.Location = New System.Drawing.Point(52, 14)
+        Me.lblTitle0.Name = "lblTitle0"
+        Me.lblTitle0.TabIndex = 4
+        Me.lblTitle0.Text = "SELVENO Percent .NET Component 3.0"
+        Me.lblTitle1.AutoSize = True
+        Me.lblTitle1.Location = New System.Drawing.Point(52, 32)
+        Me.lblTitle1.Name = "lblTitle1"
+        Me.lblTitle1.TabIndex = 3
+        Me.lblTitle1.Text = "All copyright reserved 2003-2007"
+        Me.lblTitle2.Location = New System.Drawing.Point(10, 52)
+        Me.lblTitle2.Name = "lblTitle2"
+        Me.lblTitle2.Size = New System.Drawing.Size(320, 45)
+        Me.lblTitle2.TabIndex = 2
+        Me.lblTitle2.Text = "This is an evaluation version of this software. If you would like to continue usi" & _
+            "ng this software, please purchase the licensed version"
+        Me.imgIcon.Image = CType(resources.GetObject("imgIcon.Image"), System.Drawing.Image)
+        Me.imgIcon.Location = New System.Drawing.Point(12, 16)
+        Me.imgIcon.Name = "imgIcon"
+        Me.imgIcon.Size = New System.Drawing.Size(32, 32)
+        Me.imgIcon.TabIndex = 5
+        Me.imgIcon.TabStop = False
+        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.cmdOK.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdOK.Location = New System.Drawing.Point(149, 152)
+        Me.cmdOK.Name = "cmdOK"
+        Me.cmdOK.Size = New System.Drawing.Size(65, 21)
+        Me.cmdOK.TabIndex = 0
+        Me.cmdOK.Text = "OK"
+        Me.lblTitle5.AutoSize = True
+        Me.lblTitle5.Location = New System.Drawing.Point(83, 116)
+        Me.lblTitle5.Name = "lblTitle5"
+        Me.lblTitle5.TabIndex = 5
+        Me.lblTitle5.Text = "Please visit Brightline Gauges web site:"
+        Me.lblHomePage.AutoSize = True
+        Me.lblHomePage.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblHomePage.LinkColor = System.Drawing.Color.Blue
+        Me.lblHomePage.Location = New System.Drawing.Point(112, 132)
+        Me.lblHomePage.Name = "lblHomePage"
+        Me.lblHomePage.TabIndex = 9
+        Me.lblHomePage.TabStop = True
+        Me.lblHomePage.Text = "http://www.zalvarex.example"
+        Me.AcceptButton = Me.cmdOK
+        Me.CancelButton = Me.cmdOK
+        Me.ClientSize = New System.Drawing.Size(361, 187)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.lblHomePage)
+        Me.Controls.Add(Me.lblTitle5)
+        Me.Controls.Add(Me.Frame2)
+        Me.Controls.Add(Me.cmdOK)
+        Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmAbout"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "About Percent.NET"
+        Me.Frame2.ResumeLayout(False)
+        Me.Frame2.PerformLayout()
+        CType(Me.imgIcon, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+End Class
