@@ -704,6 +704,12 @@ Public Class Indicator
         m_StaticDirty = True
         MyBase.OnResize(e)
     End Sub
+
+    ''' <summary>The BackColor shows outside a round border.</summary>
+    Protected Overrides Sub OnBackColorChanged(ByVal e As EventArgs)
+        m_StaticDirty = True
+        MyBase.OnBackColorChanged(e)
+    End Sub
 #End Region
 
 #Region "Drawing"
