@@ -83,11 +83,11 @@ Public Class ctlTrendTimeDemo
 
     End Sub
 
-    Private Sub Trend3_cstPan()
+    Private Sub Trend3_cstPan() Handles Trend3.cstPan
         DisplayStatistic()
     End Sub
 
-    Private Sub radLine1_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radLine1.Click
+    Private Sub radLine1_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radLine1.Click, radLine2.Click
 
         DisplayStatistic()
 
