@@ -265,6 +265,7 @@ namespace WindowsApplication1
             this.Trend2.XLabelFormat = "##0";
             this.Trend2.XMajorTicNum = 11;
             this.Trend2.XMax = 100;
+            this.Trend2.cstDataCursorChanged += new ZALVAREX.Win.TrendComponent.Trend.cstDataCursorChangedEventHandler(this.Trend2_cstDataCursorChanged);
             // 
             // AnnotationItem1
             // 
@@ -591,9 +592,9 @@ namespace WindowsApplication1
 
 		private void cmbPointShape_SelectedIndexChanged(object sender, System.EventArgs e)
 		{
-			// The index is cast straight to PointShape, so the combo item order must match the
+			// The index is taken straight as the PointShape, so the combo item order must match the
 			// enum values.
-			Trend2.Vars[0].PointShape = (ZALVAREX.Win.TrendComponent.PointShape) cmbPointShape.SelectedIndex;
+			Trend2.Vars[0].PointShape = cmbPointShape.SelectedIndex;
 			Trend2.cstRedrawDynamic();
 		}
 
@@ -747,9 +748,9 @@ namespace WindowsApplication1
 
 		private void cmbPointGradientMode_SelectedIndexChanged(object sender, System.EventArgs e)
 		{
-			// The "n-" prefix on each item must equal its index, because the index is cast
-			// directly to GradientMode.
-			Trend2.Vars[0].PointGradientMode =(ZALVAREX.Win.TrendComponent.GradientMode)	cmbPointGradientMode.SelectedIndex;
+			// The "n-" prefix on each item must equal its index, because the index is taken
+			// directly as the GradientMode.
+			Trend2.Vars[0].PointGradientMode = cmbPointGradientMode.SelectedIndex;
 			Trend2.cstRedrawDynamic();
 		}
 

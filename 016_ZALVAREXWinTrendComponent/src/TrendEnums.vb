@@ -71,6 +71,10 @@ Public NotInheritable Class AlignMode
     Public Const CenterBottom As Integer = 4
 End Class
 
+Public NotInheritable Class AlignModeEnum
+    Public Const BottomCenter As Integer = 7
+End Class
+
 Public NotInheritable Class BackGradientMode
     Public Const Horizontal As Integer = 0
     Public Const VerticalRight As Integer = 5
@@ -79,6 +83,10 @@ End Class
 Public NotInheritable Class BackGradientModeConstants
     Public Const cstLeftTopCorner As Integer = 0
     Public Const cstNoneBackGradientMode As Integer = 0
+End Class
+
+Public NotInheritable Class BorderMode
+    Public Const ThreeD As Integer = 2
 End Class
 
 Public NotInheritable Class BorderModeConstants
@@ -95,6 +103,10 @@ End Class
 
 Public NotInheritable Class CaptionAlignConstants
     Public Const cstXCenter As Integer = 7
+End Class
+
+Public NotInheritable Class CaptionAlignMode
+    Public Const Centered As Integer = 7
 End Class
 
 Public NotInheritable Class CaptionAlignModeEnum
@@ -117,10 +129,25 @@ End Class
 
 Public NotInheritable Class DataCursorModeEnum
     Public Const DataCursorWindow As Integer = 2
+    Public Const Realtime As Integer = 1
+End Class
+
+Public NotInheritable Class DataCursorType
+    Public Const ThinLine As Integer = 2
+End Class
+
+Public NotInheritable Class DataPointShapeEnum
+    Public Const Cone As Integer = 2
+    Public Const Plus As Integer = 4
 End Class
 
 Public NotInheritable Class DigitalStyle
     Public Const DisplaySpace As Integer = 1
+End Class
+
+Public NotInheritable Class Direction
+    Public Const Forward As Integer = 0
+    Public Const Backward As Integer = 1
 End Class
 
 Public NotInheritable Class DrawBorderModeEnum
@@ -135,6 +162,18 @@ End Class
 Public NotInheritable Class GradientMode
     Public Const Horizontal As Integer = 0
     Public Const Vertical As Integer = 4
+    Public Const None As Integer = 0
+    Public Const LeftRight As Integer = 1
+    Public Const RightBottom As Integer = 4
+End Class
+
+Public NotInheritable Class GradientModeEnum
+    Public Const Center As Integer = 0
+End Class
+
+Public NotInheritable Class GraphicsType
+    Public Const Point As Integer = 0
+    Public Const Bar As Integer = 3
 End Class
 
 Public NotInheritable Class GridStyle
@@ -153,6 +192,20 @@ End Class
 Public NotInheritable Class LineStyleEnum
     Public Const FullLine As Integer = 2
     Public Const DotLine As Integer = 4
+    Public Const Point As Integer = 2
+End Class
+
+Public NotInheritable Class MarkItemXAlignMode
+    Public Const Left As Integer = 2
+End Class
+
+Public NotInheritable Class MarkItemYAlignMode
+    Public Const Bottom As Integer = 2
+End Class
+
+Public NotInheritable Class MarkShape
+    Public Const UpArrow As Integer = 9
+    Public Const DownArrow As Integer = 10
 End Class
 
 Public NotInheritable Class PointShape
@@ -167,12 +220,26 @@ Public NotInheritable Class PointShapeType
     Public Const NoPointSet As Integer = 0
 End Class
 
+Public NotInheritable Class Position
+    Public Const Horizontal As Integer = 0
+    Public Const Vertical As Integer = 1
+End Class
+
+Public NotInheritable Class Smooth
+    Public Const Normal As Integer = 1
+    Public Const High As Integer = 2
+End Class
+
 Public NotInheritable Class SuperFontStyle
     Public Const Underline As Integer = 4
 End Class
 
 Public NotInheritable Class TextAlign
     Public Const Left As Integer = 1
+End Class
+
+Public NotInheritable Class TextStyleEnum
+    Public Const RaisedText As Integer = 1
 End Class
 
 Public NotInheritable Class TicLineStyle
@@ -188,8 +255,20 @@ Public NotInheritable Class TicMode
     Public Const MajorAndMinor As Integer = 1
 End Class
 
+Public NotInheritable Class TrackBorderMode
+    Public Const None As Integer = 0
+End Class
+
 Public NotInheritable Class TrackBorderModeEnum
     Public Const LeftAndBottom As Integer = 0
+End Class
+
+Public NotInheritable Class TrendShape
+    Public Const ThreeD As Integer = 2
+End Class
+
+Public NotInheritable Class Type3D
+    Public Const Pattern As Integer = 1
 End Class
 
 Public NotInheritable Class VarPointShapeConstants
@@ -200,6 +279,7 @@ End Class
 Public NotInheritable Class XAlignMode
     Public Const CenterUp As Integer = 2
     Public Const NearDisplay As Integer = 2
+    Public Const Left As Integer = 1
 End Class
 
 Public NotInheritable Class XDataType
@@ -212,10 +292,12 @@ End Class
 
 Public NotInheritable Class XTicModeEnum
     Public Const XTicOutside As Integer = 1
+    Public Const InAndOut As Integer = 3
 End Class
 
 Public NotInheritable Class YAlignMode
     Public Const NearDisplay As Integer = 2
+    Public Const Top As Integer = 1
 End Class
 
 Public NotInheritable Class cstAlignMode
@@ -262,5 +344,68 @@ End Class
 
 Public NotInheritable Class cstSmooth
     Public Const Low As Integer = 1
+End Class
+
+' The C# screens (001) name some of these values as types nested in Trend.
+Partial Public Class Trend
+    Public NotInheritable Class AlignModeEnum
+        Public Const cstAlignModeCenter As Integer = 2
+    End Class
+
+    Public NotInheritable Class CaptionAlignModeEnum
+        Public Const cstCaptionAlignModeCustom As Integer = 1
+    End Class
+
+    Public NotInheritable Class CaptionStyleEnum
+        Public Const cstCaptionStyleRaised As Integer = 1
+    End Class
+
+    Public NotInheritable Class DataCursorModeEnum
+        Public Const cstDataCursorModeDisabled As Integer = 0
+        Public Const cstDataCursorModeEnabled As Integer = 1
+        Public Const cstDataCursorModeSnaptoValue As Integer = 2
+    End Class
+
+    Public NotInheritable Class DigitalStyleEnum
+        Public Const cstDigitalStyleNormal As Integer = 1
+    End Class
+
+    Public NotInheritable Class DirectionConstants
+        Public Const cstForward As Integer = 0
+        Public Const cstBackward As Integer = 1
+    End Class
+
+    Public NotInheritable Class DisplayModeConstants
+        Public Const cstScroll As Integer = 0
+        Public Const cstSweep As Integer = 1
+    End Class
+
+    Public NotInheritable Class GradientModeEnum
+        Public Const cstGradientModeNone As Integer = 0
+        Public Const cstGradientModeBackwardDiagonal As Integer = 5
+    End Class
+
+    Public NotInheritable Class LegendTextAlignEnum
+        Public Const cstLegendTextAlignRight As Integer = 1
+    End Class
+
+    Public NotInheritable Class LineStyleEnum
+        Public Const cstLineStyleDash As Integer = 2
+        Public Const cstLineStyleDashDotDot As Integer = 3
+        Public Const cstLineStyleDashDot As Integer = 4
+    End Class
+
+    Public NotInheritable Class OrientationConstants
+        Public Const cstOrientationHorizontal As Integer = 0
+        Public Const cstOrientationVertical As Integer = 1
+    End Class
+
+    Public NotInheritable Class PointShapeEnum
+        Public Const cstPointShapeNone As Integer = 0
+    End Class
+
+    Public NotInheritable Class TicModeEnum
+        Public Const cstTicModeRight As Integer = 1
+    End Class
 End Class
 #End Region
