@@ -5,7 +5,7 @@ Public Class WindowsApplication1Tests
     Sub StartOpensFrmTimeWhoseTrendIsRefused()
         ' The program's own entry point (the compiler's My.MyApplication.Main): My.Application.Run
         ' makes frmTime through My.Forms, and its screen's Trend meets the licence check.
-        Dim main = GetType(WindowsApplication1.frmTime).Assembly.EntryPoint
+        Dim main = GetType(WindowsApplication1.ctlTrendTimeDemo).Assembly.EntryPoint
         Assert.Equal("MyApplication", main.DeclaringType.Name)
         Dim refused As Exception = Nothing
         Dim shown = CloseDialogs(Sub() refused = Record.Exception(Sub() main.Invoke(Nothing, New Object() {New String() {}})))
@@ -19,6 +19,6 @@ Public Class WindowsApplication1Tests
         Dim cause = refused.InnerException
         Assert.True(TypeOf cause Is DllNotFoundException OrElse cause.Message = "Init Error", refused.ToString())
         Assert.Contains("frmTime", refused.StackTrace)
-        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is WindowsApplication1.frmTime)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) f.GetType().Assembly Is main.DeclaringType.Assembly)
     End Sub
 End Class
