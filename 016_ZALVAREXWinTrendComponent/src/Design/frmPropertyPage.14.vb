@@ -96,6 +96,10 @@ Partial Public Class frmPropertyPage
         End Get
     End Property
 
+    ''' <summary>
+    ''' Loads the selected mark. With none selected the flag stays set, so the handlers, which need
+    ''' one, do nothing (the tab switch may still move the track id).
+    ''' </summary>
     Private Sub InitMarkItem()
         m_MarkInitFlag = True
         If lstMarkCollection.SelectedIndex >= 0 And lstMarkCollection.SelectedIndex < lstMarkCollection.Items.Count Then
@@ -128,8 +132,8 @@ Partial Public Class frmPropertyPage
                 cmdMarkPictureTransColor.BackColor = .PictureTransColor
                 vscMarkShadowWidth.Value = .ShadowWidth
             End With
+            m_MarkInitFlag = False
         End If
-        m_MarkInitFlag = False
     End Sub
 
     ''' <summary>cmdMarkAdd is not in this list, so a mark can be added when none exists.</summary>
@@ -384,6 +388,7 @@ Partial Public Class frmPropertyPage
         End Get
     End Property
 
+    ''' <summary>Loads the selected annotation; with none selected the flag stays set, as for marks.</summary>
     Private Sub InitAnnotationItem()
         m_AnnotationInitFlag = True
         If lstAnnotationCollection.SelectedIndex >= 0 And lstAnnotationCollection.SelectedIndex < lstAnnotationCollection.Items.Count Then
@@ -411,8 +416,8 @@ Partial Public Class frmPropertyPage
                 vscAnnotationBorderColorAlpha.Value = .BorderColor.A
                 vscAnnotationBorderWidth.Value = .BorderWidth
             End With
+            m_AnnotationInitFlag = False
         End If
-        m_AnnotationInitFlag = False
     End Sub
 
     ''' <summary>cmdAnnotationAdd is not in this list, so an annotation can be added when none exists.</summary>
