@@ -7,7 +7,7 @@ Public Class TrendTests
     ''' The refusal of the Trend's licence check: its OEM id is read through Windows' kernel32,
     ''' which is not here (on Windows a mismatch raises "Init Error").
     ''' </summary>
-    Private Shared Sub AssertRefused(ByVal ex As Exception)
+    Friend Shared Sub AssertRefused(ByVal ex As Exception)
         Assert.NotNull(ex)
         While TypeOf ex Is Reflection.TargetInvocationException
             ex = ex.InnerException
@@ -104,5 +104,67 @@ Public Class TrendItemTests
         Assert.True(Helper(Of Boolean)("MyEqual", 40000.0 + 3 * 0.1, 40000.3))
         Assert.False(Helper(Of Boolean)("MyEqual", 40000.0, 40000 + 1 / 86400))
         Assert.False(Helper(Of Boolean)("MyEqual", 0.000001, 0.0))
+    End Sub
+End Class
+
+Public Class TrendPageTests
+    ''' <summary>
+    ''' The names of the events that a method joins, read from its IL: VB joins a Handles clause in
+    ''' the WithEvents property's setter (the form's own events in its constructor), by a call to
+    ''' the event's add_ method.
+    ''' </summary>
+    Private Shared Function JoinedEvents(ByVal m As Reflection.MethodBase) As List(Of String)
+        Dim codes = GetType(Reflection.Emit.OpCodes).GetFields().Select(Function(f) CType(f.GetValue(Nothing), Reflection.Emit.OpCode)).ToDictionary(Function(c) CUShort(c.Value And &HFFFF))
+        Dim il = m.GetMethodBody().GetILAsByteArray()
+        Dim joined As New List(Of String)
+        Dim i = 0
+        While i < il.Length
+            Dim code = codes(If(il(i) = &HFE, CUShort(&HFE00 Or il(i + 1)), CUShort(il(i))))
+            i += code.Size
+            Dim size = 4
+            Select Case code.OperandType
+                Case Reflection.Emit.OperandType.InlineNone : size = 0
+                Case Reflection.Emit.OperandType.ShortInlineBrTarget, Reflection.Emit.OperandType.ShortInlineI, Reflection.Emit.OperandType.ShortInlineVar : size = 1
+                Case Reflection.Emit.OperandType.InlineVar : size = 2
+                Case Reflection.Emit.OperandType.InlineI8, Reflection.Emit.OperandType.InlineR : size = 8
+                Case Reflection.Emit.OperandType.InlineSwitch : size = 4 + 4 * BitConverter.ToInt32(il, i)
+            End Select
+            If code.OperandType = Reflection.Emit.OperandType.InlineMethod Then
+                Dim called = m.Module.ResolveMethod(BitConverter.ToInt32(il, i))
+                If called.Name.StartsWith("add_") Then joined.Add(called.Name.Substring(4))
+            End If
+            i += size
+        End While
+        Return joined
+    End Function
+
+    <Fact>
+    Sub EachEditControlOfThePageAnswersItsEvent()
+        Dim page = GetType(Design.frmPropertyPage)
+        Dim events = New Dictionary(Of String, String) From {{"cmd", "Click"}, {"chk", "CheckedChanged"}, {"cmb", "SelectedIndexChanged"}, {"lst", "SelectedIndexChanged"}, {"txt", "TextChanged"}, {"vsc", "ValueChanged"}}
+        Dim controls = page.GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Where(Function(p) events.ContainsKey(Left(p.Name, 3)) AndAlso GetType(Control).IsAssignableFrom(p.PropertyType)).ToList()
+        ' The page's 247 edit controls, each found.
+        Assert.Equal(247, controls.Count)
+        Dim unanswered = controls.Where(Function(p) Not JoinedEvents(p.GetSetMethod(True)).Contains(events(Left(p.Name, 3)))).Select(Function(p) p.Name).ToList()
+        Assert.Empty(unanswered)
+        ' The form's Load, the tab switch and the track tree's selection.
+        Dim joined = Function(name As String) JoinedEvents(page.GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetSetMethod(True))
+        Assert.Contains("Load", page.GetConstructors().SelectMany(Function(c) JoinedEvents(c)))
+        Assert.Contains("SelectedIndexChanged", joined("tabPropertyPages"))
+        Assert.Contains("AfterSelect", joined("treTrack"))
+    End Sub
+
+    ''' <summary>
+    ''' The page opens on a Trend that a designer has put on its surface; the Trend is refused there,
+    ''' so no page opens and nothing reaches the Trend's values.
+    ''' </summary>
+    <Fact>
+    Sub ThePageIsReachedOnlyThroughTheRefusedTrend()
+        Dim surface As ComponentModel.Design.DesignSurface = Nothing
+        Dim refused As Exception = Nothing
+        Dim shown = CloseDialogs(Sub() refused = Record.Exception(Sub() DesignHost.DesignHost.Invoke(DesignHost.DesignHost.Design(GetType(Trend), surface), "ShowPropertyPage")))
+        TrendTests.AssertRefused(refused)
+        Assert.All(shown, Sub(s) Assert.StartsWith("About Trend.NET", s))
+        surface.Dispose()
     End Sub
 End Class
