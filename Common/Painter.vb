@@ -154,7 +154,7 @@ Friend Module Painter
         If LineWidth <= 0 OrElse Style < 1 Then Exit Sub
         Dim rc As RectangleF = path.GetBounds()
         Dim c1 As Color = If(Style = 2, Shadow, Light), c2 As Color = If(Style = 2, Light, Shadow)
-        Using br As New LinearGradientBrush(New RectangleF(rc.X - 1, rc.Y - 1, rc.Width + 2, rc.Height + 2), c1, c2, LinearGradientMode.ForwardDiagonal)
+        Using br As New LinearGradientBrush(RectangleF.Inflate(rc, LineWidth, LineWidth), c1, c2, LinearGradientMode.ForwardDiagonal)
             Using pen As New Pen(br, LineWidth)
                 g.DrawPath(pen, path)
             End Using
@@ -188,7 +188,7 @@ Friend Module Painter
             Using ring As New GraphicsPath()
                 ring.AddPath(outer, False)
                 ring.AddPath(inner, False)
-                ring.FillMode = FillMode.Alternate
+                ring.FillMode = Drawing2D.FillMode.Alternate
                 If BorderMode = 1 Then
                     DrawGradientPath(g, ring, rect, BorderColor, BorderColor, 0)
                 Else

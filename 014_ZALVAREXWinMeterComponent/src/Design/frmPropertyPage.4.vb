@@ -577,8 +577,8 @@ Partial Public Class frmPropertyPage
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "PropertyPage"
         Me.tabPropertyPages.ResumeLayout(False)
-        Me.tabCST.ResumeLayout(False)
-        Me.tabCST.PerformLayout()
+        Me.tabSELVENO.ResumeLayout(False)
+        Me.tabSELVENO.PerformLayout()
         Me.Frame2.ResumeLayout(False)
         Me.Frame2.PerformLayout()
         CType(Me.imgIcon, System.ComponentModel.ISupportInitialize).EndInit()
