@@ -57,7 +57,14 @@ Public Class DesignHost
             Return 1
         End If
         Dim surface As DesignSurface = Nothing
-        Invoke(Design(found, surface), If(args.Length > 1, args(1), "ShowPropertyPage"))
+        Dim designer As IDesigner = Design(found, surface)
+        Dim verb As String = If(args.Length > 1, args(1), "ShowPropertyPage")
+        Dim verbs = designer.Verbs.Cast(Of DesignerVerb)().Select(Function(v) v.Text).ToList()
+        If Not verbs.Contains(verb) Then
+            Console.Error.WriteLine(args(0) & " has no verb " & verb & "; its verbs: " & String.Join(", ", verbs))
+            Return 1
+        End If
+        Invoke(designer, verb)
         surface.Dispose()
         Return 0
     End Function
