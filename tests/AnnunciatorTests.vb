@@ -12,8 +12,7 @@ Public Class AnnunciatorTests
     End Function
 
     Private Shared Function FacePixel(ByVal a As Annunciator) As Color
-        Using bmp As New Bitmap(a.Width, a.Height)
-            a.DrawToBitmap(bmp, New Rectangle(0, 0, a.Width, a.Height))
+        Using bmp = Render(a)
             Return bmp.GetPixel(a.Width \ 2, a.Height \ 2)
         End Using
     End Function
@@ -30,11 +29,7 @@ Public Class AnnunciatorTests
             Dim ann1 = Find(Of Annunciator)(screen, "Ann1")
             Dim ann8 = Find(Of Annunciator)(screen, "Ann8")
             Dim v1 = ann1.Value, v8 = ann8.Value
-            Dim until = Now.AddSeconds(2)
-            While Now < until
-                Pump()
-                Threading.Thread.Sleep(50)
-            End While
+            Wait(2000)
             Assert.True(ann1.Value > v1)
             Assert.Equal(v8 + 50, ann8.Value)
 

@@ -5,11 +5,6 @@ Imports ZALVAREX.Win.GaugeComponent
 Public Class GaugeTests
     Const Refusal As String = "Trial time expired"
 
-    ''' <summary>Calls one of the gauge's protected mouse handlers, as a mouse does.</summary>
-    Private Shared Sub Mouse(ByVal g As Gauge, ByVal handler As String, ByVal x As Integer, ByVal y As Integer)
-        GetType(Gauge).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
-    End Sub
-
     ''' <summary>The screen's timer (a Friend field of INCDemo).</summary>
     Private Shared Function Timer1(ByVal screen As INCDemo.ctlGaugeDemo) As Timer
         Return CType(GetType(INCDemo.ctlGaugeDemo).GetField("_Timer1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(screen), Timer)
@@ -20,23 +15,12 @@ Public Class GaugeTests
         Return CType(GetType(PointerItem).GetField("Rect", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(p), Rectangle)
     End Function
 
-    ''' <summary>The gauge as it shows on screen.</summary>
-    Private Shared Function Picture(ByVal g As Gauge) As Bitmap
-        Dim bmp As New Bitmap(g.Width, g.Height)
-        g.DrawToBitmap(bmp, New Rectangle(0, 0, g.Width, g.Height))
-        Return bmp
-    End Function
-
     ''' <summary>A 100 x 100 black gauge with no border and one panel from 0 to 10 along its whole length.</summary>
     Private Shared Function PlainGauge(ByVal Orientation As Integer, ByVal Direction As Integer) As Gauge
         Dim g As New Gauge With {.Size = New Size(100, 100), .BorderMode = 0, .OutLineWidth = 0, .BackFillStartColor = Color.Black, .BackGradientMode = 0, .GraphicSmooth = 0}
         g.Panels.Add(New PanelItem With {.Min = 0, .Max = 10, .StartPos = 0, .StopPos = 1, .Orientation = Orientation, .Direction = Direction})
         g.CreateControl()
         Return g
-    End Function
-
-    Private Shared Function IsRed(ByVal c As Color) As Boolean
-        Return c.R > 200 AndAlso c.G < 60 AndAlso c.B < 60
     End Function
 
     <Fact>
@@ -52,10 +36,7 @@ Public Class GaugeTests
             Assert.True(shown.Count >= 5 AndAlso shown.All(Function(s) s.Contains(Refusal)))
             Assert.Equal(0.0, Find(Of Gauge)(screen, "Gauge3").Pointers(0).Value)
             ' A tick moves Gauge1's range pointer into 20..25 (and Gauge2/3's Values meet the check).
-            Dim ticked = CloseDialogs(Sub()
-                                          Dim t0 = Now
-                                          While Now < t0.AddSeconds(1.5) : Pump() : End While
-                                      End Sub)
+            Dim ticked = CloseDialogs(Sub() Wait(1500))
             Dim stopValue = Find(Of Gauge)(screen, "Gauge1").Pointers(0).StopValue
             Assert.InRange(stopValue, 20.0, 25.0)
             Assert.Contains(ticked, Function(s) s.Contains(Refusal))
@@ -141,7 +122,7 @@ Public Class GaugeTests
     Sub ValueLandsOnThePanelByOrientationAndDirection(ByVal orientation As Integer, ByVal direction As Integer, ByVal inX As Integer, ByVal inY As Integer, ByVal outX As Integer, ByVal outY As Integer)
         Using g = PlainGauge(orientation, direction)
             g.Pointers.Add(New PointerItem With {.DataType = 1, .StartValue = 0, .StopValue = 5, .Inner = 0, .Outer = 1, .FillStartColor = Color.Red, .GradientMode = 0, .BorderWidth = 0})
-            Using bmp = Picture(g)
+            Using bmp = Render(g)
                 Assert.True(IsRed(bmp.GetPixel(inX, inY)))
                 Assert.False(IsRed(bmp.GetPixel(outX, outY)))
             End Using
@@ -153,14 +134,14 @@ Public Class GaugeTests
         Using g = PlainGauge(0, 0)
             ' Num 4 gives tics at 0, 2.5, 5, 7.5, 10 (x 0, 25, 50, 75, 100); tics 0, 2 and 4 are major.
             g.Tics.Add(New TicItem With {.Num = 4, .MajorTicNum = 2, .MajorTicVisible = False, .Numerical = False, .Shape = 1, .Width = 3, .Inner = 0.2, .Outer = 0.8, .FillStartColor = Color.Red, .GradientMode = 0, .BorderWidth = 0})
-            Using bmp = Picture(g)
+            Using bmp = Render(g)
                 Assert.True(IsRed(bmp.GetPixel(25, 50)))
                 Assert.True(IsRed(bmp.GetPixel(75, 50)))
                 Assert.False(IsRed(bmp.GetPixel(50, 50)))
             End Using
             g.Tics(0).MajorTicVisible = True
             g.cstRedraw()
-            Using bmp = Picture(g)
+            Using bmp = Render(g)
                 Assert.True(IsRed(bmp.GetPixel(50, 50)))
             End Using
         End Using
@@ -176,16 +157,16 @@ Public Class GaugeTests
             g.Bands(0).StopValue = 8
             g.Pointers(0).StopValue = 8
             g.cstRedrawDynamic()
-            Using bmp = Picture(g)
+            Using bmp = Render(g)
                 Assert.True(IsRed(bmp.GetPixel(60, 75)))
                 Assert.False(IsRed(bmp.GetPixel(60, 25)))
             End Using
             g.BackFillStartColor = Color.Red
-            Using bmp = Picture(g)
+            Using bmp = Render(g)
                 Assert.False(IsRed(bmp.GetPixel(95, 25)))
             End Using
             g.cstRedraw()
-            Using bmp = Picture(g)
+            Using bmp = Render(g)
                 Assert.True(IsRed(bmp.GetPixel(60, 25)))
                 Assert.True(IsRed(bmp.GetPixel(95, 25)))
             End Using

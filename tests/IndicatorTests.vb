@@ -2,71 +2,6 @@ Imports System.ComponentModel.Design
 Imports Xunit
 Imports ZALVAREX.Win.IndicatorComponent
 
-''' <summary>Helpers for the screens whose timers set trial-checked values on each tick.</summary>
-Module TrialScreens
-    ''' <summary>
-    ''' Runs an action while closing every message box at once: the screens' timers keep setting
-    ''' values that the trial check refuses with a box, faster than CloseDialogs' pace. Returns the
-    ''' boxes' texts.
-    ''' </summary>
-    Function CloseBoxes(ByVal action As Action) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 10}
-        AddHandler t.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                    If text IsNot Nothing AndAlso f.Visible Then
-                        seen.Add(CStr(text.GetValue(f)))
-                        f.Close()
-                    End If
-                Next
-            End Sub
-        t.Start()
-        Try
-            action()
-            Pump()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-        Return seen
-    End Function
-
-    ''' <summary>Opens a screen from its tree node and stops its timer, as leaving the screen does.</summary>
-    Function OpenScreen(ByVal main As Form, ByVal node As String, ByRef boxes As List(Of String)) As UserControl
-        main.Show()
-        Pump()
-        Dim tree = Find(Of TreeView)(main, "treINC")
-        boxes = CloseBoxes(Sub() INCDemoTreeTests.DoubleClick(tree, tree.Nodes.Find(node, True).Single()))
-        Dim screen = CType(Find(Of Panel)(main, "panMain").Controls(0), UserControl)
-        Dim timer = screen.GetType().GetProperty("Timer1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        CType(timer.GetValue(screen), Timer).Enabled = False
-        CloseBoxes(Sub() Pump())
-        Return screen
-    End Function
-
-    ''' <summary>
-    ''' Clicks a button on a property page as a user does: its tab (and sub-tab) is brought up
-    ''' first, since a hidden button takes no click.
-    ''' </summary>
-    Sub Press(ByVal page As Form, ByVal name As String)
-        Dim b = Find(Of Button)(page, name)
-        Dim c As Control = b
-        While c IsNot Nothing
-            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            c = c.Parent
-        End While
-        Pump()
-        b.PerformClick()
-    End Sub
-
-    ''' <summary>A control on a design surface, as the designer host makes it, and its designer.</summary>
-    Function OnSurface(ByVal type As Type, ByRef surface As DesignSurface) As IDesigner
-        Return DesignHost.DesignHost.Design(type, surface)
-    End Function
-End Module
-
 Public Class IndicatorScreenTests
     <Fact>
     Sub ScreenOpensAndTheTrialRefusesEachBarValue()
@@ -75,7 +10,7 @@ Public Class IndicatorScreenTests
             Dim screen = OpenScreen(f, "nodIndicatorDemo", boxes)
             Assert.Equal("ctlIndicatorDemo", screen.GetType().Name)
             Assert.True(boxes.Count >= 8)
-            Assert.All(boxes, Sub(b) Assert.Equal("Trial time expired", b))
+            Assert.All(boxes, Sub(b) Assert.Equal("Trial time expired", b.Substring(b.IndexOf(": ") + 2)))
             Dim ind = Find(Of Indicator)(screen, "Indicator1")
             ' The designer's 70 and every tick's value were refused.
             Assert.All(ind.Bars.Cast(Of BarItem)(), Sub(b) Assert.Equal(0.0, b.Value))
@@ -210,7 +145,7 @@ Public Class IndicatorPageTests
     <Fact>
     Sub ShowAboutOpensTheAboutBox()
         Dim surface As DesignSurface = Nothing
-        Dim designer = OnSurface(GetType(Indicator), surface)
+        Dim designer = DesignHost.DesignHost.Design(GetType(Indicator), surface)
         Using surface
             Dim shown = CloseDialogs(Sub() DesignHost.DesignHost.Invoke(designer, "ShowAbout"))
             Assert.Single(shown)
@@ -221,7 +156,7 @@ Public Class IndicatorPageTests
     <Fact>
     Sub PageAddsABandAndALegendAndOkKeepsThem()
         Dim surface As DesignSurface = Nothing
-        Dim designer = OnSurface(GetType(Indicator), surface)
+        Dim designer = DesignHost.DesignHost.Design(GetType(Indicator), surface)
         Using surface
             Dim ind = CType(designer.Component, Indicator)
             CloseDialogs(Sub() DesignHost.DesignHost.Invoke(designer, "ShowPropertyPage"),
@@ -250,7 +185,7 @@ Public Class IndicatorPageTests
     <Fact>
     Sub BarAppearanceAndRemoveHandlersChangeTheControl()
         Dim surface As DesignSurface = Nothing
-        Dim designer = OnSurface(GetType(Indicator), surface)
+        Dim designer = DesignHost.DesignHost.Design(GetType(Indicator), surface)
         Using surface
             Dim ind = CType(designer.Component, Indicator)
             CloseDialogs(Sub() DesignHost.DesignHost.Invoke(designer, "ShowPropertyPage"),

@@ -6,14 +6,13 @@ Public Class KnobTests
     ''' <summary>Turns a knob with the mouse: presses at fromAngle on a circle round its centre and moves round to toAngle in steps of 30 degrees.</summary>
     Private Shared Sub Drag(ByVal k As Knob, ByVal fromAngle As Double, ByVal toAngle As Double)
         Dim cx As Double = k.Width * k.OriginX, cy As Double = k.Height * k.OriginY
-        Dim at = Function(a As Double) New MouseEventArgs(MouseButtons.Left, 1, CInt(cx + 40 * Math.Cos(a * Math.PI / 180)), CInt(cy + 40 * Math.Sin(a * Math.PI / 180)), 0)
-        Dim invoke = Sub(name As String, e As MouseEventArgs) GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(k, New Object() {e})
-        invoke("OnMouseDown", at(fromAngle))
+        Dim at = Sub(handlerName As String, a As Double) Mouse(k, handlerName, CInt(cx + 40 * Math.Cos(a * Math.PI / 180)), CInt(cy + 40 * Math.Sin(a * Math.PI / 180)))
+        at("OnMouseDown", fromAngle)
         Dim steps As Integer = CInt(Math.Ceiling(Math.Abs(toAngle - fromAngle) / 30))
         For i As Integer = 1 To steps
-            invoke("OnMouseMove", at(fromAngle + (toAngle - fromAngle) * i / steps))
+            at("OnMouseMove", fromAngle + (toAngle - fromAngle) * i / steps)
         Next
-        invoke("OnMouseUp", at(toAngle))
+        at("OnMouseUp", toAngle)
     End Sub
 
     ''' <summary>A 200 x 200 knob showing only a red bar mark, 60 to 90 pixels out from the centre; the mark starts at the top.</summary>
@@ -24,8 +23,7 @@ Public Class KnobTests
     End Function
 
     Private Shared Function PixelAt(ByVal k As Knob, ByVal x As Integer, ByVal y As Integer) As Color
-        Using bmp As New Bitmap(k.Width, k.Height)
-            k.DrawToBitmap(bmp, New Rectangle(0, 0, k.Width, k.Height))
+        Using bmp = Render(k)
             Return bmp.GetPixel(x, y)
         End Using
     End Function
@@ -43,10 +41,7 @@ Public Class KnobTests
             ' The timer turns Knob6 a step each 500 ms until Stop.
             Dim knob6 = Find(Of Knob)(demo, "Knob6")
             Dim before As Double = knob6.Value
-            Dim until As Date = Now.AddSeconds(1.8)
-            While Now < until
-                Pump(1)
-            End While
+            Wait(1800)
             Assert.NotEqual(before, knob6.Value)
             Dim button = Find(Of Button)(demo, "btnStoporRun")
             button.PerformClick()

@@ -3,17 +3,6 @@ Imports Xunit
 Imports ZALVAREX.Win.LEDComponent
 
 Public Class LedTests
-    Private Shared Sub MouseDown(ByVal c As Control, ByVal x As Integer, ByVal y As Integer)
-        Dim onDown = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        onDown.Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
-    End Sub
-
-    Private Shared Function Shot(ByVal c As Control) As Bitmap
-        Dim bmp As New Bitmap(c.Width, c.Height)
-        c.DrawToBitmap(bmp, New Rectangle(0, 0, c.Width, c.Height))
-        Return bmp
-    End Function
-
     ''' <summary>Four 10x10 LEDs 2 apart from x=2 to 48 (no border), red when lit and black when not.</summary>
     Private Shared Function FourLeds() As Led
         Dim l As New Led With {.BorderMode = 0, .OutLineWidth = 0, .PosX = 2, .PosY = 2, .LedWidth = 10, .LedHeight = 10, .LedSeparation = 2, .Size = New Size(50, 14)}
@@ -27,7 +16,7 @@ Public Class LedTests
     ''' <summary>Which of the four LEDs are red, read from their centres.</summary>
     Private Shared Function Lit(ByVal l As Led) As String
         Dim s As String = ""
-        Using bmp As Bitmap = Shot(l)
+        Using bmp As Bitmap = Render(l)
             For i As Integer = 0 To 3
                 s &= If(bmp.GetPixel(7 + i * 12, 7).ToArgb() = Color.Red.ToArgb(), "1", "0")
             Next
@@ -47,7 +36,7 @@ Public Class LedTests
             Dim led12 = Find(Of Led)(screen, "Led12")
             Assert.Equal("3", Find(Of Label)(screen, "lblBinary").Text)
             ' The third LED (bit 2) sits at 3 + 4 + 2 * 9 from the left, inside a 3-pixel outline.
-            MouseDown(led12, 3 + 4 + 2 * 9 + 3, 11)
+            Mouse(led12, "OnMouseDown", 3 + 4 + 2 * 9 + 3, 11)
             Assert.Equal(7, led12.Value)
             Assert.Equal("7", Find(Of Label)(screen, "lblBinary").Text)
             ' The glass effect box switches Led9's effect.
@@ -92,15 +81,15 @@ Public Class LedTests
             l.Value = 2
             Assert.Equal(1, raised)
             ' Without mouse control a click does nothing.
-            MouseDown(l, 31, 7)
+            Mouse(l, "OnMouseDown", 31, 7)
             Assert.Equal(2, l.Value)
             l.MouseControl = Led.SwitchEnum.OnClickOn
-            MouseDown(l, 31, 7)
+            Mouse(l, "OnMouseDown", 31, 7)
             Assert.Equal(3, l.Value)
-            MouseDown(l, 31, 7)
+            Mouse(l, "OnMouseDown", 31, 7)
             Assert.Equal(2, l.Value)
             l.ValueMode = Led.ValueModeEnum.InBinary
-            MouseDown(l, 43, 7)
+            Mouse(l, "OnMouseDown", 43, 7)
             Assert.Equal(10, l.Value)
             Assert.Equal(4, raised)
         End Using

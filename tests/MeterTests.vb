@@ -3,47 +3,6 @@ Imports Xunit
 Imports ZALVAREX.Win.MeterComponent
 
 Public Class MeterTests
-    ''' <summary>
-    ''' Closes each trial message box as soon as the program waits (or within 10 ms inside
-    ''' DoEvents, where no Idle comes), so that a screen whose timers start before its hands are
-    ''' added can finish loading. Returns the messages.
-    ''' </summary>
-    Shared Function CloseBoxes(ByVal action As Action) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim close As EventHandler =
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.GetType().Name = "MessageBoxForm").ToList()
-                    seen.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
-                    f.Close()
-                Next
-            End Sub
-        Dim t As New Timer With {.Interval = 10}
-        AddHandler t.Tick, close
-        AddHandler Application.Idle, close
-        t.Start()
-        Try
-            action()
-        Finally
-            RemoveHandler Application.Idle, close
-            t.Dispose()
-        End Try
-        Return seen
-    End Function
-
-    Shared Sub Wait(ByVal ms As Integer)
-        Dim t As Date = Now.AddMilliseconds(ms)
-        While Now < t
-            Pump()
-            Threading.Thread.Sleep(10)
-        End While
-    End Sub
-
-    Shared Function Snap(ByVal c As Control) As Bitmap
-        Dim bmp As New Bitmap(c.Width, c.Height)
-        c.DrawToBitmap(bmp, New Rectangle(0, 0, c.Width, c.Height))
-        Return bmp
-    End Function
-
     ''' <summary>A 200 x 200 meter at the corner of a shown form, with no frame and one white panel over it all.</summary>
     Shared Function NewMeter(ByVal host As Form) As Meter
         Dim m As New Meter With {.Size = New Size(200, 200), .OutLineWidth = 0, .BackFillStartColor = Color.Black}
@@ -52,10 +11,6 @@ Public Class MeterTests
         host.Show()
         Pump()
         Return m
-    End Function
-
-    Shared Function IsRed(ByVal c As Color) As Boolean
-        Return c.R > 200 AndAlso c.G < 80 AndAlso c.B < 80
     End Function
 
     Shared Function RedIn(ByVal bmp As Bitmap, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer) As Integer
@@ -74,16 +29,16 @@ Public Class MeterTests
             f.Show()
             Pump()
             Dim tree = Find(Of TreeView)(f, "treINC")
-            Dim shown = CloseBoxes(Sub() INCDemoTreeTests.DoubleClick(tree, tree.Nodes.Find("nodMeterDemo", True).Single()))
+            Dim shown = CloseDialogs(Sub() INCDemoTreeTests.DoubleClick(tree, tree.Nodes.Find("nodMeterDemo", True).Single()))
             Dim screen = Find(Of Panel)(f, "panMain").Controls.Cast(Of Control)().Single()
             Assert.IsType(Of INCDemo.ctlMeterDemo)(screen)
             Assert.Equal(6, screen.Controls.OfType(Of Meter)().Count())
             ' The 12 hand values that InitializeComponent sets are each refused.
             Assert.True(shown.Count >= 12)
-            Assert.All(shown, Sub(s) Assert.Equal("Trial time expired", s))
+            Assert.All(shown, Sub(s) Assert.Equal("Trial time expired", s.Substring(s.IndexOf(": ") + 2)))
             Dim meter1 = Find(Of Meter)(screen, "Meter1")
             ' Timer2 sets nine values every 500 ms; each is refused and the hand stays where it was.
-            Dim ticks = CloseBoxes(Sub() Wait(1200))
+            Dim ticks = CloseDialogs(Sub() Wait(1200))
             Assert.True(ticks.Count >= 9)
             Assert.Equal(0.0, meter1.Hands(0).Value)
         End Using
@@ -95,13 +50,13 @@ Public Class MeterTests
             f.Show()
             Pump()
             Dim tree = Find(Of TreeView)(f, "treINC")
-            CloseBoxes(Sub() INCDemoTreeTests.DoubleClick(tree, tree.Nodes.Find("nodMeterDemo", True).Single()))
+            CloseDialogs(Sub() INCDemoTreeTests.DoubleClick(tree, tree.Nodes.Find("nodMeterDemo", True).Single()))
             Dim screen = Find(Of Panel)(f, "panMain").Controls(0)
             Dim meter6 = Find(Of Meter)(screen, "Meter6")
             Dim meter2 = Find(Of Meter)(screen, "Meter2")
-            CloseBoxes(
+            CloseDialogs(
                 Sub()
-                    Dim needle = Snap(meter6)
+                    Dim needle = Render(meter6)
                     Find(Of ComboBox)(screen, "cmbHandType").SelectedIndex = 1
                     Find(Of ComboBox)(screen, "cmbHandMarkShape").SelectedIndex = 1
                     Find(Of ComboBox)(screen, "cmbHandShape").SelectedIndex = 1
@@ -109,13 +64,13 @@ Public Class MeterTests
                     Assert.Equal(1, meter6.Hands(0).MarkShape)
                     Assert.Equal(1, meter6.Hands(0).Shape)
                     ' The needle ran east from the origin at (40, 126); the mark is at its radius only.
-                    Dim mark = Snap(meter6)
+                    Dim mark = Render(meter6)
                     Assert.NotEqual(needle.GetPixel(90, 126), mark.GetPixel(90, 126))
 
-                    Dim glass = Snap(meter2)
+                    Dim glass = Render(meter2)
                     Find(Of CheckBox)(screen, "chkGlassEffect").Checked = False
                     Assert.Equal(0, meter2.Panels(0).Effect)
-                    Assert.NotEqual(glass.GetPixel(60, 30), Snap(meter2).GetPixel(60, 30))
+                    Assert.NotEqual(glass.GetPixel(60, 30), Render(meter2).GetPixel(60, 30))
 
                     Find(Of CheckBox)(screen, "chkHighSpeedDemo").Checked = True
                     Assert.Equal(10, CType(screen.GetType().GetField("_Timer2", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(screen), Timer).Interval)
@@ -174,7 +129,7 @@ Public Class MeterTests
             m.Tics.Add(t)
             m.cstRedraw()
             ' Clockwise from east: the tics at 0 and 90 degrees (east, south), "0" and "100" at half radius.
-            Dim cw = Snap(m)
+            Dim cw = Render(m)
             Assert.True(IsRed(cw.GetPixel(180, 100)))
             Assert.True(IsRed(cw.GetPixel(100, 180)))
             Assert.False(IsRed(cw.GetPixel(100, 20)))
@@ -183,7 +138,7 @@ Public Class MeterTests
             t.Direction = 1
             m.cstRedraw()
             ' Counter-clockwise: the second tic and its number go north.
-            Dim ccw = Snap(m)
+            Dim ccw = Render(m)
             Assert.True(IsRed(ccw.GetPixel(180, 100)))
             Assert.True(IsRed(ccw.GetPixel(100, 20)))
             Assert.False(IsRed(ccw.GetPixel(100, 180)))
@@ -202,18 +157,18 @@ Public Class MeterTests
                                         .BorderWidth = 0, .RotorVisible = False}
             m.Hands.Add(h)
             m.cstRedrawDynamic()
-            Dim needle = Snap(m)
+            Dim needle = Render(m)
             Assert.True(IsRed(needle.GetPixel(100, 130)))
             Assert.True(IsRed(needle.GetPixel(100, 180)))
             h.Type = HandItem.HandTypeEnum.Mark
             m.cstRedrawDynamic()
-            Dim mark = Snap(m)
+            Dim mark = Render(m)
             Assert.False(IsRed(mark.GetPixel(100, 130)))
             Assert.True(IsRed(mark.GetPixel(100, 180)))
             h.Type = HandItem.HandTypeEnum.Digital
             m.cstRedrawDynamic()
             ' An annular band from the start (east) to the value, 10 wide inside the radius.
-            Dim band = Snap(m)
+            Dim band = Render(m)
             Assert.True(IsRed(band.GetPixel(160, 160)))
             Assert.False(IsRed(band.GetPixel(40, 160)))
             Assert.False(IsRed(band.GetPixel(100, 130)))
@@ -229,7 +184,7 @@ Public Class MeterTests
             ' Twice the panel's radius: the bar would reach x = 150, but the panel ends at 100.
             m.Hands.Add(New HandItem With {.Radius = 2, .Width = 10, .Shape = 1, .FillStartColor = Color.Red, .GradientMode = 0, .BorderWidth = 0, .RotorVisible = False})
             m.cstRedraw()
-            Dim bmp = Snap(m)
+            Dim bmp = Render(m)
             Assert.True(IsRed(bmp.GetPixel(90, 50)))
             Assert.Equal(Color.Black.ToArgb(), bmp.GetPixel(130, 50).ToArgb())
         End Using
@@ -243,11 +198,11 @@ Public Class MeterTests
             m.cstRedraw()
             m.AutoRedraw = False
             m.BackFillStartColor = Color.Blue
-            Assert.Equal(Color.Black.ToArgb(), Snap(m).GetPixel(100, 100).ToArgb())
+            Assert.Equal(Color.Black.ToArgb(), Render(m).GetPixel(100, 100).ToArgb())
             m.AutoRedraw = True
-            Assert.Equal(Color.Blue.ToArgb(), Snap(m).GetPixel(100, 100).ToArgb())
+            Assert.Equal(Color.Blue.ToArgb(), Render(m).GetPixel(100, 100).ToArgb())
             m.BackFillStartColor = Color.Red
-            Assert.Equal(Color.Red.ToArgb(), Snap(m).GetPixel(100, 100).ToArgb())
+            Assert.Equal(Color.Red.ToArgb(), Render(m).GetPixel(100, 100).ToArgb())
         End Using
     End Sub
 
@@ -256,17 +211,13 @@ Public Class MeterTests
         Using f As New Form()
             Dim m = NewMeter(f)
             m.Hands.Add(New HandItem With {.MouseControl = 1, .SpanAngle = 90})
-            Dim press = Sub(x As Integer, y As Integer)
-                            Dim down = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                            down.Invoke(m, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
-                        End Sub
             ' South-east lies on the arc from east to south: the hand takes the value, which is refused.
-            Dim shown = CloseDialogs(Sub() press(140, 140))
+            Dim shown = CloseDialogs(Sub() Mouse(m, "OnMouseDown", 140, 140))
             Assert.Contains("Trial time expired", shown.Single())
             Assert.Equal(0.0, m.Hands(0).Value)
             ' North-east is off the arc, and beyond the radius nothing is held.
-            Assert.Empty(CloseDialogs(Sub() press(140, 60)))
-            Assert.Empty(CloseDialogs(Sub() press(195, 195)))
+            Assert.Empty(CloseDialogs(Sub() Mouse(m, "OnMouseDown", 140, 60)))
+            Assert.Empty(CloseDialogs(Sub() Mouse(m, "OnMouseDown", 195, 195)))
         End Using
     End Sub
 End Class

@@ -12,10 +12,7 @@ Public Class NumberLedTests
             Dim screen = Find(Of Panel)(f, "panMain").Controls.Cast(Of Control)().Single()
             Assert.Equal("ctlNumberLEDDemo", screen.GetType().Name)
             Dim counter = Find(Of NumberLed)(screen, "NumberLed1"), falling = Find(Of NumberLed)(screen, "NumberLed2")
-            Dim until = Now.AddMilliseconds(1200)
-            While Now < until
-                Pump()
-            End While
+            Wait(1200)
             Assert.True(counter.Value > 123.45)
             Assert.True(falling.Value < 500)
         End Using

@@ -13,8 +13,7 @@ Public Class OdometerTests
 
     ''' <summary>The pixels of wheel i, as one string.</summary>
     Private Shared Function Wheel(ByVal o As Odometer, ByVal i As Integer) As String
-        Using bmp As New Bitmap(o.Width, o.Height)
-            o.DrawToBitmap(bmp, New Rectangle(0, 0, o.Width, o.Height))
+        Using bmp = Render(o)
             Dim sb As New Text.StringBuilder
             For x As Integer = i * 20 To i * 20 + 19
                 For y As Integer = 0 To 29
@@ -42,11 +41,7 @@ Public Class OdometerTests
             Dim screen = Find(Of Panel)(f, "panMain").Controls.OfType(Of INCDemo.ctlOdometerDemo)().Single()
             Dim odo4 = Find(Of Odometer)(screen, "Odometer4")
             Dim odo3 = Find(Of Odometer)(screen, "Odometer3")
-            Dim until As Date = Now.AddSeconds(1)
-            While Now < until
-                Pump()
-                Threading.Thread.Sleep(20)
-            End While
+            Wait(1000)
             Assert.True(odo4.Value > 0)
             Assert.True(odo3.Value < 12876)
             Find(Of Button)(screen, "btnReset").PerformClick()
@@ -65,8 +60,7 @@ Public Class OdometerTests
         ' Decimal wheels are filled with DecimalBackColor.
         Using o As Odometer = Counter(3, 1, 0)
             o.DecimalBackColor = Color.Yellow
-            Using bmp As New Bitmap(60, 30)
-                o.DrawToBitmap(bmp, New Rectangle(0, 0, 60, 30))
+            Using bmp = Render(o)
                 Assert.Equal(Color.Yellow.ToArgb(), bmp.GetPixel(42, 2).ToArgb())
                 Assert.Equal(Color.White.ToArgb(), bmp.GetPixel(22, 2).ToArgb())
             End Using
@@ -91,14 +85,12 @@ Public Class OdometerTests
             o.cstReset()
             Assert.Equal(0.0, o.Value)
             o.Value = 7
-            Dim onDown = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-            Dim click = New Object() {New MouseEventArgs(MouseButtons.Left, 1, 70, 15, 0)}
             ' No button, no reset: the click falls right of the wheels.
             o.Width = 80
-            onDown.Invoke(o, click)
+            Mouse(o, "OnMouseDown", 70, 15)
             Assert.Equal(7.0, o.Value)
             o.ResetButton = True
-            onDown.Invoke(o, click)
+            Mouse(o, "OnMouseDown", 70, 15)
             Assert.Equal(0.0, o.Value)
         End Using
     End Sub

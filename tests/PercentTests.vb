@@ -10,7 +10,7 @@ Public Class PercentScreenTests
             Dim screen = OpenScreen(f, "nodPercentDemo", boxes)
             Assert.Equal("ctlPercentDemo", screen.GetType().Name)
             Assert.True(boxes.Count >= 11)
-            Assert.All(boxes, Sub(b) Assert.Equal("Trial time expired", b))
+            Assert.All(boxes, Sub(b) Assert.Equal("Trial time expired", b.Substring(b.IndexOf(": ") + 2)))
             Assert.Equal(13, screen.Controls.OfType(Of Percent)().Count())
             ' The designer's values and the timer's were refused.
             Assert.Equal(0.0, Find(Of Percent)(screen, "Percent1").Portions(0).Value)
@@ -46,8 +46,7 @@ Public Class PercentDrawingTests
     End Function
 
     Private Shared Function PixelAt(ByVal p As Percent, ByVal x As Integer, ByVal y As Integer) As Integer
-        Using bmp As New Bitmap(p.Width, p.Height)
-            p.DrawToBitmap(bmp, New Rectangle(0, 0, p.Width, p.Height))
+        Using bmp = Render(p)
             Return bmp.GetPixel(x, y).ToArgb()
         End Using
     End Function
@@ -146,7 +145,7 @@ Public Class PercentPageTests
     <Fact>
     Sub ShowAboutOpensTheAboutBox()
         Dim surface As DesignSurface = Nothing
-        Dim designer = OnSurface(GetType(Percent), surface)
+        Dim designer = DesignHost.DesignHost.Design(GetType(Percent), surface)
         Using surface
             Dim shown = CloseDialogs(Sub() DesignHost.DesignHost.Invoke(designer, "ShowAbout"))
             Assert.Single(shown)
@@ -157,7 +156,7 @@ Public Class PercentPageTests
     <Fact>
     Sub PageEditsPortionsLegendsAndCaptionsAndOkKeepsThem()
         Dim surface As DesignSurface = Nothing
-        Dim designer = OnSurface(GetType(Percent), surface)
+        Dim designer = DesignHost.DesignHost.Design(GetType(Percent), surface)
         Using surface
             Dim p = CType(designer.Component, Percent)
             CloseDialogs(Sub() DesignHost.DesignHost.Invoke(designer, "ShowPropertyPage"),
@@ -192,7 +191,7 @@ Public Class PercentPageTests
     <Fact>
     Sub RemovingTheLastLegendAndCaptionDisablesTheirControls()
         Dim surface As DesignSurface = Nothing
-        Dim designer = OnSurface(GetType(Percent), surface)
+        Dim designer = DesignHost.DesignHost.Design(GetType(Percent), surface)
         Using surface
             Dim p = CType(designer.Component, Percent)
             CloseDialogs(Sub() DesignHost.DesignHost.Invoke(designer, "ShowPropertyPage"),

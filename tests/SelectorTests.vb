@@ -21,10 +21,7 @@ Public Class SelectorTests
             INCDemoTreeTests.DoubleClick(tree, tree.Nodes.Find("nodSelectorDemo", True).Single())
             Dim demo = Find(Of Panel)(f, "panMain").Controls.OfType(Of INCDemo.ctlSelectorDemo)().Single()
             Dim selector5 = Find(Of Selector)(demo, "Selector5")
-            Dim start As Date = Now
-            While selector5.Value = 0 AndAlso (Now - start).TotalSeconds < 3
-                Pump()
-            End While
+            Wait(3000, Function() selector5.Value <> 0)
             Assert.Equal(1, selector5.Value)
 
             ' The screen's combo sets Selector1's mouse mode.
@@ -34,8 +31,8 @@ Public Class SelectorTests
             ' Selector2 (SnapTo; its wave files are absent, so nothing plays): a click at the
             ' bottom selects the item there, and the label shows it.
             Dim selector2 = Find(Of Selector)(demo, "Selector2")
-            SliderTests.Mouse(selector2, "OnMouseDown", selector2.Width \ 2, selector2.Height - 10)
-            SliderTests.Mouse(selector2, "OnMouseUp", selector2.Width \ 2, selector2.Height - 10)
+            Mouse(selector2, "OnMouseDown", selector2.Width \ 2, selector2.Height - 10)
+            Mouse(selector2, "OnMouseUp", selector2.Width \ 2, selector2.Height - 10)
             Assert.Equal(5, selector2.Value)
             Assert.Equal("5", Find(Of Label)(demo, "lblValue").Text)
 
@@ -74,10 +71,10 @@ Public Class SelectorTests
     Sub SnapToSelectsTheSelectionAtTheMouseAngle(ByVal direction As Integer, ByVal expected As Integer)
         Using s = NewSelector(4, direction)
             s.MouseControl = 2
-            SliderTests.Mouse(s, "OnMouseDown", 110, 190)
+            Mouse(s, "OnMouseDown", 110, 190)
             Assert.Equal(expected, s.Value)
             ' Dragging on follows the mouse to the nearest selection.
-            SliderTests.Mouse(s, "OnMouseMove", 20, 110)
+            Mouse(s, "OnMouseMove", 20, 110)
             Assert.Equal(2, s.Value)
         End Using
     End Sub
@@ -88,12 +85,12 @@ Public Class SelectorTests
             s.MouseControl = 1
             s.Value = 3
             ' Pressed at the right and turned a quarter clockwise, wherever the knob points.
-            SliderTests.Mouse(s, "OnMouseDown", 190, 100)
+            Mouse(s, "OnMouseDown", 190, 100)
             Assert.Equal(3, s.Value)
-            SliderTests.Mouse(s, "OnMouseMove", 170, 170)
-            SliderTests.Mouse(s, "OnMouseMove", 100, 190)
+            Mouse(s, "OnMouseMove", 170, 170)
+            Mouse(s, "OnMouseMove", 100, 190)
             Assert.Equal(0, s.Value)
-            SliderTests.Mouse(s, "OnMouseUp", 100, 190)
+            Mouse(s, "OnMouseUp", 100, 190)
         End Using
     End Sub
 
@@ -101,15 +98,15 @@ Public Class SelectorTests
     Sub ClickSelectsOnReleaseAndNoneTakesNoMouse()
         Using s = NewSelector(4, 0)
             s.MouseControl = 3
-            SliderTests.Mouse(s, "OnMouseDown", 10, 100)
-            SliderTests.Mouse(s, "OnMouseMove", 100, 10)
+            Mouse(s, "OnMouseDown", 10, 100)
+            Mouse(s, "OnMouseMove", 100, 10)
             Assert.Equal(0, s.Value)
-            SliderTests.Mouse(s, "OnMouseUp", 100, 10)
+            Mouse(s, "OnMouseUp", 100, 10)
             Assert.Equal(3, s.Value)
 
             s.MouseControl = 0
-            SliderTests.Mouse(s, "OnMouseDown", 10, 100)
-            SliderTests.Mouse(s, "OnMouseUp", 10, 100)
+            Mouse(s, "OnMouseDown", 10, 100)
+            Mouse(s, "OnMouseUp", 10, 100)
             Assert.Equal(3, s.Value)
         End Using
     End Sub
@@ -142,8 +139,7 @@ Public Class SelectorTests
             s.KnobFillStartColor = Color.Lime
             s.KnobBorderWidth = 0
             s.Value = 1
-            Using bmp As New Bitmap(s.Width, s.Height)
-                s.DrawToBitmap(bmp, New Rectangle(0, 0, s.Width, s.Height))
+            Using bmp = Render(s)
                 Assert.Equal(Color.Lime.ToArgb(), bmp.GetPixel(100, 140).ToArgb())
                 Assert.Equal(Color.White.ToArgb(), bmp.GetPixel(140, 100).ToArgb())
             End Using

@@ -3,12 +3,6 @@ Imports Xunit
 Imports ZALVAREX.Win.SliderComponent
 
 Public Class SliderTests
-    ''' <summary>Sends a mouse event to a control as Windows Forms does, through its own handler.</summary>
-    Friend Shared Sub Mouse(ByVal ctl As Control, ByVal handler As String, ByVal x As Integer, ByVal y As Integer)
-        Dim m = GetType(Control).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        m.Invoke(ctl, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
-    End Sub
-
     ''' <summary>A slider whose bar fills the control: 0..100 over 200 pixels, no border.</summary>
     Private Shared Function NewSlider(ByVal Orientation As Integer, ByVal Direction As Integer) As Slider
         Dim s As New Slider With {.BorderMode = 0, .Max = 100, .BarStart = 0, .BarStop = 1, .Orientation = Orientation, .Direction = Direction}
@@ -25,10 +19,7 @@ Public Class SliderTests
             INCDemoTreeTests.DoubleClick(tree, tree.Nodes.Find("nodSliderDemo", True).Single())
             Dim demo = Find(Of Panel)(f, "panMain").Controls.OfType(Of INCDemo.ctlSliderDemo)().Single()
             Dim slider1 = Find(Of Slider)(demo, "Slider1"), slider9 = Find(Of Slider)(demo, "Slider9"), slider10 = Find(Of Slider)(demo, "Slider10")
-            Dim start As Date = Now
-            While slider1.Value = 20 AndAlso (Now - start).TotalSeconds < 3
-                Pump()
-            End While
+            Wait(3000, Function() slider1.Value <> 20)
             Assert.InRange(slider1.Value, 58, 63)
 
             ' Slider10 (vertical, backward, relative): dragging it up moves Slider9 as it slides.
@@ -164,12 +155,6 @@ Public Class SliderTests
             Assert.Same(custom, s.BarOnPicture)
         End Using
     End Sub
-
-    Private Shared Function Render(ByVal s As Slider) As Bitmap
-        Dim bmp As New Bitmap(s.Width, s.Height)
-        s.DrawToBitmap(bmp, New Rectangle(0, 0, s.Width, s.Height))
-        Return bmp
-    End Function
 
     <Fact>
     Sub RedrawDrawsTheBarOnUpToValueAndTheKnobAtIt()

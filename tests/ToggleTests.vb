@@ -3,15 +3,9 @@ Imports Xunit
 Imports ZALVAREX.Win.ToggleComponent
 
 Public Class ToggleTests
-    ''' <summary>Presses (and lets go of) the left mouse button on a toggle, through its own handlers.</summary>
-    Private Shared Sub Mouse(ByVal t As Toggle, ByVal down As Boolean)
-        Dim name = If(down, "OnMouseDown", "OnMouseUp")
-        GetType(Toggle).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(t, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
-    End Sub
-
     Private Shared Sub Click(ByVal t As Toggle)
-        Mouse(t, True)
-        Mouse(t, False)
+        Mouse(t, "OnMouseDown", 5, 5)
+        Mouse(t, "OnMouseUp", 5, 5)
     End Sub
 
     <Fact>
@@ -46,9 +40,9 @@ Public Class ToggleTests
         Assert.True(t.Value)
 
         t.ClickMode = 2
-        Mouse(t, True)
+        Mouse(t, "OnMouseDown", 5, 5)
         Assert.False(t.Value)
-        Mouse(t, False)
+        Mouse(t, "OnMouseUp", 5, 5)
         Assert.True(t.Value)
 
         t.MouseControl = False
@@ -65,8 +59,7 @@ Public Class ToggleTests
         Dim t As New Toggle() With {.Size = New Size(40, 40), .Library = 0, .Stretch = True, .BorderWidth = 0, .OutLineWidth = 0,
                                     .OnPicture = onPic, .OffPicture = offPic, .OnBackColor = Color.Blue, .Value = True, .BlinkMode = 2}
         Dim pixel = Function()
-                        Using bmp As New Bitmap(40, 40)
-                            t.DrawToBitmap(bmp, New Rectangle(0, 0, 40, 40))
+                        Using bmp = Render(t)
                             Return bmp.GetPixel(20, 20).ToArgb()
                         End Using
                     End Function
