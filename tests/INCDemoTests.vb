@@ -2,15 +2,24 @@ Imports Xunit
 
 Public Class INCDemoTests
     <Fact>
-    Sub MainFormShowsTheTreeAndTheMainPage()
-        Using f As New INCDemo.frmMain()
-            f.Show()
-            Pump()
-            Dim tree = Find(Of TreeView)(f, "treINC")
-            Assert.Equal(13, tree.Nodes(0).Nodes.Count)
-            Dim panel = Find(Of Panel)(f, "panMain")
-            Assert.IsType(Of INCDemo.ctlMain)(panel.Controls.Cast(Of Control)().Single())
-        End Using
+    Sub StartShowsTheTreeAndTheMainPage()
+        Dim nodes As Integer = -1
+        Dim page As Control = Nothing
+        Dim t As New Timer With {.Interval = 500}
+        AddHandler t.Tick,
+            Sub()
+                t.Stop()
+                Dim f = Application.OpenForms.OfType(Of INCDemo.frmMain)().Single()
+                nodes = Find(Of TreeView)(f, "treINC").Nodes(0).Nodes.Count
+                page = Find(Of Panel)(f, "panMain").Controls.Cast(Of Control)().Single()
+                f.Close()
+            End Sub
+        t.Start()
+        ' The program's own start: the compiler's Main runs frmMain until it closes.
+        GetType(INCDemo.frmMain).Assembly.EntryPoint.Invoke(Nothing, Nothing)
+        t.Dispose()
+        Assert.Equal(13, nodes)
+        Assert.IsType(Of INCDemo.ctlMain)(page)
     End Sub
 End Class
 
