@@ -24,10 +24,10 @@ Public Class ctlMeterDemo
         Static HandValue1 As Integer
         Static HandValue2 As Integer
         Static HandValue3 As Integer
-        Static A1 As Integer = -50
-        Static B1 As Integer = 1
-        Static C1 As Integer = 10
-        Static C2 As Integer = 1
+        Static value3 As Integer = -50
+        Static step3 As Integer = 1
+        Static value4 As Integer = 10
+        Static step4 As Integer = 1
         With Me.Meter1
             HandValue1 += 10
             HandValue2 += 20
@@ -45,14 +45,14 @@ Public Class ctlMeterDemo
 
         With Me.Meter3
             ' The noise term (Rnd() - 0.75) * 20 lies in [-15, 5), so readings sit mostly below
-            ' A1. B1 also flips the sign of the noise when the sweep reverses.
-            .Hands(0).Value = A1 + B1 * (Rnd() - 0.75) * 20
+            ' value3. step3 also flips the sign of the noise when the sweep reverses.
+            .Hands(0).Value = value3 + step3 * (Rnd() - 0.75) * 20
             .cstRedrawDynamic()
-            ' A1 sweeps by 3 per tick and reverses past 950 or below -80, staying inside
+            ' value3 sweeps by 3 per tick and reverses past 950 or below -80, staying inside
             ' HandItem7's range of -100 to 1000.
-            If A1 > 950 Then B1 = -1
-            If A1 < -80 Then B1 = 1
-            If B1 = 1 Then A1 += 3 Else A1 -= 3
+            If value3 > 950 Then step3 = -1
+            If value3 < -80 Then step3 = 1
+            If step3 = 1 Then value3 += 3 Else value3 -= 3
         End With
 
         With Me.Meter5
@@ -64,7 +64,7 @@ Public Class ctlMeterDemo
         End With
 
         With Me.Meter4
-            .Hands(0).Value = C1 + C2 * (Rnd() - 0.75) * 6
+            .Hands(0).Value = value4 + step4 * (Rnd() - 0.75) * 6
             .Hands(1).Value = 30 + Rnd() * 5
             ' HandItem10's fill turns red while the first hand reads strictly between 60 and 100.
             If ((.Hands(0).Value > 60) And (.Hands(0).Value < 100)) Then
@@ -73,9 +73,9 @@ Public Class ctlMeterDemo
                 .Hands(2).FillEndColor = Color.Black
             End If
             .cstRedrawDynamic()
-            If C1 > 95 Then C2 = -1
-            If C1 < 8 Then C2 = 1
-            If C2 = 1 Then C1 += 1 Else C1 -= 1
+            If value4 > 95 Then step4 = -1
+            If value4 < 8 Then step4 = 1
+            If step4 = 1 Then value4 += 1 Else value4 -= 1
         End With
     End Sub
 
