@@ -1,7 +1,7 @@
 Imports ZALVAREX.Win.KnobComponent
 
 Public Class ctlKnobDemo
-    Dim iQuota As Integer
+    Dim knob6Value As Integer
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Rotate the knob1 randomly
@@ -14,16 +14,16 @@ Public Class ctlKnobDemo
         End With
 
         ' Rotate the knob6 circularly
-        Knob6.Value = iQuota
+        Knob6.Value = knob6Value
 
-        ' Knob6 shows the previous tick's value, then iQuota advances from its initial 0 and wraps
+        ' Knob6 shows the previous tick's value, then knob6Value advances from its initial 0 and wraps
         ' within Knob6's Max of 70. Slow runs 1..70 then 1. Fast steps by 2, e.g. 70 -> 72 -> 2.
         If radSlow.Checked Then
-            iQuota = iQuota + 1
-            If iQuota > 70 Then iQuota = 1
+            knob6Value = knob6Value + 1
+            If knob6Value > 70 Then knob6Value = 1
         ElseIf radFast.Checked Then
-            iQuota = iQuota + 2
-            If iQuota > 70 Then iQuota = 2
+            knob6Value = knob6Value + 2
+            If knob6Value > 70 Then knob6Value = 2
         End If
     End Sub
 

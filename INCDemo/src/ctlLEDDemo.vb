@@ -26,13 +26,13 @@ Partial Public Class ctlLEDDemo
         Led23.Value = CInt(2 * Rnd())
         Led24.Value = CInt(2 * Rnd())
 
-        ' b steps from 0 to 10 and then wraps, one step per 500 ms tick, so a full sweep takes 5.5
-        ' s.
-        Led9.Value = b
+        ' led9Value steps from 0 to 10 and then wraps, one step per 500 ms tick, so a full sweep
+        ' takes 5.5 s.
+        Led9.Value = led9Value
         Led9.cstRedrawDynamic()
-        b = b + 1
-        If b > 10 Then
-            b = 0
+        led9Value = led9Value + 1
+        If led9Value > 10 Then
+            led9Value = 0
         End If
 
         Led10.Value = CInt(5 + 4 * Rnd())
@@ -61,7 +61,7 @@ Partial Public Class ctlLEDDemo
         lblBinary.Text = Led12.Value.ToString
     End Sub
 
-    Private b As Integer
+    Private led9Value As Integer
     Private Sub chkGlassEffect_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkGlassEffect.CheckedChanged
         If chkGlassEffect.Checked Then
             Led9.Effect = 1
