@@ -36,23 +36,23 @@ Public Class ctlTrendChartDemo
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Dim pd As New PrintDialog
         pd.Document = Me.PrintDocument1
-        Dim x As DialogResult = pd.ShowDialog()
-        If x = Windows.Forms.DialogResult.OK Then
+        Dim result As DialogResult = pd.ShowDialog()
+        If result = Windows.Forms.DialogResult.OK Then
             Me.PrintDocument1.Print()
         End If
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim dm As Bitmap
-        Dim rs As Rectangle
-        dm = Me.Trend1.Image
-        rs = e.MarginBounds
+        Dim bmp As Bitmap
+        Dim rect As Rectangle
+        bmp = Me.Trend1.Image
+        rect = e.MarginBounds
         ' The image is always drawn 400 by 300 at the top left of the page margins, whatever the
         ' chart size.
-        rs.Width = 400
-        rs.Height = 300
-        If Not IsNothing(dm) Then
-            e.Graphics.DrawImage(dm, rs)
+        rect.Width = 400
+        rect.Height = 300
+        If Not IsNothing(bmp) Then
+            e.Graphics.DrawImage(bmp, rect)
         Else
             MessageBox.Show("Nothing!")
         End If
@@ -213,7 +213,7 @@ Public Class ctlTrendChartDemo
         Call InitializeTrend()
     End Sub
 
-    Private Sub ctlTrendDemo_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+    Private Sub ctlTrendChartDemo_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
         ' Stops the timer so no further ticks add data after disposal.
         Me.Timer1.Enabled = False
     End Sub
