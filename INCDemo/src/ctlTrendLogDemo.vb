@@ -3,90 +3,90 @@ Public Class ctlTrendLogDemo
 
     Private Sub LoadLogData()
         'Create Dummy data
-        Dim a1(, ) As Double
+        Dim xyData(, ) As Double
         ' Row 0 holds the 14 X values and row 1 the matching Y values.
-        ReDim a1(1, 13)
+        ReDim xyData(1, 13)
 
         Trend4.cstClearAll()
 
         ' Every X value is above zero because the X axis is logarithmic. The first and last values
         ' equal XMin and XMax.
-        a1(0, 0) = 0.01
-        a1(0, 1) = 0.1
-        a1(0, 2) = 1
-        a1(0, 3) = 10
-        a1(0, 4) = 20
-        a1(0, 5) = 30
-        a1(0, 6) = 40
-        a1(0, 7) = 50
-        a1(0, 8) = 60
-        a1(0, 9) = 70
-        a1(0, 10) = 80
-        a1(0, 11) = 80
-        a1(0, 12) = 100
-        a1(0, 13) = 1000
+        xyData(0, 0) = 0.01
+        xyData(0, 1) = 0.1
+        xyData(0, 2) = 1
+        xyData(0, 3) = 10
+        xyData(0, 4) = 20
+        xyData(0, 5) = 30
+        xyData(0, 6) = 40
+        xyData(0, 7) = 50
+        xyData(0, 8) = 60
+        xyData(0, 9) = 70
+        xyData(0, 10) = 80
+        xyData(0, 11) = 80
+        xyData(0, 12) = 100
+        xyData(0, 13) = 1000
 
         ' CInt(5 * Rnd()) gives an integer from 0 to 5, so this Y lies between 3 and 8.
-        a1(1, 0) = 3 + CInt(5 * Rnd())
-        a1(1, 1) = -2 + CInt(5 * Rnd())
-        a1(1, 2) = 1 + CInt(5 * Rnd())
-        a1(1, 3) = 0 + CInt(5 * Rnd())
-        a1(1, 4) = -1 + CInt(5 * Rnd())
-        a1(1, 5) = -4 + CInt(5 * Rnd())
-        a1(1, 6) = 1 + CInt(5 * Rnd())
-        a1(1, 7) = 2 + CInt(5 * Rnd())
-        a1(1, 8) = -3 + CInt(5 * Rnd())
-        a1(1, 9) = 1 + CInt(5 * Rnd())
-        a1(1, 10) = -2 + CInt(5 * Rnd())
-        a1(1, 11) = 0 + CInt(5 * Rnd())
-        a1(1, 12) = 4 + CInt(5 * Rnd())
-        a1(1, 13) = 5 + CInt(5 * Rnd())
+        xyData(1, 0) = 3 + CInt(5 * Rnd())
+        xyData(1, 1) = -2 + CInt(5 * Rnd())
+        xyData(1, 2) = 1 + CInt(5 * Rnd())
+        xyData(1, 3) = 0 + CInt(5 * Rnd())
+        xyData(1, 4) = -1 + CInt(5 * Rnd())
+        xyData(1, 5) = -4 + CInt(5 * Rnd())
+        xyData(1, 6) = 1 + CInt(5 * Rnd())
+        xyData(1, 7) = 2 + CInt(5 * Rnd())
+        xyData(1, 8) = -3 + CInt(5 * Rnd())
+        xyData(1, 9) = 1 + CInt(5 * Rnd())
+        xyData(1, 10) = -2 + CInt(5 * Rnd())
+        xyData(1, 11) = 0 + CInt(5 * Rnd())
+        xyData(1, 12) = 4 + CInt(5 * Rnd())
+        xyData(1, 13) = 5 + CInt(5 * Rnd())
 
-        Trend4.cstAddXYArray(0, a1)
+        Trend4.cstAddXYArray(0, xyData)
 
         Trend4.Annotations(0).XValue = 0.1
-        Trend4.Annotations(0).YValue = a1(1, 1)
+        Trend4.Annotations(0).YValue = xyData(1, 1)
         Trend4.Annotations(0).Text = Format(Trend4.Annotations(0).YValue, "##0.0")
         Trend4.Annotations(1).XValue = 1
-        Trend4.Annotations(1).YValue = a1(1, 2)
+        Trend4.Annotations(1).YValue = xyData(1, 2)
         Trend4.Annotations(1).Text = Format(Trend4.Annotations(1).YValue, "##0.0")
         Trend4.Annotations(2).XValue = 0.01
-        Trend4.Annotations(2).YValue = a1(1, 0)
+        Trend4.Annotations(2).YValue = xyData(1, 0)
         Trend4.Annotations(2).Text = Format(Trend4.Annotations(2).YValue, "##0.0")
 
         'change data for VAR3
-        a1(1, 0) = 5 + CInt(5 * Rnd())
-        a1(1, 1) = -1 + CInt(5 * Rnd())
-        a1(1, 2) = 1 + CInt(5 * Rnd())
-        a1(1, 3) = 0 + CInt(5 * Rnd())
-        a1(1, 4) = -1 + CInt(5 * Rnd())
-        a1(1, 5) = -4 + CInt(5 * Rnd())
-        a1(1, 6) = 1 + CInt(5 * Rnd())
-        a1(1, 7) = 2 + CInt(5 * Rnd())
-        a1(1, 8) = -3 + CInt(5 * Rnd())
-        a1(1, 9) = 1 + CInt(5 * Rnd())
-        a1(1, 10) = -2 + CInt(5 * Rnd())
-        a1(1, 11) = 0 + CInt(5 * Rnd())
-        a1(1, 12) = 1 + CInt(5 * Rnd())
-        a1(1, 13) = 3 + CInt(5 * Rnd())
-        Trend4.cstAddXYArray(2, a1)
+        xyData(1, 0) = 5 + CInt(5 * Rnd())
+        xyData(1, 1) = -1 + CInt(5 * Rnd())
+        xyData(1, 2) = 1 + CInt(5 * Rnd())
+        xyData(1, 3) = 0 + CInt(5 * Rnd())
+        xyData(1, 4) = -1 + CInt(5 * Rnd())
+        xyData(1, 5) = -4 + CInt(5 * Rnd())
+        xyData(1, 6) = 1 + CInt(5 * Rnd())
+        xyData(1, 7) = 2 + CInt(5 * Rnd())
+        xyData(1, 8) = -3 + CInt(5 * Rnd())
+        xyData(1, 9) = 1 + CInt(5 * Rnd())
+        xyData(1, 10) = -2 + CInt(5 * Rnd())
+        xyData(1, 11) = 0 + CInt(5 * Rnd())
+        xyData(1, 12) = 1 + CInt(5 * Rnd())
+        xyData(1, 13) = 3 + CInt(5 * Rnd())
+        Trend4.cstAddXYArray(2, xyData)
 
         'update data for VAR2
-        a1(1, 0) = 0.1
-        a1(1, 1) = 0.01
-        a1(1, 2) = 1
-        a1(1, 3) = 10
-        a1(1, 4) = 0.1
-        a1(1, 5) = 1
-        a1(1, 6) = 0.1
-        a1(1, 7) = 10
-        a1(1, 8) = 1
-        a1(1, 9) = 10
-        a1(1, 10) = 100
-        a1(1, 11) = 10
-        a1(1, 12) = 1
-        a1(1, 13) = 0.1
-        Trend4.cstAddXYArray(1, a1)
+        xyData(1, 0) = 0.1
+        xyData(1, 1) = 0.01
+        xyData(1, 2) = 1
+        xyData(1, 3) = 10
+        xyData(1, 4) = 0.1
+        xyData(1, 5) = 1
+        xyData(1, 6) = 0.1
+        xyData(1, 7) = 10
+        xyData(1, 8) = 1
+        xyData(1, 9) = 10
+        xyData(1, 10) = 100
+        xyData(1, 11) = 10
+        xyData(1, 12) = 1
+        xyData(1, 13) = 0.1
+        Trend4.cstAddXYArray(1, xyData)
     End Sub
 
     Private Sub btnLoadLogData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadLogData.Click
