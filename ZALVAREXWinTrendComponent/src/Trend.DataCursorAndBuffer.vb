@@ -624,9 +624,9 @@ Partial Public Class Trend
 
     Private Function GetDispLatestBufIndex(ByVal nVarID As Integer) As Integer
         '从BufIndex算得显示的最新点的m_Vars.Item(nVarID).m_BufIndex - 1
-        az = m_Vars(nVarID).m_BufIndex - 1
-        If az < 0 Then az = 0
-        Return az
+        mi_DispLatestIndex = m_Vars(nVarID).m_BufIndex - 1
+        If mi_DispLatestIndex < 0 Then mi_DispLatestIndex = 0
+        Return mi_DispLatestIndex
     End Function
 
     ''' <summary>
@@ -634,8 +634,8 @@ Partial Public Class Trend
     ''' none is.
     ''' </summary>
     Private Function GetIsVarBufferFull() As Boolean
-        For ev = 0 To m_Vars.Count - 1
-            If m_Vars(ev).m_IsBufferFull Then
+        For nVarID = 0 To m_Vars.Count - 1
+            If m_Vars(nVarID).m_IsBufferFull Then
                 GetIsVarBufferFull = True
                 Exit Function
             End If
@@ -645,74 +645,74 @@ Partial Public Class Trend
     '从VarID算MinBufIndex
     Private Function GetXMinSingle(ByVal nVarID As Integer) As Double
         If Not m_Vars(nVarID).m_IsBufferFull Then
-            fb = 0
-            fc = 0
+            mi_XMinBufIndex = 0
+            mi_XMinBufOffset = 0
         Else
-            fb = GetDispLatestBufIndex(nVarID) - m_BufferSize + 1
-            fc = m_BufferSize
+            mi_XMinBufIndex = GetDispLatestBufIndex(nVarID) - m_BufferSize + 1
+            mi_XMinBufOffset = m_BufferSize
         End If
         ' When the buffer is full this works out to the slot after the latest one, which is the
         ' oldest sample in the ring. For example, a size of 100 and a latest index of 41 give slot
         ' 42; a latest index of 99 gives 100, which wraps to slot 0.
-        ba = fc + fb
-        If ba > m_BufferSize - 1 Then
-            ba = ba - m_BufferSize
+        mi_XMinSlot = mi_XMinBufOffset + mi_XMinBufIndex
+        If mi_XMinSlot > m_BufferSize - 1 Then
+            mi_XMinSlot = mi_XMinSlot - m_BufferSize
         End If
-        GetXMinSingle = mi_XDataBuf(ba, nVarID)
+        GetXMinSingle = mi_XDataBuf(mi_XMinSlot, nVarID)
     End Function
 
     ''' <summary>
     ''' Returns the smallest oldest X value over all variables; variable 0 must exist.
     ''' </summary>
     Private Function GetXMin() As Double
-        fh = GetXMinSingle(0)
-        For ew = 1 To m_Vars.Count - 1
-            t = GetXMinSingle(ew)
-            If fh > t Then fh = t
+        mi_XMinOfAll = GetXMinSingle(0)
+        For nVarID = 1 To m_Vars.Count - 1
+            mi_XMinOfVar = GetXMinSingle(nVarID)
+            If mi_XMinOfAll > mi_XMinOfVar Then mi_XMinOfAll = mi_XMinOfVar
         Next
-        GetXMin = fh
+        GetXMin = mi_XMinOfAll
     End Function
 
     'get max lastX of all variables
     Private Function GetMaxLastX() As Double
         ' While paused, the last X comes from m_tmpLastX instead of LastX.
         If Not m_Pause Then
-            fm = m_Vars(0).LastX
+            mi_MaxLastX = m_Vars(0).LastX
         Else
-            fm = m_Vars(0).m_tmpLastX
+            mi_MaxLastX = m_Vars(0).m_tmpLastX
         End If
-        For fu = 1 To m_Vars.Count - 1
+        For nVarID = 1 To m_Vars.Count - 1
             If Not m_Pause Then
-                u = m_Vars(fu).LastX
+                mi_VarLastX = m_Vars(nVarID).LastX
             Else
-                u = m_Vars(fu).m_tmpLastX
+                mi_VarLastX = m_Vars(nVarID).m_tmpLastX
             End If
-            If fm < u Then
-                fm = u
+            If mi_MaxLastX < mi_VarLastX Then
+                mi_MaxLastX = mi_VarLastX
             End If
         Next
         ' The result is in log10 units when m_XDataType is above zero, matching the display
         ' coordinates.
         If m_XDataType > 0 Then
-            fm = MyLog10(fm)
+            mi_MaxLastX = MyLog10(mi_MaxLastX)
         End If
-        GetMaxLastX = fm
+        GetMaxLastX = mi_MaxLastX
     End Function
 
     'get min and max buffIndex of one variable
     Private Sub GetMinMaxBufIndex(ByVal nVarID As Integer)
-        ay = GetDispLatestBufIndex(nVarID)
+        mi_LatestIndex = GetDispLatestBufIndex(nVarID)
         If Not m_Vars(nVarID).m_IsBufferFull Then
             mi_MinBufIndex = 0
-            mi_MaxBufIndex = ay
+            mi_MaxBufIndex = mi_LatestIndex
             mi_BufOffset = 0
         Else
             ' When full, the logical range runs from a negative index up to the latest one, and
             ' adding mi_BufOffset and then wrapping walks the ring from oldest to newest. For
             ' example, a size of 100 and a latest index of 41 give -58..41, which visits slots
             ' 42..99 and then 0..41.
-            mi_MinBufIndex = ay - m_BufferSize + 1
-            mi_MaxBufIndex = ay
+            mi_MinBufIndex = mi_LatestIndex - m_BufferSize + 1
+            mi_MaxBufIndex = mi_LatestIndex
             mi_BufOffset = m_BufferSize
         End If
     End Sub
@@ -722,33 +722,33 @@ Partial Public Class Trend
     ''' sample. With an empty buffer, slot 0 is still counted once.
     ''' </summary>
     Private Sub GetFullStatistic(ByVal nVarID As Integer)
-        db = 0
+        mi_StatSum = 0
         GetMinMaxBufIndex(nVarID)
         With m_Vars(nVarID)
-            For fv = mi_MinBufIndex To mi_MaxBufIndex
-                bb = mi_BufOffset + fv
-                If bb > m_BufferSize - 1 Then
-                    bb = bb - m_BufferSize
+            For mi_StatIndex = mi_MinBufIndex To mi_MaxBufIndex
+                mi_StatSlot = mi_BufOffset + mi_StatIndex
+                If mi_StatSlot > m_BufferSize - 1 Then
+                    mi_StatSlot = mi_StatSlot - m_BufferSize
                 End If
-                If fv = mi_MinBufIndex Then
-                    .m_StatMax = mi_YDataBuf(bb, nVarID)
-                    .m_StatMin = mi_YDataBuf(bb, nVarID)
-                    .m_StatMaxToX = mi_XDataBuf(bb, nVarID)
-                    .m_StatMinToX = mi_XDataBuf(bb, nVarID)
+                If mi_StatIndex = mi_MinBufIndex Then
+                    .m_StatMax = mi_YDataBuf(mi_StatSlot, nVarID)
+                    .m_StatMin = mi_YDataBuf(mi_StatSlot, nVarID)
+                    .m_StatMaxToX = mi_XDataBuf(mi_StatSlot, nVarID)
+                    .m_StatMinToX = mi_XDataBuf(mi_StatSlot, nVarID)
                 Else
-                    If mi_YDataBuf(bb, nVarID) > .m_StatMax Then
-                        .m_StatMax = mi_YDataBuf(bb, nVarID)
-                        .m_StatMaxToX = mi_XDataBuf(bb, nVarID)
+                    If mi_YDataBuf(mi_StatSlot, nVarID) > .m_StatMax Then
+                        .m_StatMax = mi_YDataBuf(mi_StatSlot, nVarID)
+                        .m_StatMaxToX = mi_XDataBuf(mi_StatSlot, nVarID)
                     End If
-                    If mi_YDataBuf(bb, nVarID) < .m_StatMin Then
-                        .m_StatMin = mi_YDataBuf(bb, nVarID)
-                        .m_StatMinToX = mi_XDataBuf(bb, nVarID)
+                    If mi_YDataBuf(mi_StatSlot, nVarID) < .m_StatMin Then
+                        .m_StatMin = mi_YDataBuf(mi_StatSlot, nVarID)
+                        .m_StatMinToX = mi_XDataBuf(mi_StatSlot, nVarID)
                     End If
                 End If
-                db += mi_YDataBuf(bb, nVarID)
+                mi_StatSum += mi_YDataBuf(mi_StatSlot, nVarID)
             Next
             ' The count is never zero, because the index range always includes at least one slot.
-            .m_StatAvg = db / (mi_MaxBufIndex - mi_MinBufIndex + 1)
+            .m_StatAvg = mi_StatSum / (mi_MaxBufIndex - mi_MinBufIndex + 1)
         End With
     End Sub
 
@@ -763,31 +763,31 @@ Partial Public Class Trend
             .m_StatVisibleMax = 0
             .m_StatVisibleMin = 0
             .m_StatVisibleAvg = 0
-            dc = 0
+            mi_VisibleSum = 0
             GetMinMaxBufIndex(nVarID)
             For i = mi_MinBufIndex To mi_MaxBufIndex
-                bc = mi_BufOffset + i
-                If bc > m_BufferSize - 1 Then
-                    bc = bc - m_BufferSize
+                mi_VisibleSlot = mi_BufOffset + i
+                If mi_VisibleSlot > m_BufferSize - 1 Then
+                    mi_VisibleSlot = mi_VisibleSlot - m_BufferSize
                 End If
-                If mi_XDataBuf(bc, nVarID) >= nXDispMin And mi_XDataBuf(bc, nVarID) <= nXDispMax Then
-                    dc += mi_YDataBuf(bc, nVarID)
+                If mi_XDataBuf(mi_VisibleSlot, nVarID) >= nXDispMin And mi_XDataBuf(mi_VisibleSlot, nVarID) <= nXDispMax Then
+                    mi_VisibleSum += mi_YDataBuf(mi_VisibleSlot, nVarID)
                     If N = 0 Then
-                        .m_StatVisibleMax = mi_YDataBuf(bc, nVarID)
-                        .m_StatVisibleMin = mi_YDataBuf(bc, nVarID)
+                        .m_StatVisibleMax = mi_YDataBuf(mi_VisibleSlot, nVarID)
+                        .m_StatVisibleMin = mi_YDataBuf(mi_VisibleSlot, nVarID)
                     Else
-                        If mi_YDataBuf(bc, nVarID) > .m_StatVisibleMax Then
-                            .m_StatVisibleMax = mi_YDataBuf(bc, nVarID)
+                        If mi_YDataBuf(mi_VisibleSlot, nVarID) > .m_StatVisibleMax Then
+                            .m_StatVisibleMax = mi_YDataBuf(mi_VisibleSlot, nVarID)
                         End If
-                        If mi_YDataBuf(bc, nVarID) < .m_StatVisibleMin Then
-                            .m_StatVisibleMin = mi_YDataBuf(bc, nVarID)
+                        If mi_YDataBuf(mi_VisibleSlot, nVarID) < .m_StatVisibleMin Then
+                            .m_StatVisibleMin = mi_YDataBuf(mi_VisibleSlot, nVarID)
                         End If
                     End If
                     N += 1
                 End If
             Next
             If N > 0 Then
-                .m_StatVisibleAvg = dc / N
+                .m_StatVisibleAvg = mi_VisibleSum / N
             End If
         End With
     End Sub

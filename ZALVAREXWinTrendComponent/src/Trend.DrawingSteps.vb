@@ -9,8 +9,8 @@ Partial Public Class Trend
 #Region "Scratch fields"
     ' Working values of the buffer and statistics routines (GetDispLatestBufIndex, GetXMinSingle,
     ' GetXMin, GetMaxLastX, GetMinMaxBufIndex, GetFullStatistic, GetVisibleStatistic).
-    Private az, ay, ba, bb, bc, fb, fc, fv As Integer
-    Private db, dc, fh, fm, t, u As Double
+    Private mi_DispLatestIndex, mi_LatestIndex, mi_XMinSlot, mi_StatSlot, mi_VisibleSlot, mi_XMinBufIndex, mi_XMinBufOffset, mi_StatIndex As Integer
+    Private mi_StatSum, mi_VisibleSum, mi_XMinOfAll, mi_MaxLastX, mi_XMinOfVar, mi_VarLastX As Double
 #End Region
 
 #Region "Drawing steps"
