@@ -66,7 +66,7 @@ Partial Public Class Trend
             If oScale.Bands.Count = 0 Then Continue For
             Y_Convert(oScale, True)
             Dim s1 As Integer, s2 As Integer
-            If m_Orientation = 0 Then
+            If m_Orientation = TrendOrientation.Landscape Then
                 s1 = r.Top + CInt(oScale.StartPos * r.Height)
                 s2 = r.Top + CInt(oScale.StopPos * r.Height)
             Else
@@ -78,7 +78,7 @@ Partial Public Class Trend
                 p1 = GetScalePos(oScale, oBand.StartValue, s1, s2)
                 p2 = GetScalePos(oScale, oBand.StopValue, s1, s2)
                 If p1 > p2 Then Swap(p1, p2)
-                If m_Orientation = 0 Then
+                If m_Orientation = TrendOrientation.Landscape Then
                     FillBand(g, oBand, New Rectangle(rcClient.Left, p1, rcClient.Width, p2 - p1))
                 Else
                     FillBand(g, oBand, New Rectangle(p1, rcClient.Top, p2 - p1, rcClient.Height))
@@ -90,7 +90,7 @@ Partial Public Class Trend
                 p1 = GetXAxisByValue(If(m_XDataType > 0, MyLog10(oBand.StartValue), oBand.StartValue))
                 p2 = GetXAxisByValue(If(m_XDataType > 0, MyLog10(oBand.StopValue), oBand.StopValue))
                 If p1 > p2 Then Swap(p1, p2)
-                If m_Orientation = 0 Then
+                If m_Orientation = TrendOrientation.Landscape Then
                     FillBand(g, oBand, New Rectangle(p1, rcClient.Top, p2 - p1, rcClient.Height))
                 Else
                     FillBand(g, oBand, New Rectangle(rcClient.Left, p1, rcClient.Width, p2 - p1))
@@ -108,7 +108,7 @@ Partial Public Class Trend
     Private Function GetScalePos(ByVal oScale As ScaleItem, ByVal Value As Double, ByVal s1 As Integer, ByVal s2 As Integer) As Integer
         Dim v As Double = If(oScale.DataType > 0, MyLog10(Value), Value)
         Dim k As Double = (mi_YDisplayMax - v) / (mi_YDisplayMax - mi_YDisplayMin)
-        If m_Orientation = 0 Xor oScale.Invert Then
+        If m_Orientation = TrendOrientation.Landscape Xor oScale.Invert Then
             Return CInt(s1 + (s2 - s1) * k)
         Else
             Return CInt(s2 - (s2 - s1) * k)
@@ -153,7 +153,7 @@ Partial Public Class Trend
             For Each oTrack As TrackItem In m_Tracks
                 Dim r As Rectangle = oTrack.Rect, rc As Rectangle = oTrack.ClientRect
                 For i As Integer = 1 To m_XMajorTicNum - 2
-                    If m_Orientation = 0 Then
+                    If m_Orientation = TrendOrientation.Landscape Then
                         Dim x As Integer = CInt(r.Left + r.Width * i / (m_XMajorTicNum - 1))
                         g.DrawLine(nPen, x, rc.Top, x, rc.Bottom)
                     Else
@@ -179,7 +179,7 @@ Partial Public Class Trend
                 For Each oScale As ScaleItem In oTrack.Scales
                     If Not (oScale.Visible And oScale.GridVisible) Then Continue For
                     Dim s1, s2 As Integer
-                    If m_Orientation = 0 Then
+                    If m_Orientation = TrendOrientation.Landscape Then
                         s1 = r.Top + CInt(oScale.StartPos * r.Height)
                         s2 = r.Top + CInt(oScale.StopPos * r.Height)
                     Else
@@ -189,7 +189,7 @@ Partial Public Class Trend
                     If s1 > s2 Then Swap(s1, s2)
                     For j As Integer = 1 To oScale.MajorTicNum - 2
                         Dim p As Integer = CInt(s1 + (s2 - s1) * j / (oScale.MajorTicNum - 1))
-                        If m_Orientation = 0 Then
+                        If m_Orientation = TrendOrientation.Landscape Then
                             g.DrawLine(nPen, rc.Left, p, rc.Right, p)
                         Else
                             g.DrawLine(nPen, p, rc.Top, p, rc.Bottom)
