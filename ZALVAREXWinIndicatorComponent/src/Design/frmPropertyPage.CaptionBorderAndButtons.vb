@@ -135,9 +135,9 @@ Partial Public Class frmPropertyPage
 #Region "Botões Principais"
 
     ''' <summary>
-    ''' Despite its name, this handles the OK button. OK and Cancel close the page in the same way.
+    ''' OK and Cancel close the page in the same way.
     ''' </summary>
-    Private Sub cmdClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+    Private Sub cmdOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         If m_SaveAutoRedraw = False Then defMyControl.AutoRedraw = m_SaveAutoRedraw
         Me.Close()
     End Sub

@@ -460,7 +460,7 @@ Partial Public Class frmPropertyPage
         End If
     End Sub
 
-    Private Sub cmdPanelPanelFillStartColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPanelFillStartColor.Click
+    Private Sub cmdPanelFillStartColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPanelFillStartColor.Click
         Dim myColorDialog As New ColorDialog
         myColorDialog.AllowFullOpen = True
         myColorDialog.ShowHelp = False
@@ -482,7 +482,7 @@ Partial Public Class frmPropertyPage
         End If
     End Sub
 
-    Private Sub cmdPanelPanelFillEndColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPanelFillEndColor.Click
+    Private Sub cmdPanelFillEndColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPanelFillEndColor.Click
         Dim myColorDialog As New ColorDialog
         myColorDialog.AllowFullOpen = True
         myColorDialog.ShowHelp = False

@@ -22,22 +22,22 @@ Partial Public Class frmPropertyPage
     End Sub
 
     Private Sub cmdCaptionBackFillEndColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCaptionBackFillEndColor.Click
-        Dim objectColor As New ColorDialog
+        Dim myColorDialog As New ColorDialog
         Dim WinCol As Color
 
         'call the colour dialog
-        objectColor.AllowFullOpen = True
-        objectColor.ShowHelp = False
+        myColorDialog.AllowFullOpen = True
+        myColorDialog.ShowHelp = False
 
         WinCol = cmdCaptionBackFillEndColor.BackColor
         ' The dialog is seeded with an opaque copy of the button colour, because transparency is
         ' held by the alpha spinner and not by the dialog.
-        objectColor.Color = Color.FromArgb(255, WinCol.R, WinCol.G, WinCol.B)
+        myColorDialog.Color = Color.FromArgb(255, WinCol.R, WinCol.G, WinCol.B)
 
-        If objectColor.ShowDialog = DialogResult.OK Then
+        If myColorDialog.ShowDialog = DialogResult.OK Then
             ' The picked colour is combined with the spinner's alpha, so choosing a new colour
             ' does not reset the transparency.
-            cmdCaptionBackFillEndColor.BackColor = Color.FromArgb(CInt(vscCaptionBackFillEndColorAlpha.Value), objectColor.Color)
+            cmdCaptionBackFillEndColor.BackColor = Color.FromArgb(CInt(vscCaptionBackFillEndColorAlpha.Value), myColorDialog.Color)
             ' The button is updated even while the init flag is set; only the write to the caption
             ' is held back.
             If Not m_CaptionInitFlag Then
@@ -75,20 +75,20 @@ Partial Public Class frmPropertyPage
     End Sub
 
     Private Sub cmdCaptionBorderColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCaptionBorderColor.Click
-        Dim objectColor As New ColorDialog
+        Dim myColorDialog As New ColorDialog
         Dim WinCol As Color
 
         'call the colour dialog
-        objectColor.AllowFullOpen = True
-        objectColor.ShowHelp = False
+        myColorDialog.AllowFullOpen = True
+        myColorDialog.ShowHelp = False
 
         WinCol = cmdCaptionBorderColor.BackColor
         ' As with the fill colour, the dialog gets an opaque copy and the alpha spinner keeps the
         ' transparency.
-        objectColor.Color = Color.FromArgb(255, WinCol.R, WinCol.G, WinCol.B)
+        myColorDialog.Color = Color.FromArgb(255, WinCol.R, WinCol.G, WinCol.B)
 
-        If objectColor.ShowDialog = DialogResult.OK Then
-            cmdCaptionBorderColor.BackColor = Color.FromArgb(CInt(vscCaptionBorderColorAlpha.Value), objectColor.Color)
+        If myColorDialog.ShowDialog = DialogResult.OK Then
+            cmdCaptionBorderColor.BackColor = Color.FromArgb(CInt(vscCaptionBorderColorAlpha.Value), myColorDialog.Color)
             If Not m_CaptionInitFlag Then
                 defMyControl.Captions(lstCaptionCollection.SelectedIndex).BorderColor = cmdCaptionBorderColor.BackColor
                 defMyControl.cstRedraw()
@@ -118,7 +118,7 @@ Partial Public Class frmPropertyPage
     ''' AutoRedraw is written back only when the saved value was False. A saved True leaves the
     ''' control's current setting as it is.
     ''' </summary>
-    Private Sub cmdClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+    Private Sub cmdOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         If Not m_SaveAutoRedraw Then defMyControl.AutoRedraw = m_SaveAutoRedraw
         Me.Close()
     End Sub

@@ -148,15 +148,15 @@ Partial Public Class frmPropertyPage
         End If
     End Sub
     Private Sub cmdHandPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHandPicture.Click
-        Dim ofdAdd As New OpenFileDialog()
-        ofdAdd.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
-        ofdAdd.RestoreDirectory = True
-        If ofdAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If ofdAdd.FileName <> "" Then
+        Dim myOpenFileDialog As New OpenFileDialog()
+        myOpenFileDialog.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
+        myOpenFileDialog.RestoreDirectory = True
+        If myOpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If myOpenFileDialog.FileName <> "" Then
                 ' Image.FromFile keeps the file locked until the image is disposed. A file that is
                 ' not a readable image makes FromFile throw, and the "All files" filter lets such
                 ' a file be chosen.
-                cmdHandPicture.Image = Image.FromFile(ofdAdd.FileName)
+                cmdHandPicture.Image = Image.FromFile(myOpenFileDialog.FileName)
                 ' The button shows the new picture even while m_HandInitFlag is set; only the
                 ' write into the hand and the redraw are gated.
                 If m_HandInitFlag = False Then
@@ -184,12 +184,12 @@ Partial Public Class frmPropertyPage
     ''' here, unlike the fill, border and digital colours.
     ''' </summary>
     Private Sub cmdHandPictureTransColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHandPictureTransColor.Click
-        Dim cdAdd As New ColorDialog()
-        cdAdd.AllowFullOpen = True
-        cdAdd.ShowHelp = False
-        cdAdd.Color = cmdHandPictureTransColor.BackColor
-        If cdAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            cmdHandPictureTransColor.BackColor = cdAdd.Color
+        Dim myColorDialog As New ColorDialog()
+        myColorDialog.AllowFullOpen = True
+        myColorDialog.ShowHelp = False
+        myColorDialog.Color = cmdHandPictureTransColor.BackColor
+        If myColorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            cmdHandPictureTransColor.BackColor = myColorDialog.Color
             If m_HandInitFlag = False Then
                 Me.defMyControl.Hands(lstHandCollection.SelectedIndex).PictureTransColor = cmdHandPictureTransColor.BackColor
                 Me.defMyControl.cstRedraw()
@@ -220,24 +220,24 @@ Partial Public Class frmPropertyPage
             Me.defMyControl.cstRedraw()
         End If
     End Sub
-    Private Sub txtHandDigitalFormat_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHandDigitalFormat.TextChanged
+    Private Sub txtHandDigitalFormat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHandDigitalFormat.TextChanged
         If m_HandInitFlag = False Then
             Me.defMyControl.Hands(lstHandCollection.SelectedIndex).DigitalFormat = txtHandDigitalFormat.Text
             Me.defMyControl.cstRedraw()
         End If
     End Sub
     Private Sub cmdHandDigitalColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHandDigitalColor.Click
-        Dim cdAdd As New ColorDialog()
-        cdAdd.AllowFullOpen = True
-        cdAdd.ShowHelp = False
+        Dim myColorDialog As New ColorDialog()
+        myColorDialog.AllowFullOpen = True
+        myColorDialog.ShowHelp = False
         Dim cl As Color = cmdHandDigitalColor.BackColor
         ' ColorDialog returns opaque colours, so it opens on the button's colour with alpha forced
         ' to 255. The alpha is kept separately on the scroll bar.
-        cdAdd.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
-        If cdAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        myColorDialog.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
+        If myColorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The chosen RGB is recombined with the scroll bar alpha. For example, alpha 128 with
             ' pure red gives ARGB (128, 255, 0, 0).
-            cmdHandDigitalColor.BackColor = Color.FromArgb(vscHandDigitalColorAlpha.Value, cdAdd.Color)
+            cmdHandDigitalColor.BackColor = Color.FromArgb(vscHandDigitalColorAlpha.Value, myColorDialog.Color)
             If m_HandInitFlag = False Then
                 Me.defMyControl.Hands(lstHandCollection.SelectedIndex).DigitalColor = cmdHandDigitalColor.BackColor
                 Me.defMyControl.cstRedraw()
@@ -257,10 +257,10 @@ Partial Public Class frmPropertyPage
         End If
     End Sub
     Private Sub cmdHandDigitalFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHandDigitalFont.Click
-        Dim FontDialogAdd As New FontDialog()
-        FontDialogAdd.Font = Me.defMyControl.Hands(lstHandCollection.SelectedIndex).DigitalFont
-        If FontDialogAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Me.defMyControl.Hands(lstHandCollection.SelectedIndex).DigitalFont = FontDialogAdd.Font
+        Dim myFontDialog As New FontDialog()
+        myFontDialog.Font = Me.defMyControl.Hands(lstHandCollection.SelectedIndex).DigitalFont
+        If myFontDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Me.defMyControl.Hands(lstHandCollection.SelectedIndex).DigitalFont = myFontDialog.Font
             Me.defMyControl.cstRedraw()
         End If
     End Sub
@@ -271,13 +271,13 @@ Partial Public Class frmPropertyPage
         End If
     End Sub
     Private Sub cmdHandFillStartColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHandFillStartColor.Click
-        Dim cdAdd As New ColorDialog()
-        cdAdd.AllowFullOpen = True
-        cdAdd.ShowHelp = False
+        Dim myColorDialog As New ColorDialog()
+        myColorDialog.AllowFullOpen = True
+        myColorDialog.ShowHelp = False
         Dim cl As Color = cmdHandFillStartColor.BackColor
-        cdAdd.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
-        If cdAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            cmdHandFillStartColor.BackColor = Color.FromArgb(vscHandFillStartColorAlpha.Value, cdAdd.Color)
+        myColorDialog.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
+        If myColorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            cmdHandFillStartColor.BackColor = Color.FromArgb(vscHandFillStartColorAlpha.Value, myColorDialog.Color)
             ' Picking a fill colour drops any needle picture: the button image and the hand's
             ' Picture are both disposed and cleared. The next lines assume the hand's Picture is
             ' set whenever the button shows an image.
@@ -303,13 +303,13 @@ Partial Public Class frmPropertyPage
         End If
     End Sub
     Private Sub cmdHandFillEndColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHandFillEndColor.Click
-        Dim cdAdd As New ColorDialog()
-        cdAdd.AllowFullOpen = True
-        cdAdd.ShowHelp = False
+        Dim myColorDialog As New ColorDialog()
+        myColorDialog.AllowFullOpen = True
+        myColorDialog.ShowHelp = False
         Dim cl As Color = cmdHandFillEndColor.BackColor
-        cdAdd.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
-        If cdAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            cmdHandFillEndColor.BackColor = Color.FromArgb(vscHandFillEndColorAlpha.Value, cdAdd.Color)
+        myColorDialog.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
+        If myColorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            cmdHandFillEndColor.BackColor = Color.FromArgb(vscHandFillEndColorAlpha.Value, myColorDialog.Color)
             If cmdHandPicture.Image IsNot Nothing Then
                 cmdHandPicture.Image.Dispose()
                 cmdHandPicture.Image = Nothing
@@ -344,13 +344,13 @@ Partial Public Class frmPropertyPage
         End If
     End Sub
     Private Sub cmdHandBorderColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHandBorderColor.Click
-        Dim cdAdd As New ColorDialog()
-        cdAdd.AllowFullOpen = True
-        cdAdd.ShowHelp = False
+        Dim myColorDialog As New ColorDialog()
+        myColorDialog.AllowFullOpen = True
+        myColorDialog.ShowHelp = False
         Dim cl As Color = cmdHandBorderColor.BackColor
-        cdAdd.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
-        If cdAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            cmdHandBorderColor.BackColor = Color.FromArgb(vscHandBorderColorAlpha.Value, cdAdd.Color)
+        myColorDialog.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
+        If myColorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            cmdHandBorderColor.BackColor = Color.FromArgb(vscHandBorderColorAlpha.Value, myColorDialog.Color)
             If m_HandInitFlag = False Then
                 Me.defMyControl.Hands(lstHandCollection.SelectedIndex).BorderColor = cmdHandBorderColor.BackColor
                 Me.defMyControl.cstRedraw()
@@ -397,13 +397,13 @@ Partial Public Class frmPropertyPage
         End If
     End Sub
     Private Sub cmdHandRotorFillStartColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHandRotorFillStartColor.Click
-        Dim cdAdd As New ColorDialog()
-        cdAdd.AllowFullOpen = True
-        cdAdd.ShowHelp = False
+        Dim myColorDialog As New ColorDialog()
+        myColorDialog.AllowFullOpen = True
+        myColorDialog.ShowHelp = False
         Dim cl As Color = cmdHandRotorFillStartColor.BackColor
-        cdAdd.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
-        If cdAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            cmdHandRotorFillStartColor.BackColor = Color.FromArgb(vscHandRotorFillStartColorAlpha.Value, cdAdd.Color)
+        myColorDialog.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
+        If myColorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            cmdHandRotorFillStartColor.BackColor = Color.FromArgb(vscHandRotorFillStartColorAlpha.Value, myColorDialog.Color)
             ' Same rule for the rotor: a new rotor fill start colour drops the rotor picture from
             ' both the button and the hand.
             If cmdHandRotorPicture.Image IsNot Nothing Then
@@ -428,13 +428,13 @@ Partial Public Class frmPropertyPage
         End If
     End Sub
     Private Sub cmdHandRotorFillEndColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHandRotorFillEndColor.Click
-        Dim cdAdd As New ColorDialog()
-        cdAdd.AllowFullOpen = True
-        cdAdd.ShowHelp = False
+        Dim myColorDialog As New ColorDialog()
+        myColorDialog.AllowFullOpen = True
+        myColorDialog.ShowHelp = False
         Dim cl As Color = cmdHandRotorFillEndColor.BackColor
-        cdAdd.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
-        If cdAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            cmdHandRotorFillEndColor.BackColor = Color.FromArgb(vscHandRotorFillEndColorAlpha.Value, cdAdd.Color)
+        myColorDialog.Color = Color.FromArgb(255, cl.R, cl.G, cl.B)
+        If myColorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            cmdHandRotorFillEndColor.BackColor = Color.FromArgb(vscHandRotorFillEndColorAlpha.Value, myColorDialog.Color)
             If m_HandInitFlag = False Then
                 Me.defMyControl.Hands(lstHandCollection.SelectedIndex).RotorFillEndColor = cmdHandRotorFillEndColor.BackColor
                 Me.defMyControl.cstRedraw()
@@ -457,12 +457,12 @@ Partial Public Class frmPropertyPage
         End If
     End Sub
     Private Sub cmdHandRotorPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHandRotorPicture.Click
-        Dim ofdAdd As New OpenFileDialog()
-        ofdAdd.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
-        ofdAdd.RestoreDirectory = True
-        If ofdAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If ofdAdd.FileName <> "" Then
-                cmdHandRotorPicture.Image = Image.FromFile(ofdAdd.FileName)
+        Dim myOpenFileDialog As New OpenFileDialog()
+        myOpenFileDialog.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
+        myOpenFileDialog.RestoreDirectory = True
+        If myOpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If myOpenFileDialog.FileName <> "" Then
+                cmdHandRotorPicture.Image = Image.FromFile(myOpenFileDialog.FileName)
                 If m_HandInitFlag = False Then
                     Me.defMyControl.Hands(lstHandCollection.SelectedIndex).RotorPicture = cmdHandRotorPicture.Image
                     Me.defMyControl.cstRedraw()
@@ -471,12 +471,12 @@ Partial Public Class frmPropertyPage
         End If
     End Sub
     Private Sub cmdHandRotorPictureTransColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHandRotorPictureTransColor.Click
-        Dim cdAdd As New ColorDialog()
-        cdAdd.AllowFullOpen = True
-        cdAdd.ShowHelp = False
-        cdAdd.Color = Me.cmdHandRotorPictureTransColor.BackColor
-        If cdAdd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            cmdHandRotorPictureTransColor.BackColor = cdAdd.Color
+        Dim myColorDialog As New ColorDialog()
+        myColorDialog.AllowFullOpen = True
+        myColorDialog.ShowHelp = False
+        myColorDialog.Color = Me.cmdHandRotorPictureTransColor.BackColor
+        If myColorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            cmdHandRotorPictureTransColor.BackColor = myColorDialog.Color
             If m_HandInitFlag = False Then
                 Me.defMyControl.Hands(lstHandCollection.SelectedIndex).RotorPictureTransColor = cmdHandRotorPictureTransColor.BackColor
                 Me.defMyControl.cstRedraw()

@@ -38,17 +38,17 @@ Namespace Design
         ''' RGB.
         ''' </summary>
         Private Sub cmdCaptionBackFillStartColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCaptionBackFillStartColor.Click
-            Dim T As New ColorDialog
-            T.AllowFullOpen = True
-            T.ShowHelp = False
+            Dim dlg As New ColorDialog
+            dlg.AllowFullOpen = True
+            dlg.ShowHelp = False
             With cmdCaptionBackFillStartColor.BackColor
-                T.Color = Color.FromArgb(255, .R, .G, .B)
+                dlg.Color = Color.FromArgb(255, .R, .G, .B)
             End With
-            If T.ShowDialog() = DialogResult.OK Then
+            If dlg.ShowDialog() = DialogResult.OK Then
                 ' FromArgb(alpha, baseColor) keeps the RGB of the picked colour and swaps in the
                 ' spinner's alpha. For example, alpha 128 with red picked gives ARGB (128, 255, 0,
                 ' 0).
-                cmdCaptionBackFillStartColor.BackColor = Color.FromArgb(Convert.ToInt32(vscCaptionBackFillStartColorAlpha.Value), T.Color)
+                cmdCaptionBackFillStartColor.BackColor = Color.FromArgb(Convert.ToInt32(vscCaptionBackFillStartColorAlpha.Value), dlg.Color)
                 If Not m_CaptionInitFlag Then
                     ' The selected list index is used as the caption index, so a caption must be
                     ' selected in lstCaptionCollection.
@@ -72,15 +72,15 @@ Namespace Design
         End Sub
 
         Private Sub cmdCaptionBackFillEndColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCaptionBackFillEndColor.Click
-            Dim T As New ColorDialog
-            T.AllowFullOpen = True
-            T.ShowHelp = False
+            Dim dlg As New ColorDialog
+            dlg.AllowFullOpen = True
+            dlg.ShowHelp = False
             With cmdCaptionBackFillEndColor.BackColor
-                T.Color = Color.FromArgb(255, .R, .G, .B)
+                dlg.Color = Color.FromArgb(255, .R, .G, .B)
             End With
-            If T.ShowDialog() = DialogResult.OK Then
+            If dlg.ShowDialog() = DialogResult.OK Then
                 ' As with the start colour, alpha comes from the spinner and RGB from the picker.
-                cmdCaptionBackFillEndColor.BackColor = Color.FromArgb(Convert.ToInt32(vscCaptionBackFillEndColorAlpha.Value), T.Color)
+                cmdCaptionBackFillEndColor.BackColor = Color.FromArgb(Convert.ToInt32(vscCaptionBackFillEndColorAlpha.Value), dlg.Color)
                 If Not m_CaptionInitFlag Then
                     defMyControl.Captions(lstCaptionCollection.SelectedIndex).BackFillEndColor = cmdCaptionBackFillEndColor.BackColor
                     defMyControl.cstRedraw()
@@ -116,15 +116,15 @@ Namespace Design
         End Sub
 
         Private Sub cmdCaptionBorderColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCaptionBorderColor.Click
-            Dim T As New ColorDialog
-            T.AllowFullOpen = True
-            T.ShowHelp = False
+            Dim dlg As New ColorDialog
+            dlg.AllowFullOpen = True
+            dlg.ShowHelp = False
             With cmdCaptionBorderColor.BackColor
-                T.Color = Color.FromArgb(255, .R, .G, .B)
+                dlg.Color = Color.FromArgb(255, .R, .G, .B)
             End With
-            If T.ShowDialog() = DialogResult.OK Then
+            If dlg.ShowDialog() = DialogResult.OK Then
                 ' Alpha comes from vscCaptionBorderColorAlpha, RGB from the picker.
-                cmdCaptionBorderColor.BackColor = Color.FromArgb(Convert.ToInt32(vscCaptionBorderColorAlpha.Value), T.Color)
+                cmdCaptionBorderColor.BackColor = Color.FromArgb(Convert.ToInt32(vscCaptionBorderColorAlpha.Value), dlg.Color)
                 If Not m_CaptionInitFlag Then
                     defMyControl.Captions(lstCaptionCollection.SelectedIndex).BorderColor = cmdCaptionBorderColor.BackColor
                     defMyControl.cstRedraw()
@@ -152,7 +152,7 @@ Namespace Design
 
 #End Region
 
-        Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+        Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
             ' Caption edits are already on the control and stay after either button. Only
             ' AutoRedraw is written back, and only when the saved value was False.
             If Not m_SaveAutoRedraw Then

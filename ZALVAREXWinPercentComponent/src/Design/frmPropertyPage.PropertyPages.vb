@@ -69,12 +69,12 @@ Partial Public Class frmPropertyPage
 	End Sub
 	
 	Private Sub cmdBackFillStartColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdBackFillStartColor.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
-		changeColor.Color = cmdBackFillStartColor.BackColor
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-			cmdBackFillStartColor.BackColor = changeColor.Color
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
+		dlg.Color = cmdBackFillStartColor.BackColor
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			cmdBackFillStartColor.BackColor = dlg.Color
 			' Choosing a fill colour drops the background picture on both the page and the
 			' control, so the colour fill is what gets drawn.
 			If Not Me.cmdBackPicture.Image Is Nothing Then
@@ -90,12 +90,12 @@ Partial Public Class frmPropertyPage
 	End Sub
 
 	Private Sub cmdBackFillEndColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdBackFillEndColor.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
-		changeColor.Color = cmdBackFillEndColor.BackColor
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-			cmdBackFillEndColor.BackColor = changeColor.Color
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
+		dlg.Color = cmdBackFillEndColor.BackColor
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			cmdBackFillEndColor.BackColor = dlg.Color
 			If Not Me.cmdBackPicture.Image Is Nothing Then
 				Me.cmdBackPicture.Image.Dispose()
 				Me.cmdBackPicture.Image = Nothing
@@ -148,12 +148,12 @@ Partial Public Class frmPropertyPage
 		End If
 	End Sub
 	Private Sub cmdBorderColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdBorderColor.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
-		changeColor.Color = cmdBorderColor.BackColor
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-			cmdBorderColor.BackColor = changeColor.Color
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
+		dlg.Color = cmdBorderColor.BackColor
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			cmdBorderColor.BackColor = dlg.Color
 			If Not Me.m_BackgroundInitFlag Then
 				Me.defMyControl.BorderColor = Me.cmdBorderColor.BackColor
 			End If
@@ -161,24 +161,24 @@ Partial Public Class frmPropertyPage
 	End Sub
 
 	Private Sub cmdBorderLight_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdBorderLight.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
-		changeColor.Color = cmdBorderLight.BackColor
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-			cmdBorderLight.BackColor = changeColor.Color
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
+		dlg.Color = cmdBorderLight.BackColor
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			cmdBorderLight.BackColor = dlg.Color
 			If Not Me.m_BackgroundInitFlag Then
 				Me.defMyControl.BorderLight = Me.cmdBorderLight.BackColor
 			End If
 		End If
 	End Sub
 	Private Sub cmdBorderShadow_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdBorderShadow.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
-		changeColor.Color = cmdBorderShadow.BackColor
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-			cmdBorderShadow.BackColor = changeColor.Color
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
+		dlg.Color = cmdBorderShadow.BackColor
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			cmdBorderShadow.BackColor = dlg.Color
 			If Not Me.m_BackgroundInitFlag Then
 				Me.defMyControl.BorderShadow = Me.cmdBorderShadow.BackColor
 			End If
@@ -397,17 +397,17 @@ Partial Public Class frmPropertyPage
 	End Sub
 
 	Private Sub cmdFrameFillStartColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdFrameFillStartColor.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
 		Dim tmpColor As System.Drawing.Color = cmdFrameFillStartColor.BackColor
 		' The dialog is shown with the colour fully opaque. The chosen RGB is then combined with
 		' the alpha scroll bar, so alpha is set only by the scroll bar.
-		changeColor.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+		dlg.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
 			' Takes only RGB from the dialog. With alpha at 128 and red picked, the result is
 			' ARGB(128, 255, 0, 0).
-			cmdFrameFillStartColor.BackColor = Color.FromArgb(Me.vscFrameFillStartColorAlpha.Value, changeColor.Color)
+			cmdFrameFillStartColor.BackColor = Color.FromArgb(Me.vscFrameFillStartColorAlpha.Value, dlg.Color)
 			' As on the background page, choosing a fill colour removes the frame picture from the
 			' page and from the control.
 			If Not Me.cmdFramePicture.Image Is Nothing Then
@@ -434,15 +434,15 @@ Partial Public Class frmPropertyPage
 	End Sub
 
 	Private Sub cmdFrameFillEndColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdFrameFillEndColor.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
 		Dim tmpColor As System.Drawing.Color = cmdFrameFillEndColor.BackColor
 		' The dialog gets an opaque colour, and alpha is set separately by the end colour's scroll
 		' bar.
-		changeColor.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-			cmdFrameFillEndColor.BackColor = Color.FromArgb(Me.vscFrameFillEndColorAlpha.Value, changeColor.Color)
+		dlg.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			cmdFrameFillEndColor.BackColor = Color.FromArgb(Me.vscFrameFillEndColorAlpha.Value, dlg.Color)
 			If Not Me.cmdFramePicture.Image Is Nothing Then
 				Me.cmdFramePicture.Image.Dispose()
 				Me.cmdFramePicture.Image = Nothing
@@ -494,12 +494,12 @@ Partial Public Class frmPropertyPage
 	End Sub
 
     Private Sub cmdFramePictureTransColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdFramePictureTransColor.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
-		changeColor.Color = cmdFramePictureTransColor.BackColor
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-			cmdFramePictureTransColor.BackColor = changeColor.Color
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
+		dlg.Color = cmdFramePictureTransColor.BackColor
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			cmdFramePictureTransColor.BackColor = dlg.Color
 			If Not Me.m_FrameInitFlag Then
 				Me.defMyControl.FramePictureTransColor = Me.cmdFramePictureTransColor.BackColor
 			End If
@@ -513,14 +513,14 @@ Partial Public Class frmPropertyPage
 	End Sub
 	
 	Private Sub cmdFrameBorderColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdFrameBorderColor.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
 		Dim tmpColor As System.Drawing.Color = cmdFrameBorderColor.BackColor
 		' The dialog gets an opaque colour, and the border alpha scroll bar supplies A.
-		changeColor.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-			cmdFrameBorderColor.BackColor = Color.FromArgb(Me.vscFrameBorderColorAlpha.Value, changeColor.Color)
+		dlg.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			cmdFrameBorderColor.BackColor = Color.FromArgb(Me.vscFrameBorderColorAlpha.Value, dlg.Color)
 			If Not Me.m_FrameInitFlag Then
 				Me.defMyControl.FrameBorderColor = Me.cmdFrameBorderColor.BackColor
 			End If
@@ -677,15 +677,15 @@ Partial Public Class frmPropertyPage
    End Sub
 
 	Private Sub cmdPortionFillStartColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdPortionFillStartColor.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
 		Dim tmpColor As System.Drawing.Color = cmdPortionFillStartColor.BackColor
 		' As on the frame page, the dialog gets an opaque colour and alpha comes from the scroll
 		' bar.
-		changeColor.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-			cmdPortionFillStartColor.BackColor = Color.FromArgb(Me.vscPortionFillStartColorAlpha.Value, changeColor.Color)
+		dlg.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			cmdPortionFillStartColor.BackColor = Color.FromArgb(Me.vscPortionFillStartColorAlpha.Value, dlg.Color)
 			' Choosing a fill colour removes the selected portion's picture from the page and from
 			' the item.
 			If Not Me.cmdPortionPicture.Image Is Nothing Then
@@ -714,13 +714,13 @@ Partial Public Class frmPropertyPage
 		End If
 	End Sub
 	Private Sub cmdPortionFillEndColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdPortionFillEndColor.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
 		Dim tmpColor As System.Drawing.Color = cmdPortionFillEndColor.BackColor
-		changeColor.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-			cmdPortionFillEndColor.BackColor = Color.FromArgb(Me.vscPortionFillEndColorAlpha.Value, changeColor.Color)
+		dlg.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			cmdPortionFillEndColor.BackColor = Color.FromArgb(Me.vscPortionFillEndColorAlpha.Value, dlg.Color)
 			If Not Me.cmdPortionPicture.Image Is Nothing Then
 				Me.cmdPortionPicture.Image.Dispose()
 				Me.cmdPortionPicture.Image = Nothing
@@ -777,12 +777,12 @@ Partial Public Class frmPropertyPage
 	End Sub
 
 	Private Sub cmdPortionPictureTransColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdPortionPictureTransColor.Click
-		Dim changeColor As New ColorDialog()
-		changeColor.AllowFullOpen = True
-		changeColor.ShowHelp = False
-		changeColor.Color = cmdPortionPictureTransColor.BackColor
-		If changeColor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-			cmdPortionPictureTransColor.BackColor = changeColor.Color
+		Dim dlg As New ColorDialog()
+		dlg.AllowFullOpen = True
+		dlg.ShowHelp = False
+		dlg.Color = cmdPortionPictureTransColor.BackColor
+		If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			cmdPortionPictureTransColor.BackColor = dlg.Color
 			If Not Me.m_PortionInitFlag Then
 				Me.defMyControl.Portions.Item(Me.lstPortionCollection.SelectedIndex).PictureTransColor = Me.cmdPortionPictureTransColor.BackColor
 				Me.defMyControl.cstRedraw()
