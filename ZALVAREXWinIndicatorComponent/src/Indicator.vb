@@ -723,9 +723,9 @@ Public Class Indicator
         Dim f As Double = 0
         If m_YDisplayMax <> m_YDisplayMin Then f = (v - m_YDisplayMin) / (m_YDisplayMax - m_YDisplayMin)
         f = Math.Max(0, Math.Min(1, f))
-        Dim lo As Single = If(m_Orientation = 0, area.Left, area.Top)
-        Dim hi As Single = If(m_Orientation = 0, area.Right, area.Bottom)
-        If m_Direction = 0 Then Return CSng(lo + f * (hi - lo))
+        Dim lo As Single = If(m_Orientation = IndicatorComponent.Orientation.Horizontal, area.Left, area.Top)
+        Dim hi As Single = If(m_Orientation = IndicatorComponent.Orientation.Horizontal, area.Right, area.Bottom)
+        If m_Direction = IndicatorComponent.Direction.Forward Then Return CSng(lo + f * (hi - lo))
         Return CSng(hi - f * (hi - lo))
     End Function
 
@@ -737,7 +737,7 @@ Public Class Indicator
 
     ''' <summary>The strip of the area that a bar stands in, from one end of the axis to the other.</summary>
     Private Function LaneRect(ByVal bar As BarItem, ByVal area As RectangleF) As RectangleF
-        If m_Orientation = 0 Then Return New RectangleF(area.Left, area.Top + bar.Start, area.Width, bar.Width)
+        If m_Orientation = IndicatorComponent.Orientation.Horizontal Then Return New RectangleF(area.Left, area.Top + bar.Start, area.Width, bar.Width)
         Return New RectangleF(area.Left + bar.Start, area.Top, bar.Width, area.Height)
     End Function
 
@@ -745,7 +745,7 @@ Public Class Indicator
     Private Function SpanRect(ByVal v1 As Double, ByVal v2 As Double, ByVal lane As RectangleF) As RectangleF
         Dim area As RectangleF = AreaRect()
         Dim a As Single = AxisPos(v1, area), b As Single = AxisPos(v2, area)
-        If m_Orientation = 0 Then Return New RectangleF(Math.Min(a, b), lane.Top, Math.Abs(b - a), lane.Height)
+        If m_Orientation = IndicatorComponent.Orientation.Horizontal Then Return New RectangleF(Math.Min(a, b), lane.Top, Math.Abs(b - a), lane.Height)
         Return New RectangleF(lane.Left, Math.Min(a, b), lane.Width, Math.Abs(b - a))
     End Function
 
@@ -753,7 +753,7 @@ Public Class Indicator
     Private Function BarTop(ByVal bar As BarItem, ByVal area As RectangleF) As PointF
         Dim lane As RectangleF = LaneRect(bar, area)
         Dim p As Single = AxisPos(BarValue(bar), area)
-        If m_Orientation = 0 Then Return New PointF(p, lane.Top + lane.Height / 2)
+        If m_Orientation = IndicatorComponent.Orientation.Horizontal Then Return New PointF(p, lane.Top + lane.Height / 2)
         Return New PointF(lane.Left + lane.Width / 2, p)
     End Function
 
@@ -808,7 +808,7 @@ Public Class Indicator
             If m_SetPointValue > Math.Min(m_YDisplayMin, m_YDisplayMax) AndAlso m_SetPointValue < Math.Max(m_YDisplayMin, m_YDisplayMax) Then
                 Dim p As Single = AxisPos(m_SetPointValue, area)
                 Using pen As New Pen(Color.Red, 2)
-                    If m_Orientation = 0 Then g.DrawLine(pen, p, area.Top, p, area.Bottom) Else g.DrawLine(pen, area.Left, p, area.Right, p)
+                    If m_Orientation = IndicatorComponent.Orientation.Horizontal Then g.DrawLine(pen, p, area.Top, p, area.Bottom) Else g.DrawLine(pen, area.Left, p, area.Right, p)
                 End Using
             End If
             DrawLinks(g, area)
@@ -846,7 +846,7 @@ Public Class Indicator
         If m_Slider <> 0 Then
             Dim p As PointF = BarTop(bar, area)
             Dim thumb As RectangleF
-            If m_Orientation = 0 Then thumb = New RectangleF(p.X - 3, lane.Top - 3, 6, lane.Height + 6) Else thumb = New RectangleF(lane.Left - 3, p.Y - 3, lane.Width + 6, 6)
+            If m_Orientation = IndicatorComponent.Orientation.Horizontal Then thumb = New RectangleF(p.X - 3, lane.Top - 3, 6, lane.Height + 6) Else thumb = New RectangleF(lane.Left - 3, p.Y - 3, lane.Width + 6, 6)
             Using tp As New GraphicsPath()
                 tp.AddRectangle(thumb)
                 DrawGradientPath(g, tp, thumb, m_BorderLight, m_BorderShadow, 2)
@@ -862,7 +862,7 @@ Public Class Indicator
         If bar.DigitalFont Is Nothing Then Exit Sub
         Dim lane As RectangleF = LaneRect(bar, area)
         ' The sign of the way the bars grow, in screen coordinates.
-        Dim grow As Single = If(m_Direction = 0, 1, -1)
+        Dim grow As Single = If(m_Direction = IndicatorComponent.Direction.Forward, 1, -1)
         Using br As New SolidBrush(bar.DigitalColor)
             If m_DigitalStyle <> 0 Then
                 Dim text As String = Format(bar.Value, bar.DigitalFormat)
@@ -872,7 +872,7 @@ Public Class Indicator
                     c = New PointF(CSng(lane.X + bar.DigitalX * lane.Width), CSng(lane.Y + bar.DigitalY * lane.Height))
                 Else
                     c = BarTop(bar, area)
-                    If m_Orientation = 0 Then c.X += grow * (bar.DigitalOffset + size.Width / 2) Else c.Y += grow * (bar.DigitalOffset + size.Height / 2)
+                    If m_Orientation = IndicatorComponent.Orientation.Horizontal Then c.X += grow * (bar.DigitalOffset + size.Width / 2) Else c.Y += grow * (bar.DigitalOffset + size.Height / 2)
                 End If
                 g.DrawString(text, bar.DigitalFont, br, c.X - size.Width / 2, c.Y - size.Height / 2)
             End If
@@ -880,7 +880,7 @@ Public Class Indicator
                 Dim size As SizeF = g.MeasureString(bar.Tag, bar.DigitalFont)
                 Dim b As Single = AxisPos(m_YDisplayMin, area)
                 Dim c As PointF
-                If m_Orientation = 0 Then c = New PointF(b + grow * (2 + size.Width / 2), lane.Top + lane.Height / 2) Else c = New PointF(lane.Left + lane.Width / 2, b + grow * (2 + size.Height / 2))
+                If m_Orientation = IndicatorComponent.Orientation.Horizontal Then c = New PointF(b + grow * (2 + size.Width / 2), lane.Top + lane.Height / 2) Else c = New PointF(lane.Left + lane.Width / 2, b + grow * (2 + size.Height / 2))
                 g.DrawString(bar.Tag, bar.DigitalFont, br, c.X - size.Width / 2, c.Y - size.Height / 2)
             End If
         End Using
@@ -915,7 +915,7 @@ Public Class Indicator
             End Select
             For i As Integer = 1 To m_YMajorTicNum - 2
                 Dim p As Single = AxisPos(MajorValue(i), area)
-                If m_Orientation = 0 Then g.DrawLine(pen, p, area.Top, p, area.Bottom) Else g.DrawLine(pen, area.Left, p, area.Right, p)
+                If m_Orientation = IndicatorComponent.Orientation.Horizontal Then g.DrawLine(pen, p, area.Top, p, area.Bottom) Else g.DrawLine(pen, area.Left, p, area.Right, p)
             Next
         End Using
     End Sub
@@ -923,7 +923,7 @@ Public Class Indicator
     ''' <summary>One tic from the edge at position p, Length pixels outwards (Outward is -1 or 1).</summary>
     Private Sub DrawTic(ByVal g As Graphics, ByVal pen As Pen, ByVal Edge As Single, ByVal Outward As Integer, ByVal p As Single, ByVal Length As Integer)
         Dim x1, y1, x2, y2 As Single
-        If m_Orientation = 0 Then
+        If m_Orientation = IndicatorComponent.Orientation.Horizontal Then
             x1 = p : x2 = p : y1 = Edge : y2 = Edge + Outward * Length
         Else
             y1 = p : y2 = p : x1 = Edge : x2 = Edge + Outward * Length
@@ -942,9 +942,9 @@ Public Class Indicator
 
     Private Sub DrawAxis(ByVal g As Graphics, ByVal area As RectangleF)
         ' The near edge is the left of the area (vertical bars) or its bottom (horizontal bars).
-        Dim nearEdge As Single = If(m_Orientation = 0, area.Bottom, area.Left)
-        Dim farEdge As Single = If(m_Orientation = 0, area.Top, area.Right)
-        Dim nearOut As Integer = If(m_Orientation = 0, 1, -1)
+        Dim nearEdge As Single = If(m_Orientation = IndicatorComponent.Orientation.Horizontal, area.Bottom, area.Left)
+        Dim farEdge As Single = If(m_Orientation = IndicatorComponent.Orientation.Horizontal, area.Top, area.Right)
+        Dim nearOut As Integer = If(m_Orientation = IndicatorComponent.Orientation.Horizontal, 1, -1)
         Using pen As New Pen(m_YTicColor)
             For i As Integer = 0 To m_YMajorTicNum - 1
                 Dim p As Single = AxisPos(MajorValue(i), area)
@@ -977,7 +977,7 @@ Public Class Indicator
                 ' The cell the label is aligned in: widest wide, beside or under the edge.
                 Dim cellLeft As Single
                 Dim y As Single
-                If m_Orientation = 0 Then
+                If m_Orientation = IndicatorComponent.Orientation.Horizontal Then
                     cellLeft = p - widest / 2
                     y = If(out > 0, edge + gap, edge - gap - size.Height)
                 Else

@@ -62,13 +62,13 @@ Partial Public Class Meter
             For Each h As HandItem In m_Hands
                 If h.PanelID = i AndAlso h.DigitalVisible Then DrawDigital(g, p, h)
             Next
-            If p.Effect = 1 Then
+            If p.Effect = PanelEffect.Glass Then
                 Using inner As GraphicsPath = PanelInner(p)
                     DrawGlassEffect(g, inner)
                 End Using
             End If
         Next
-        If m_Effect = 1 Then
+        If m_Effect = PanelEffect.Glass Then
             Dim w As Single = If(m_BorderMode = 0, 0, m_BorderWidth)
             Using inner As GraphicsPath = GetShapePath(m_BorderShape, New RectangleF(w, w, Math.Max(1, ClientSize.Width - 2 * w), Math.Max(1, ClientSize.Height - 2 * w)))
                 DrawGlassEffect(g, inner)
@@ -116,7 +116,7 @@ Partial Public Class Meter
     Private Shared Function ArcAngle(ByVal Value As Double, ByVal Min As Double, ByVal Max As Double, ByVal StartAngle As Double, ByVal SpanAngle As Double, ByVal Direction As Integer) As Single
         Dim f As Double = 0
         If Max <> Min Then f = Math.Max(0, Math.Min(1, (Value - Min) / (Max - Min)))
-        Return CSng(StartAngle + If(Direction = 1, -f, f) * SpanAngle)
+        Return CSng(StartAngle + If(Direction = MeterDirection.CounterClockwise, -f, f) * SpanAngle)
     End Function
 
     ''' <summary>Turns an item drawn along +y about the origin so that +y points at angle from the centre.</summary>
@@ -179,7 +179,7 @@ Partial Public Class Meter
         PanelGeometry(p, cx, cy, r)
         Dim last As Integer = If(t.SpanAngle >= 360, t.Num - 1, t.Num)
         For i As Integer = 0 To last
-            Dim angle As Single = CSng(t.StartAngle + If(t.Direction = 1, -1, 1) * t.SpanAngle * i / t.Num)
+            Dim angle As Single = CSng(t.StartAngle + If(t.Direction = MeterDirection.CounterClockwise, -1, 1) * t.SpanAngle * i / t.Num)
             If t.MajorTicVisible OrElse i Mod t.MajorTicNum <> 0 Then
                 Using path As GraphicsPath = GetMarkPath(t.Shape, New RectangleF(-t.Width / 2.0F, CSng(t.Radius * r) - t.Length, t.Width, t.Length))
                     If path IsNot Nothing Then

@@ -388,7 +388,7 @@ Partial Public Class Meter
     Private Function HandAt(ByVal x As Integer, ByVal y As Integer) As HandItem
         For i As Integer = m_Hands.Count - 1 To 0 Step -1
             Dim h As HandItem = m_Hands(i)
-            If h.MouseControl <> 1 OrElse h.PanelID >= m_Panels.Count Then Continue For
+            If h.MouseControl <> HandControl.Value OrElse h.PanelID >= m_Panels.Count Then Continue For
             Dim p As PanelItem = m_Panels(h.PanelID)
             Dim cx, cy, r As Single
             PanelGeometry(p, cx, cy, r)
@@ -402,7 +402,7 @@ Partial Public Class Meter
     Private Shared Function ValueAt(ByVal h As HandItem, ByVal p As PanelItem, ByVal x As Integer, ByVal y As Integer) As Double
         Dim cx, cy, r As Single
         PanelGeometry(p, cx, cy, r)
-        Dim d As Double = (Math.Atan2(y - cy, x - cx) * 180 / Math.PI - h.StartAngle) * If(h.Direction = 1, -1, 1)
+        Dim d As Double = (Math.Atan2(y - cy, x - cx) * 180 / Math.PI - h.StartAngle) * If(h.Direction = MeterDirection.CounterClockwise, -1, 1)
         d = ((d Mod 360) + 360) Mod 360
         If d > h.SpanAngle Then Return Double.NaN
         Return h.Min + (h.Max - h.Min) * d / h.SpanAngle

@@ -760,14 +760,14 @@ Public Class Percent
         If m_DisplayMode = 1 Then
             ' The angle of the point, clockwise from three o'clock, then how far round from StartAngle.
             Dim a As Double = Math.Atan2(p.Y - (rc.Y + rc.Height / 2), p.X - (rc.X + rc.Width / 2)) * 180 / Math.PI
-            Dim turn As Double = If(m_Direction = 1, m_StartAngle - a, a - m_StartAngle)
+            Dim turn As Double = If(m_Direction = Directions.Backward, m_StartAngle - a, a - m_StartAngle)
             f = ((turn Mod 360) + 360) Mod 360 / 360
         ElseIf m_Orientation = 0 Then
             f = (p.X - rc.Left) / rc.Width
         Else
             f = (p.Y - rc.Top) / rc.Height
         End If
-        If m_DisplayMode = 0 AndAlso m_Direction = 1 Then f = 1 - f
+        If m_DisplayMode = 0 AndAlso m_Direction = Directions.Backward Then f = 1 - f
         f = Math.Max(0, Math.Min(1, f))
         Dim others As Double = 0
         For i As Integer = 0 To m_Portions.Count - 2
@@ -853,7 +853,7 @@ Public Class Percent
 
     ''' <summary>The piece of the frame between two fractions of a linear display.</summary>
     Private Function PieceRect(ByVal rc As RectangleF, ByVal f0 As Double, ByVal f1 As Double) As RectangleF
-        If m_Direction = 1 Then
+        If m_Direction = Directions.Backward Then
             Dim t As Double = 1 - f1
             f1 = 1 - f0 : f0 = t
         End If
@@ -863,7 +863,7 @@ Public Class Percent
 
     ''' <summary>The start and sweep in degrees of a slice of a radial display.</summary>
     Private Sub SliceAngles(ByVal f0 As Double, ByVal f1 As Double, ByRef Start As Single, ByRef Sweep As Single)
-        Dim sign As Integer = If(m_Direction = 1, -1, 1)
+        Dim sign As Integer = If(m_Direction = Directions.Backward, -1, 1)
         Start = CSng(m_StartAngle + sign * f0 * 360)
         Sweep = CSng(sign * (f1 - f0) * 360)
     End Sub
@@ -919,7 +919,7 @@ Public Class Percent
                 Using fp As GraphicsPath = FramePath(frame)
                     Dim old As Region = g.Clip
                     g.SetClip(fp, CombineMode.Intersect)
-                    If m_DisplayMode = 0 AndAlso m_PercentStyle = 2 Then
+                    If m_DisplayMode = 0 AndAlso m_PercentStyle = PercentStyles.Grid Then
                         DrawGrid(g, frame, starts, ends)
                     Else
                         For i As Integer = 0 To m_Portions.Count - 1
@@ -985,7 +985,7 @@ Public Class Percent
                     ' The fraction of the whole at the cell's middle, along the filling axis.
                     Dim f As Double
                     If m_Orientation = 0 Then f = (cell.X + cell.Width / 2 - frame.X) / frame.Width Else f = (cell.Y + cell.Height / 2 - frame.Y) / frame.Height
-                    If m_Direction = 1 Then f = 1 - f
+                    If m_Direction = Directions.Backward Then f = 1 - f
                     Dim lit As PortionItem = Nothing
                     For i As Integer = 0 To m_Portions.Count - 1
                         If f >= starts(i) AndAlso f < ends(i) Then lit = m_Portions(i)
