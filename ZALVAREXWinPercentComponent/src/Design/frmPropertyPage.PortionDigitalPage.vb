@@ -28,14 +28,14 @@ Partial Public Class frmPropertyPage
 
     Private Sub vscPortionDigitalX_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles vscPortionDigitalX.ValueChanged
         If Not Me.m_PortionInitFlag Then
-            Me.SelectedPortion.DigitalX = CDbl(Me.vscPortionDigitalX.Value)
+            Me.SelectedPortion.DigitalX = Me.vscPortionDigitalX.Value
             Me.defMyControl.cstRedraw()
         End If
     End Sub
 
     Private Sub vscPortionDigitalY_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles vscPortionDigitalY.ValueChanged
         If Not Me.m_PortionInitFlag Then
-            Me.SelectedPortion.DigitalY = CDbl(Me.vscPortionDigitalY.Value)
+            Me.SelectedPortion.DigitalY = Me.vscPortionDigitalY.Value
             Me.defMyControl.cstRedraw()
         End If
     End Sub
@@ -90,7 +90,7 @@ Partial Public Class frmPropertyPage
 
     Private Sub vscDigitalPosition_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles vscDigitalPosition.ValueChanged
         If Not Me.m_PortionInitFlag Then
-            Me.defMyControl.DigitalPosition = CDbl(Me.vscDigitalPosition.Value)
+            Me.defMyControl.DigitalPosition = Me.vscDigitalPosition.Value
         End If
     End Sub
 
