@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The page's fields, constructor and Dispose. Each field holds a control that InitializeComponent
-''' (in five parts) creates; the handlers in frmPropertyPage.4.vb to .6.vb edit the Knob through
-''' them. The init flags keep each tab's handlers from writing back while the tab is being filled.
+''' (in five parts) creates; the handlers in frmPropertyPage.BackgroundKnobTabs.vb, .MarkTicTabs.vb
+''' and .AnnularCaptionTabs.vb edit the Knob through them. The init flags keep each tab's handlers
+''' from writing back while the tab is being filled.
 ''' </summary>
 Partial Public Class frmPropertyPage
     Inherits System.Windows.Forms.Form
