@@ -32,14 +32,14 @@ Partial Public Class frmPropertyPage
     End Sub
 
     Private Sub cmdBandPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBandPicture.Click
-        Dim btnOpen As New OpenFileDialog
-        btnOpen.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
-        btnOpen.RestoreDirectory = True
-        If btnOpen.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If btnOpen.FileName <> "" Then
+        Dim NewDialog As New OpenFileDialog
+        NewDialog.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
+        NewDialog.RestoreDirectory = True
+        If NewDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If NewDialog.FileName <> "" Then
                 ' The button shows the picture even when m_BandInitFlag is set. The band
                 ' itself only gets the picture when the flag is clear.
-                cmdBandPicture.Image = Image.FromFile(btnOpen.FileName)
+                cmdBandPicture.Image = Image.FromFile(NewDialog.FileName)
                 If Not m_BandInitFlag Then
                     defMyControl.Bands(lstBandCollection.SelectedIndex).Picture = cmdBandPicture.Image
                     defMyControl.cstRedraw()
@@ -146,7 +146,7 @@ Partial Public Class frmPropertyPage
         ' ------------------------------------------------------
         ' Init controls for current CaptionItem
         ' ------------------------------------------------------
-        Dim cntCaption As CaptionItem
+        Dim objCaptionItem As CaptionItem
 
         m_CaptionInitFlag = True
         ' The selected index is -1 when the list is empty or its selection was cleared, for
@@ -154,50 +154,50 @@ Partial Public Class frmPropertyPage
         ' unchanged.
         If lstCaptionCollection.SelectedIndex >= 0 And lstCaptionCollection.SelectedIndex < lstCaptionCollection.Items.Count Then
 
-            cntCaption = defMyControl.Captions(lstCaptionCollection.SelectedIndex)
+            objCaptionItem = defMyControl.Captions(lstCaptionCollection.SelectedIndex)
 
-            txtCaptionText.Text = cntCaption.Text
+            txtCaptionText.Text = objCaptionItem.Text
             ' NumericUpDown.Value throws if given a value outside Minimum..Maximum. The
             ' spinner ranges must cover every value a caption can hold.
-            vscCaptionX.Value = cntCaption.X
-            vscCaptionY.Value = cntCaption.Y
-            vscCaptionWidth.Value = cntCaption.Width
-            vscCaptionHeight.Value = cntCaption.Height
-            vscCaptionAngle.Value = cntCaption.Angle
+            vscCaptionX.Value = objCaptionItem.X
+            vscCaptionY.Value = objCaptionItem.Y
+            vscCaptionWidth.Value = objCaptionItem.Width
+            vscCaptionHeight.Value = objCaptionItem.Height
+            vscCaptionAngle.Value = objCaptionItem.Angle
             ' Enum values are assigned as combo indexes. The combo items must match the enum
             ' order starting at 0. The same applies to Style and BackGradientMode below.
-            cmbCaptionAlignMode.SelectedIndex = cntCaption.AlignMode
+            cmbCaptionAlignMode.SelectedIndex = objCaptionItem.AlignMode
 
             lblCaptionFontExample.Text = txtCaptionText.Text
             ' Setting the label font raises FontChanged. The init flag keeps that handler from
             ' writing the font back.
-            lblCaptionFontExample.Font = cntCaption.Font
+            lblCaptionFontExample.Font = objCaptionItem.Font
             ' Centers the sample inside the group box. For example, a group width of 200 and a
             ' label width of 80 give Left = 60. CInt rounds halves to even, so 2.5 becomes 2.
             lblCaptionFontExample.Left = CInt(grpCaptionFont.Width / 2 - lblCaptionFontExample.Width / 2)
             lblCaptionFontExample.Top = CInt(grpCaptionFont.Height / 2 - lblCaptionFontExample.Height / 2)
 
             ' Color, Shadow and Background
-            cmdCaptionColor.BackColor = cntCaption.Color
-            vscCaptionColorAlpha.Value = cntCaption.Color.A
-            cmbCaptionStyle.SelectedIndex = cntCaption.Style
+            cmdCaptionColor.BackColor = objCaptionItem.Color
+            vscCaptionColorAlpha.Value = objCaptionItem.Color.A
+            cmbCaptionStyle.SelectedIndex = objCaptionItem.Style
 
-            vscCaptionShadowWidth.Value = cntCaption.ShadowWidth
+            vscCaptionShadowWidth.Value = objCaptionItem.ShadowWidth
 
-            cmdCaptionBackFillStartColor.BackColor = cntCaption.BackFillStartColor
-            vscCaptionBackFillStartColorAlpha.Value = cntCaption.BackFillStartColor.A
-            cmdCaptionBackFillEndColor.BackColor = cntCaption.BackFillEndColor
-            vscCaptionBackFillEndColorAlpha.Value = cntCaption.BackFillEndColor.A
-            cmbCaptionBackGradientMode.SelectedIndex = cntCaption.BackGradientMode
+            cmdCaptionBackFillStartColor.BackColor = objCaptionItem.BackFillStartColor
+            vscCaptionBackFillStartColorAlpha.Value = objCaptionItem.BackFillStartColor.A
+            cmdCaptionBackFillEndColor.BackColor = objCaptionItem.BackFillEndColor
+            vscCaptionBackFillEndColorAlpha.Value = objCaptionItem.BackFillEndColor.A
+            cmbCaptionBackGradientMode.SelectedIndex = objCaptionItem.BackGradientMode
 
-            vscCaptionBackShadowWidth.Value = cntCaption.BackShadowWidth
+            vscCaptionBackShadowWidth.Value = objCaptionItem.BackShadowWidth
 
             ' Border
-            vscCaptionBorderWidth.Value = cntCaption.BorderWidth
-            cmdCaptionBorderColor.BackColor = cntCaption.BorderColor
-            vscCaptionBorderColorAlpha.Value = cntCaption.BorderColor.A
+            vscCaptionBorderWidth.Value = objCaptionItem.BorderWidth
+            cmdCaptionBorderColor.BackColor = objCaptionItem.BorderColor
+            vscCaptionBorderColorAlpha.Value = objCaptionItem.BorderColor.A
 
-            cntCaption = Nothing
+            objCaptionItem = Nothing
         End If
         m_CaptionInitFlag = False
 
@@ -242,20 +242,20 @@ Partial Public Class frmPropertyPage
     Private Sub cmdCaptionAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCaptionAdd.Click
         ' The new caption must be added to the container before Site is read. Site is Nothing
         ' until the container sites the component and gives it a name.
-        Dim cntNewItem As New CaptionItem
+        Dim objCaption As New CaptionItem
 
-        defMyControl.Container.Add(cntNewItem)
-        cntNewItem.Text = cntNewItem.Site.Name
+        defMyControl.Container.Add(objCaption)
+        objCaption.Text = objCaption.Site.Name
         ' The caption is added to Captions and to the list in the same order, so that list
         ' position i keeps matching Captions(i).
-        defMyControl.Captions.Add(cntNewItem)
+        defMyControl.Captions.Add(objCaption)
         ' The count reaches 1 only when the collection was empty, which is the only case where
         ' the controls are disabled.
         If defMyControl.Captions.Count = 1 Then
             EnableCaptionControls(True)
         End If
 
-        lstCaptionCollection.Items.Add(cntNewItem.Site.Name)
+        lstCaptionCollection.Items.Add(objCaption.Site.Name)
         ' Selecting the new entry raises SelectedIndexChanged, which loads the new caption
         ' into the controls with the init flag set.
         lstCaptionCollection.SelectedIndex = (lstCaptionCollection.Items.Count - 1)
@@ -266,16 +266,16 @@ Partial Public Class frmPropertyPage
 
     Private Sub cmdCaptionRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCaptionRemove.Click
         Dim intIndex As Integer
-        Dim cntRemove As CaptionItem
+        Dim objCaption As CaptionItem
 
         ' The position is saved before removal so a neighbouring caption can be selected
         ' afterwards.
         intIndex = lstCaptionCollection.SelectedIndex
         ' A reference is kept because RemoveAt drops it from Captions. It is still needed for
         ' Container.Remove.
-        cntRemove = defMyControl.Captions(lstCaptionCollection.SelectedIndex)
+        objCaption = defMyControl.Captions(lstCaptionCollection.SelectedIndex)
         defMyControl.Captions.RemoveAt(lstCaptionCollection.SelectedIndex)
-        defMyControl.Container.Remove(cntRemove)
+        defMyControl.Container.Remove(objCaption)
 
         ' The list entry at the same position is removed, which keeps the list parallel to
         ' Captions.
