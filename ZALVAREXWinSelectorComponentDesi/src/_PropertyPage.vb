@@ -489,14 +489,14 @@ Partial Public Class frmPropertyPage
 
     ''' <summary>
     ''' Removal keeps three lists in step: the control's Selections, the designer Container and the
-    ''' list box. The index is read into gIndx before anything is removed, because removing the list
-    ''' entry changes SelectedIndex.
+    ''' list box. The index is read into intIndex before anything is removed, because removing the
+    ''' list entry changes SelectedIndex.
     ''' </summary>
     Private Sub cmdSelectionRemove_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSelectionRemove.Click
-        Dim gIndx As Integer
+        Dim intIndex As Integer
         Dim SelectionTmp As SelectionItem
 
-        gIndx = lstSelectionCollection.SelectedIndex
+        intIndex = lstSelectionCollection.SelectedIndex
 
         SelectionTmp = defMyControl.Selections(lstSelectionCollection.SelectedIndex)
 
@@ -512,13 +512,13 @@ Partial Public Class frmPropertyPage
         lstSelectionCollection.Refresh()
 
         ' This clamps the index to the new last item. With three selections and index 2 removed,
-        ' Count becomes 2 and gIndx becomes 1. When the only selection is removed, gIndx becomes
-        ' -1, which clears the list selection.
-        If gIndx >= defMyControl.Selections.Count Then gIndx = defMyControl.Selections.Count - 1
+        ' Count becomes 2 and intIndex becomes 1. When the only selection is removed, intIndex
+        ' becomes -1, which clears the list selection.
+        If intIndex >= defMyControl.Selections.Count Then intIndex = defMyControl.Selections.Count - 1
 
         ' Setting SelectedIndex raises SelectedIndexChanged, which reloads the per-item controls
         ' through InitSelectionItem; at -1 that method leaves them as they are.
-        lstSelectionCollection.SelectedIndex = gIndx
+        lstSelectionCollection.SelectedIndex = intIndex
 
         If defMyControl.Selections.Count = 0 Then EnableSelectionControls(False)
 

@@ -103,19 +103,19 @@ Partial Public Class frmPropertyPage
     ''' picks only RGB; alpha comes from the matching spinner.
     ''' </summary>
     Private Sub cmdCaptionColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCaptionColor.Click
-        Dim frmColor As New ColorDialog
+        Dim objColorDialog As New ColorDialog
         Dim tmpColor As System.Drawing.Color
 
-        frmColor.AllowFullOpen = True
-        frmColor.ShowHelp = False
+        objColorDialog.AllowFullOpen = True
+        objColorDialog.ShowHelp = False
         tmpColor = cmdCaptionColor.BackColor
         ' The dialog is seeded with the button's RGB at full opacity, because alpha is edited
         ' separately.
-        frmColor.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
-        If frmColor.ShowDialog() = DialogResult.OK Then
+        objColorDialog.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
+        If objColorDialog.ShowDialog() = DialogResult.OK Then
             ' Applies the spinner's alpha to the picked RGB. Alpha 128 with a picked pure red
             ' gives ARGB (128, 255, 0, 0).
-            cmdCaptionColor.BackColor = Color.FromArgb(CInt(vscCaptionColorAlpha.Value), frmColor.Color)
+            cmdCaptionColor.BackColor = Color.FromArgb(CInt(vscCaptionColorAlpha.Value), objColorDialog.Color)
             ' The button preview is updated before this check, so it changes even while the flag
             ' is set. Only the write to the caption is skipped.
             If m_CaptionInitFlag Then Exit Sub
@@ -157,17 +157,17 @@ Partial Public Class frmPropertyPage
     End Sub
 
     Private Sub cmdCaptionBackFillStartColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCaptionBackFillStartColor.Click
-        Dim frmColor As New ColorDialog
+        Dim objColorDialog As New ColorDialog
         Dim tmpColor As System.Drawing.Color
 
-        frmColor.AllowFullOpen = True
-        frmColor.ShowHelp = False
+        objColorDialog.AllowFullOpen = True
+        objColorDialog.ShowHelp = False
         tmpColor = cmdCaptionBackFillStartColor.BackColor
-        frmColor.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
-        If frmColor.ShowDialog() = DialogResult.OK Then
+        objColorDialog.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
+        If objColorDialog.ShowDialog() = DialogResult.OK Then
             ' Same pattern as the caption colour: spinner alpha plus picked RGB, preview first,
             ' then the caption.
-            cmdCaptionBackFillStartColor.BackColor = Color.FromArgb(CInt(vscCaptionBackFillStartColorAlpha.Value), frmColor.Color)
+            cmdCaptionBackFillStartColor.BackColor = Color.FromArgb(CInt(vscCaptionBackFillStartColorAlpha.Value), objColorDialog.Color)
             If m_CaptionInitFlag Then Exit Sub
 
             defMyControl.Captions(lstCaptionCollection.SelectedIndex).BackFillStartColor = cmdCaptionBackFillStartColor.BackColor
@@ -189,15 +189,15 @@ Partial Public Class frmPropertyPage
     End Sub
 
     Private Sub cmdCaptionBackFillEndColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCaptionBackFillEndColor.Click
-        Dim frmColor As New ColorDialog
+        Dim objColorDialog As New ColorDialog
         Dim tmpColor As System.Drawing.Color
 
-        frmColor.AllowFullOpen = True
-        frmColor.ShowHelp = False
+        objColorDialog.AllowFullOpen = True
+        objColorDialog.ShowHelp = False
         tmpColor = cmdCaptionBackFillEndColor.BackColor
-        frmColor.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
-        If frmColor.ShowDialog() = DialogResult.OK Then
-            cmdCaptionBackFillEndColor.BackColor = Color.FromArgb(CInt(vscCaptionBackFillEndColorAlpha.Value), frmColor.Color)
+        objColorDialog.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
+        If objColorDialog.ShowDialog() = DialogResult.OK Then
+            cmdCaptionBackFillEndColor.BackColor = Color.FromArgb(CInt(vscCaptionBackFillEndColorAlpha.Value), objColorDialog.Color)
             If m_CaptionInitFlag Then Exit Sub
 
             defMyControl.Captions(lstCaptionCollection.SelectedIndex).BackFillEndColor = cmdCaptionBackFillEndColor.BackColor
@@ -234,15 +234,15 @@ Partial Public Class frmPropertyPage
     End Sub
 
     Private Sub cmdCaptionBorderColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCaptionBorderColor.Click
-        Dim frmColor As New ColorDialog
+        Dim objColorDialog As New ColorDialog
         Dim tmpColor As System.Drawing.Color
 
-        frmColor.AllowFullOpen = True
-        frmColor.ShowHelp = False
+        objColorDialog.AllowFullOpen = True
+        objColorDialog.ShowHelp = False
         tmpColor = cmdCaptionBorderColor.BackColor
-        frmColor.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
-        If frmColor.ShowDialog() = DialogResult.OK Then
-            cmdCaptionBorderColor.BackColor = Color.FromArgb(CInt(vscCaptionBorderColorAlpha.Value), frmColor.Color)
+        objColorDialog.Color = Color.FromArgb(255, tmpColor.R, tmpColor.G, tmpColor.B)
+        If objColorDialog.ShowDialog() = DialogResult.OK Then
+            cmdCaptionBorderColor.BackColor = Color.FromArgb(CInt(vscCaptionBorderColorAlpha.Value), objColorDialog.Color)
             If m_CaptionInitFlag Then Exit Sub
 
             defMyControl.Captions(lstCaptionCollection.SelectedIndex).BorderColor = cmdCaptionBorderColor.BackColor
