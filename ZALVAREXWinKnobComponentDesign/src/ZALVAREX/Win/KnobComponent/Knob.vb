@@ -39,12 +39,12 @@ Namespace Global.ZALVAREX.Win.KnobComponent
         Private m_InLineStyle As Integer = 2
         Private m_InLineWidth As Integer = 0
         Private m_GraphicSmooth As Integer = 2
-        Private m_Effect As Integer = 0
+        Private m_Effect As Integer = EffectType.Normal
         Private m_StartAngle As Double = 0
-        Private m_Direction As Integer = 0
+        Private m_Direction As Integer = DirectionType.Clockwise
         Private m_OriginX As Double = 0.5
         Private m_OriginY As Double = 0.5
-        Private m_MouseControl As Integer = 1
+        Private m_MouseControl As Integer = MouseControlType.Relative
         Private m_SnapEnabled As Boolean = False
         Private m_SnapValue As Double = 1
         Private m_KnobShape As Integer = 6
@@ -991,7 +991,7 @@ Namespace Global.ZALVAREX.Win.KnobComponent
             DrawMark(g)
             DrawRotor(g)
             DrawDigital(g)
-            If m_Effect = 1 Then DrawGlassEffect(g, m_InnerPath)
+            If m_Effect = EffectType.Glass Then DrawGlassEffect(g, m_InnerPath)
             g.Clip = old
         End Sub
 
@@ -1040,7 +1040,7 @@ Namespace Global.ZALVAREX.Win.KnobComponent
         ''' <summary>The angle the mark points to for a value: StartAngle, turned by (v - Min) / ValuePerTurn turns.</summary>
         Private Function ValueAngle(ByVal v As Double) As Single
             Dim turn As Double = (v - m_Min) / m_ValuePerTurn * 360
-            Return CSng(m_StartAngle + If(m_Direction = 1, -turn, turn))
+            Return CSng(m_StartAngle + If(m_Direction = DirectionType.Counterclockwise, -turn, turn))
         End Function
 
         ''' <summary>Turns a path drawn pointing up about (0, 0) to an angle and moves it to c.</summary>
@@ -1193,7 +1193,7 @@ Namespace Global.ZALVAREX.Win.KnobComponent
         Private Sub DrawTic(ByVal g As Graphics, ByVal t As Design.TicItem)
             Dim c As PointF = Center
             Dim full As Single = BaseRadius
-            Dim sign As Integer = If(m_Direction = 1, -1, 1)
+            Dim sign As Integer = If(m_Direction = DirectionType.Counterclockwise, -1, 1)
             Dim last As Integer = If(t.SpanAngle >= 360, t.Num - 1, t.Num)
             For i As Integer = 0 To last
                 Dim f As Double = i / t.Num
@@ -1262,7 +1262,7 @@ Namespace Global.ZALVAREX.Win.KnobComponent
 
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             MyBase.OnMouseDown(e)
-            If m_MouseControl <> 1 OrElse e.Button <> MouseButtons.Left Then Exit Sub
+            If m_MouseControl <> MouseControlType.Relative OrElse e.Button <> MouseButtons.Left Then Exit Sub
             m_Dragging = True
             m_DragAngle = PointAngle(e.X, e.Y)
             m_DragValue = m_Value
@@ -1281,7 +1281,7 @@ Namespace Global.ZALVAREX.Win.KnobComponent
             If d > 180 Then d -= 360
             If d < -180 Then d += 360
             m_DragAngle = a
-            If m_Direction = 1 Then d = -d
+            If m_Direction = DirectionType.Counterclockwise Then d = -d
             m_DragValue = Math.Min(Math.Max(m_DragValue + d / 360 * m_ValuePerTurn, m_Min), m_Max)
             Dim v As Double = m_DragValue
             If m_SnapEnabled Then v = Math.Min(Math.Max(Math.Round(v / m_SnapValue) * m_SnapValue, m_Min), m_Max)
