@@ -83,19 +83,19 @@ Partial Public Class frmPropertyPage
 
     Private Sub vscAnnularStartAngle_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscAnnularStartAngle.ValueChanged
         If m_AnnularInitFlag Then Exit Sub
-        defMyControl.Annulars(lstAnnularCollection.SelectedIndex).StartAngle = Convert.ToDouble(vscAnnularStartAngle.Value)
+        defMyControl.Annulars(lstAnnularCollection.SelectedIndex).StartAngle = vscAnnularStartAngle.Value
         defMyControl.cstRedraw()
     End Sub
 
     Private Sub vscAnnularSpanAngle_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscAnnularSpanAngle.ValueChanged
         If m_AnnularInitFlag Then Exit Sub
-        defMyControl.Annulars(lstAnnularCollection.SelectedIndex).SpanAngle = Convert.ToDouble(vscAnnularSpanAngle.Value)
+        defMyControl.Annulars(lstAnnularCollection.SelectedIndex).SpanAngle = vscAnnularSpanAngle.Value
         defMyControl.cstRedraw()
     End Sub
 
     Private Sub vscAnnularRadius_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscAnnularRadius.ValueChanged
         If m_AnnularInitFlag Then Exit Sub
-        defMyControl.Annulars(lstAnnularCollection.SelectedIndex).Radius = Convert.ToDouble(vscAnnularRadius.Value)
+        defMyControl.Annulars(lstAnnularCollection.SelectedIndex).Radius = vscAnnularRadius.Value
         defMyControl.cstRedraw()
     End Sub
 

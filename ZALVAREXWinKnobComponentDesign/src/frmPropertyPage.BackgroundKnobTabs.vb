@@ -221,7 +221,7 @@ Partial Public Class frmPropertyPage
     End Sub
 
     Private Sub vscStartAngle_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscStartAngle.ValueChanged
-        If Not m_KnobInitFlag Then defMyControl.StartAngle = Convert.ToDouble(vscStartAngle.Value)
+        If Not m_KnobInitFlag Then defMyControl.StartAngle = vscStartAngle.Value
     End Sub
 
     Private Sub cmbDirection_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDirection.SelectedIndexChanged
@@ -229,11 +229,11 @@ Partial Public Class frmPropertyPage
     End Sub
 
     Private Sub vscOriginX_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscOriginX.ValueChanged
-        If Not m_KnobInitFlag Then defMyControl.OriginX = Convert.ToDouble(vscOriginX.Value)
+        If Not m_KnobInitFlag Then defMyControl.OriginX = vscOriginX.Value
     End Sub
 
     Private Sub vscOriginY_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscOriginY.ValueChanged
-        If Not m_KnobInitFlag Then defMyControl.OriginY = Convert.ToDouble(vscOriginY.Value)
+        If Not m_KnobInitFlag Then defMyControl.OriginY = vscOriginY.Value
     End Sub
 
     Private Sub cmbMouseControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbMouseControl.SelectedIndexChanged
@@ -383,11 +383,11 @@ Partial Public Class frmPropertyPage
     End Sub
 
     Private Sub vscDigitalX_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscDigitalX.ValueChanged
-        If Not m_KnobInitFlag Then defMyControl.DigitalX = Convert.ToDouble(vscDigitalX.Value)
+        If Not m_KnobInitFlag Then defMyControl.DigitalX = vscDigitalX.Value
     End Sub
 
     Private Sub vscDigitalY_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscDigitalY.ValueChanged
-        If Not m_KnobInitFlag Then defMyControl.DigitalY = Convert.ToDouble(vscDigitalY.Value)
+        If Not m_KnobInitFlag Then defMyControl.DigitalY = vscDigitalY.Value
     End Sub
 
     Private Sub cmdDigitalColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDigitalColor.Click

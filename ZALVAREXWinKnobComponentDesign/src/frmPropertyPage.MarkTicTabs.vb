@@ -32,7 +32,7 @@ Partial Public Class frmPropertyPage
     End Sub
 
     Private Sub vscMarkRadius_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscMarkRadius.ValueChanged
-        If Not m_MarkInitFlag Then defMyControl.MarkRadius = Convert.ToDouble(vscMarkRadius.Value)
+        If Not m_MarkInitFlag Then defMyControl.MarkRadius = vscMarkRadius.Value
     End Sub
 
     Private Sub vscMarkWidth_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscMarkWidth.ValueChanged
@@ -232,13 +232,13 @@ Partial Public Class frmPropertyPage
 
     Private Sub vscTicStartAngle_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscTicStartAngle.ValueChanged
         If m_TicInitFlag Then Exit Sub
-        defMyControl.Tics(lstTicCollection.SelectedIndex).StartAngle = Convert.ToDouble(vscTicStartAngle.Value)
+        defMyControl.Tics(lstTicCollection.SelectedIndex).StartAngle = vscTicStartAngle.Value
         defMyControl.cstRedraw()
     End Sub
 
     Private Sub vscTicSpanAngle_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscTicSpanAngle.ValueChanged
         If m_TicInitFlag Then Exit Sub
-        defMyControl.Tics(lstTicCollection.SelectedIndex).SpanAngle = Convert.ToDouble(vscTicSpanAngle.Value)
+        defMyControl.Tics(lstTicCollection.SelectedIndex).SpanAngle = vscTicSpanAngle.Value
         defMyControl.cstRedraw()
     End Sub
 
@@ -272,7 +272,7 @@ Partial Public Class frmPropertyPage
 
     Private Sub vscTicLineRadius_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscTicLineRadius.ValueChanged
         If m_TicInitFlag Then Exit Sub
-        defMyControl.Tics(lstTicCollection.SelectedIndex).Radius = Convert.ToDouble(vscTicLineRadius.Value)
+        defMyControl.Tics(lstTicCollection.SelectedIndex).Radius = vscTicLineRadius.Value
         defMyControl.cstRedraw()
     End Sub
 
@@ -332,7 +332,7 @@ Partial Public Class frmPropertyPage
 
     Private Sub vscTicNumberRadius_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscTicNumberRadius.ValueChanged
         If m_TicInitFlag Then Exit Sub
-        defMyControl.Tics(lstTicCollection.SelectedIndex).NumberRadius = Convert.ToDouble(vscTicNumberRadius.Value)
+        defMyControl.Tics(lstTicCollection.SelectedIndex).NumberRadius = vscTicNumberRadius.Value
         defMyControl.cstRedraw()
     End Sub
 
