@@ -47,12 +47,12 @@ Namespace Global.ZALVAREX.Win.OdometerComponent
         Private m_AutoRedraw As Boolean = True
         Private m_BackFillStartColor As Color = Color.Gray
         Private m_BackFillEndColor As Color = Color.Black
-        Private m_BackGradientMode As LinearGradientMode = 2
+        Private m_BackGradientMode As LinearGradientMode = LinearGradientMode.Vertical
         Private m_BackPicture As Image = Nothing
         Private m_BorderColor As Color = SystemColors.Control
         Private m_BorderLight As Color = Color.White
         Private m_BorderShadow As Color = SystemColors.ControlDark
-        Private m_BorderGradientMode As LinearGradientMode = 4
+        Private m_BorderGradientMode As LinearGradientMode = LinearGradientMode.ForwardDiagonal
         Private m_BorderMode As OdometerBorderMode = 2
         Private m_BorderShape As Integer = 0
         Private m_BorderWidth As Integer = 0
@@ -82,7 +82,7 @@ Namespace Global.ZALVAREX.Win.OdometerComponent
         Private m_WheelShape As WheelShape = 0
         Private m_WheelFillStartColor As Color = Color.White
         Private m_WheelFillEndColor As Color = Color.Gray
-        Private m_WheelGradientMode As LinearGradientMode = 2
+        Private m_WheelGradientMode As LinearGradientMode = LinearGradientMode.Vertical
         Private m_WheelPicture As Image = Nothing
         Private m_WheelPictureTransparent As Boolean = False
         Private m_WheelPictureTransColor As Color = Color.Blue
@@ -788,7 +788,7 @@ Namespace Global.ZALVAREX.Win.OdometerComponent
                 DrawPicture(g, m_ResetPicture, rc, True, m_ResetPictureTransparent, m_ResetPictureTransColor)
             Else
                 Using path As Drawing2D.GraphicsPath = GetShapePath(2, rc)
-                    DrawGradientPath(g, path, rc, ControlPaint.Light(m_ResetColor), m_ResetColor, 2)
+                    DrawGradientPath(g, path, rc, ControlPaint.Light(m_ResetColor), m_ResetColor, LinearGradientMode.Vertical)
                     If m_WheelBorderWidth > 0 Then
                         Using pen As New Pen(m_WheelBorderColor, m_WheelBorderWidth)
                             g.DrawPath(pen, path)
