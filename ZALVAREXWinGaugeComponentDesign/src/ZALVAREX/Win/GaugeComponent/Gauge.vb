@@ -424,11 +424,11 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
         End Function
 
         Private Function PanelLength(ByVal p As PanelItem) As Single
-            Return If(p.Orientation = 1, ClientSize.Height, ClientSize.Width)
+            Return If(p.Orientation = OrientationType.OrientationType_Vertical, ClientSize.Height, ClientSize.Width)
         End Function
 
         Private Function PanelWidth(ByVal p As PanelItem) As Single
-            Return If(p.Orientation = 1, ClientSize.Width, ClientSize.Height)
+            Return If(p.Orientation = OrientationType.OrientationType_Vertical, ClientSize.Width, ClientSize.Height)
         End Function
 
         ''' <summary>
@@ -452,7 +452,7 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
         ''' two axes change places.
         ''' </summary>
         Private Shared Sub ToPanel(ByVal p As PanelItem, ByVal path As Drawing2D.GraphicsPath)
-            If path IsNot Nothing AndAlso p.Orientation = 1 Then
+            If path IsNot Nothing AndAlso p.Orientation = OrientationType.OrientationType_Vertical Then
                 Using m As New Drawing2D.Matrix(0, 1, 1, 0, 0, 0)
                     path.Transform(m)
                 End Using
@@ -460,7 +460,7 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
         End Sub
 
         Private Function ToPoint(ByVal p As PanelItem, ByVal Along As Single, ByVal Across As Single) As PointF
-            Return If(p.Orientation = 1, New PointF(Across, Along), New PointF(Along, Across))
+            Return If(p.Orientation = OrientationType.OrientationType_Vertical, New PointF(Across, Along), New PointF(Along, Across))
         End Function
 
         ''' <summary>
@@ -633,7 +633,7 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
                 Case 1
                     at = New PointF(CSng(pi.DigitalX * ClientSize.Width), CSng(pi.DigitalY * ClientSize.Height))
                 Case 2
-                    at = ToPoint(p, ValueToPosition(p, value), CSng(If(p.Orientation = 1, pi.DigitalX, pi.DigitalY) * PanelWidth(p)))
+                    at = ToPoint(p, ValueToPosition(p, value), CSng(If(p.Orientation = OrientationType.OrientationType_Vertical, pi.DigitalX, pi.DigitalY) * PanelWidth(p)))
                 Case Else
                     Exit Sub
             End Select
@@ -671,7 +671,7 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
             If p Is Nothing OrElse p.Max = p.Min Then Exit Sub
             Dim perUnit As Double = (ValueToPosition(p, p.Max) - ValueToPosition(p, p.Min)) / (p.Max - p.Min)
             If perUnit = 0 Then Exit Sub
-            Dim moved As Integer = If(p.Orientation = 1, e.Y - m_DragStart.Y, e.X - m_DragStart.X)
+            Dim moved As Integer = If(p.Orientation = OrientationType.OrientationType_Vertical, e.Y - m_DragStart.Y, e.X - m_DragStart.X)
             Dim wanted As Double = Clamp(p, m_DragValue + moved / perUnit)
             Dim before As Double = If(pi.DataType = 0, pi.Value, pi.StopValue)
             If wanted = before Then Exit Sub
