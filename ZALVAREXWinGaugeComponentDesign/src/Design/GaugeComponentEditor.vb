@@ -10,16 +10,15 @@ Public Class GaugeComponentEditor
         If baseControl Is Nothing Then
             Throw New ArgumentException("Component must be a Gauge object", "component")
         End If
-        Dim DesignServices As System.IServiceProvider = baseControl.Site
         Dim changeService As IComponentChangeService = Nothing
         Dim txn As DesignerTransaction = Nothing
         Dim componentChanged As Boolean = False
 
         Try
-            If DesignServices IsNot Nothing Then
-                Dim designerHost As IDesignerHost = CType(DesignServices.GetService(GetType(IDesignerHost)), IDesignerHost)
+            If baseControl.Site IsNot Nothing Then
+                Dim designerHost As IDesignerHost = CType(baseControl.Site.GetService(GetType(IDesignerHost)), IDesignerHost)
                 txn = designerHost.CreateTransaction("ShowPropertyPage")
-                changeService = CType(DesignServices.GetService(GetType(IComponentChangeService)), IComponentChangeService)
+                changeService = CType(baseControl.Site.GetService(GetType(IComponentChangeService)), IComponentChangeService)
                 If changeService IsNot Nothing Then
                     Try
                         For Each c As Object In Parts(baseControl)
