@@ -18,10 +18,10 @@ namespace ZALVAREX.Win.NumberLedComponent
         /// </summary>
         private void DrawPlusMinus(Graphics g)
         {
-            const double k_HolderRatio = 3, k_MinRatio = 23;
+            const double k_BarRatio = 3, k_InsetRatio = 23;
             // With a 69 px cell, each bar is 23 px long and the inset is 3 px.
-            int nLen = (int)Math.Round(mi_Leds[0].rc.Height / k_HolderRatio);
-            int nOffset = (int)Math.Round(mi_Leds[0].rc.Height / k_MinRatio);
+            int nLen = (int)Math.Round(mi_Leds[0].rc.Height / k_BarRatio);
+            int nOffset = (int)Math.Round(mi_Leds[0].rc.Height / k_InsetRatio);
             Rectangle rc1 = default(Rectangle);
             Rectangle rc2 = default(Rectangle);
             rc1.Height = nLen;
