@@ -485,12 +485,12 @@ Public Class Annunciator
                     g.Clip = old
                 End If
                 If .TextVisible AndAlso (mi_BlinkOn OrElse (m_BlinkMode <> 3 And m_BlinkMode <> 4)) Then
-                    Draw3DText(g, .Text, .TextFont, New RectangleF(CSng(.TextX * Width), CSng(.TextY * Height), 0, 0), .TextColor, 4, 0, 0, Color.Empty)
+                    Draw3DText(g, .Text, .TextFont, New RectangleF(CSng(.TextX * Width), CSng(.TextY * Height), 0, 0), .TextColor, CaptionAlign.Center, 0, 0, Color.Empty)
                 End If
             End With
         End If
         If m_DigitalVisible Then
-            Draw3DText(g, Format(m_Value, m_DigitalFormat), m_DigitalFont, New RectangleF(CSng(m_DigitalX * Width), CSng(m_DigitalY * Height), 0, 0), m_DigitalColor, 4, 0, 0, Color.Empty)
+            Draw3DText(g, Format(m_Value, m_DigitalFormat), m_DigitalFont, New RectangleF(CSng(m_DigitalX * Width), CSng(m_DigitalY * Height), 0, 0), m_DigitalColor, CaptionAlign.Center, 0, 0, Color.Empty)
         End If
         PrintCaptions(g, m_Captions)
         If m_Effect = 1 Then DrawGlassEffect(g, mi_FacePath)
