@@ -983,11 +983,11 @@ Public Class Slider
     End Function
 
     Private Function GetLength(ByVal r As RectangleF) As Single
-        Return If(m_Orientation = 1, r.Height, r.Width)
+        Return If(m_Orientation = OrientationType.Vertical, r.Height, r.Width)
     End Function
 
     Private Function GetBreadth(ByVal r As RectangleF) As Single
-        Return If(m_Orientation = 1, r.Width, r.Height)
+        Return If(m_Orientation = OrientationType.Vertical, r.Width, r.Height)
     End Function
 
     ''' <summary>
@@ -995,7 +995,7 @@ Public Class Slider
     ''' side) onto the control, as Orientation and Direction say.
     ''' </summary>
     Private Function GetMatrix(ByVal r As RectangleF) As Matrix
-        If m_Orientation = 1 Then
+        If m_Orientation = OrientationType.Vertical Then
             If m_Direction = 1 Then Return New Matrix(0, -1, -1, 0, r.Right, r.Bottom)
             Return New Matrix(0, 1, -1, 0, r.Right, r.Top)
         End If
@@ -1204,7 +1204,7 @@ Public Class Slider
             Dim r As RectangleF = GetInnerRect()
             Using m As Matrix = GetMatrix(r)
                 Dim knob As PointF = ToControl(m, ValueToAlong(m_Value, r), 0)
-                If m_Orientation = 1 Then center.Y = knob.Y Else center.X = knob.X
+                If m_Orientation = OrientationType.Vertical Then center.Y = knob.Y Else center.X = knob.X
             End Using
         End If
         DrawCenteredText(g, Format(m_Value, m_DigitalFormat), m_DigitalFont, m_DigitalColor, center)
