@@ -8,13 +8,13 @@ Public Class ctlSelectorDemo
 
     End Sub
 
-    Private Sub Selector2_cstHandChanged() Handles Selector2.cstValueChanged
+    Private Sub Selector2_cstValueChanged() Handles Selector2.cstValueChanged
 
         lblValue.Text = Selector2.Value
 
     End Sub
 
-    Private Sub Selector6_cstHandChanged() Handles Selector6.cstValueChanged
+    Private Sub Selector6_cstValueChanged() Handles Selector6.cstValueChanged
         With Selector6
             ' Values 0 to 9 match the ten items and picSelectorItem0 to 9; any other value leaves
             ' the picture unchanged.

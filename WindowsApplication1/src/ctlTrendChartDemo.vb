@@ -233,7 +233,7 @@ Public Class ctlTrendChartDemo
         InitializeTrend()
     End Sub
 
-    Private Sub ctlTrendDemo_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub ctlTrendChartDemo_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         ' Stops ticks from reaching Trend1 after disposal.
         Timer1.Enabled = False
     End Sub

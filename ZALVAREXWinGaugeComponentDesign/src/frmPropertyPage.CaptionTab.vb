@@ -535,7 +535,7 @@ Partial Public Class frmPropertyPage
     ''' Edits have already been applied to the gauge as they were made, so closing here leaves
     ''' them in place. Only AutoRedraw is put back.
     ''' </summary>
-    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         If Not m_SaveAutoRedraw Then
             defMyControl.AutoRedraw = m_SaveAutoRedraw
         End If

@@ -644,7 +644,7 @@ Partial Public Class frmPropertyPage
     End Sub
 
     '''<summary>This is the method that gets called when the user clicks the OK button.</summary>
-    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
 
         ' AutoRedraw is restored only when the page switched it on. If it was already True,
         ' nothing was changed.

@@ -273,7 +273,7 @@ Partial Public Class frmPropertyPage
     ''' Edits were already applied by the handlers, so closing commits nothing extra beyond
     ''' restoring AutoRedraw.
     ''' </summary>
-    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         If m_SaveAutoRedraw = False Then
             defMyControl.AutoRedraw = m_SaveAutoRedraw
         End If

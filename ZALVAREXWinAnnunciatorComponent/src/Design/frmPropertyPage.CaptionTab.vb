@@ -279,7 +279,7 @@ Partial Public Class frmPropertyPage
             defMyControl.cstRedraw()
         End If
     End Sub
-    Private Sub cmdClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+    Private Sub cmdOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         ' AutoRedraw is written back only when the saved value was False; when it was True nothing
         ' is assigned.
         If Not m_SaveAutoRedraw Then defMyControl.AutoRedraw = m_SaveAutoRedraw

@@ -299,7 +299,7 @@ Partial Public Class frmPropertyPage
 #End Region
 
 
-    Private Sub cmdClose_Click(ByVal sender As Object, _
+    Private Sub cmdOK_Click(ByVal sender As Object, _
                                ByVal e As System.EventArgs) _
                                Handles cmdOK.Click
         ' Only a saved False is written back. When it was True, the control keeps whatever

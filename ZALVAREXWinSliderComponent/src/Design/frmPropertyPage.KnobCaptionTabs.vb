@@ -817,7 +817,7 @@ Partial Public Class frmPropertyPage
     ''' This handler is wired to the OK button. AutoRedraw is written only when the saved value was
     ''' False. When the saved value was True, AutoRedraw is left as it stands.
     ''' </summary>
-    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         If m_SaveAutoRedraw = False Then
             defMyControl.AutoRedraw = m_SaveAutoRedraw
         End If

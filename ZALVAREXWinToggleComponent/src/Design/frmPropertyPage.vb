@@ -433,7 +433,7 @@ Partial Public Class frmPropertyPage
     ''' <summary>
     ''' Edits were already applied as they were made, so OK only restores AutoRedraw and closes.
     ''' </summary>
-    Private Sub cmdClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+    Private Sub cmdOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         ' AutoRedraw is written back only when it was off on entry. If it was on, it was never
         ' changed.
         If m_SaveAutoRedraw = False Then defMyControl.AutoRedraw = m_SaveAutoRedraw
