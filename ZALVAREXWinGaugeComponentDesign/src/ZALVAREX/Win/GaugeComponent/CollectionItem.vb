@@ -278,6 +278,7 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
         Private m_DigitalColor As Color = Color.Black
         Private m_DigitalFormat As String = "##0.0"
         Private m_DigitalFont As Font = New Font("Arial", 9, FontStyle.Regular)
+        Private m_OwnDigitalFont As Font = m_DigitalFont
 
         ''' <summary>
         ''' PanelID is stored as given, with no check against any panel list.
@@ -307,6 +308,10 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
                 If Not Me.m_Picture Is Nothing Then
                     Me.m_Picture.Dispose()
                     Me.m_Picture = Nothing
+                End If
+                If Not Me.m_OwnDigitalFont Is Nothing Then
+                    Me.m_OwnDigitalFont.Dispose()
+                    Me.m_OwnDigitalFont = Nothing
                 End If
                 If Not (Components Is Nothing) Then
                     Components.Dispose()
@@ -777,6 +782,7 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
         Private m_NumberFormat As String = "##0"
         Private m_NumberPosition As Double = 0.5
         Private m_NumberFont As Font = New Font("Arial", 10, FontStyle.Regular)
+        Private m_OwnNumberFont As Font = m_NumberFont
         Private m_FillStartColor As Color = Color.Black
         Private m_FillEndColor As Color = Color.LightGray
         Private m_GradientMode As Integer = 6
@@ -798,6 +804,10 @@ Namespace Global.ZALVAREX.Win.GaugeComponent
         End Sub
         Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
             If Disposing Then
+                If Not m_OwnNumberFont Is Nothing Then
+                    m_OwnNumberFont.Dispose()
+                    m_OwnNumberFont = Nothing
+                End If
                 If Not (components Is Nothing) Then
                     components.Dispose()
                 End If
