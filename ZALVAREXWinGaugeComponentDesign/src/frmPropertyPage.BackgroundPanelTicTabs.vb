@@ -169,11 +169,21 @@ Partial Public Class frmPropertyPage
                 ' Image.FromFile keeps the file locked until the image is disposed. It throws
                 ' OutOfMemoryException for a file that is not a readable image, which the "All
                 ' files" filter lets through.
-                cmdBackPicture.Image = System.Drawing.Image.FromFile(dlg.FileName)
+                Dim newImage As System.Drawing.Image
+                Try
+                    newImage = System.Drawing.Image.FromFile(dlg.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
+                Dim oldImage As System.Drawing.Image = cmdBackPicture.Image
+                cmdBackPicture.Image = newImage
                 If Not m_BackgroundInitFlag Then
                     ' The button's Image is what the gauge receives, so the button works as
                     ' the store for the chosen picture.
                     defMyControl.BackPicture = cmdBackPicture.Image
+                End If
+                If oldImage IsNot Nothing Then
+                    oldImage.Dispose()
                 End If
             End If
         End If
