@@ -484,7 +484,18 @@ Partial Public Class frmPropertyPage
             ' An empty file name is ignored, leaving the current picture in place.
             If Not NewDialog.FileName = "" Then
                 ' Image.FromFile keeps the file open for as long as the image lives.
-                cmdPointerPicture.Image = Image.FromFile(NewDialog.FileName)
+                Dim NewImage As Image
+                Try
+                    NewImage = Image.FromFile(NewDialog.FileName)
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Exit Sub
+                End Try
+                ' The previous image is shared with the pointer, and it is replaced on both below.
+                If Not cmdPointerPicture.Image Is Nothing Then
+                    cmdPointerPicture.Image.Dispose()
+                End If
+                cmdPointerPicture.Image = NewImage
                 If Not m_PointerInitFlag Then
                     ' The pointer takes the same Image object the button shows.
                     defMyControl.Pointers(lstPointerCollection.SelectedIndex).Picture = cmdPointerPicture.Image
