@@ -139,9 +139,13 @@ Partial Public Class frmPropertyPage
                 ' Image.FromFile keeps the file locked until the image is disposed. The same Image
                 ' object is handed to the control, so the button and the control share one
                 ' instance.
+                Dim pOldImage As Image = cmdBackPicture.Image
                 cmdBackPicture.Image = Image.FromFile(pDlg.FileName)
                 If m_BackgroundInitFlag = False Then
                     defMyControl.BackPicture = cmdBackPicture.Image
+                End If
+                If pOldImage IsNot Nothing Then
+                    pOldImage.Dispose()
                 End If
             End If
         End If
