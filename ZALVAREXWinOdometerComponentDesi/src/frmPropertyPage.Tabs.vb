@@ -131,7 +131,11 @@ Partial Public Class frmPropertyPage
             If dlg.FileName <> "" Then
                 ' Image.FromFile keeps the file open until the image is disposed, and it
                 ' throws on a file it cannot read as an image.
-                cmdBackPicture.Image = Bitmap.FromFile(dlg.FileName)
+                Try
+                    cmdBackPicture.Image = Bitmap.FromFile(dlg.FileName)
+                Catch ex As OutOfMemoryException
+                    Return
+                End Try
                 If m_BackgroundInitFlag = False Then
                     ' The control gets the same Image object as the button preview, not a
                     ' copy.
