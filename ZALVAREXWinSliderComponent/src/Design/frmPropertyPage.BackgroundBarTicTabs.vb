@@ -149,8 +149,12 @@ Namespace Design
                 If (dlgFileOpen.FileName <> "") Then
                     ' Image.FromFile keeps the file open until the image is disposed. A file it
                     ' cannot decode, which the All files filter allows, raises
-                    ' OutOfMemoryException out of this handler.
-                    cmdBackPicture.Image = System.Drawing.Image.FromFile(dlgFileOpen.FileName)
+                    ' OutOfMemoryException, and the current picture is then kept.
+                    Try
+                        cmdBackPicture.Image = System.Drawing.Image.FromFile(dlgFileOpen.FileName)
+                    Catch ex As OutOfMemoryException
+                        Exit Sub
+                    End Try
 
                     If Not (m_BackgroundInitFlag) Then
                         ' The same Image object is shared by the button and the control.
