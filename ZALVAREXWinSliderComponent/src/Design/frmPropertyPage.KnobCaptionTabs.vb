@@ -352,7 +352,11 @@ Partial Public Class frmPropertyPage
             ' Image.FromFile keeps the file open until the image is disposed. The same Image
             ' instance is then handed to the control, so the button and the control share one
             ' object.
-            Me.cmdKnobPicture.Image = System.Drawing.Image.FromFile(objOFD.FileName)
+            Try
+                Me.cmdKnobPicture.Image = System.Drawing.Image.FromFile(objOFD.FileName)
+            Catch ex As OutOfMemoryException
+                Exit Sub
+            End Try
             If (m_KnobInitFlag = True) Then Exit Sub
             defMyControl.KnobPicture = Me.cmdKnobPicture.Image
         End If
