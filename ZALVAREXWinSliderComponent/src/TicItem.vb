@@ -179,10 +179,9 @@ Imports System.Windows.Forms
             If m_MajorTicNum = Value Then
                 Exit Property
             End If
-            ' The limit is checked against Num as it stands now, so set Num first. With Num =
-            ' 10, a value of 12 is dropped until Num is raised above 12. Lowering Num later
-            ' does not recheck this value.
-            If Value <= 1 Or Value >= m_Num Then
+            ' The limit is checked against the largest Num allowed, so Num and MajorTicNum may
+            ' be set in either order. Changing Num later does not recheck this value.
+            If Value <= 1 Or Value >= 1000 Then
                 Exit Property
             End If
             m_MajorTicNum = Value
