@@ -83,11 +83,13 @@ Public Class IndicatorComponentEditor
             End If
 
             Try
-                Dim frmPage As New frmPropertyPage(objComponent)
+                Using frmPage As New frmPropertyPage(objComponent)
 
                 If (frmPage.ShowDialog(owner) = DialogResult.OK) Then
                     bResult = True
                 End If
+
+                End Using
 
             Finally
                 ' Changed is raised only after OK. The counts are read again here, so items added
