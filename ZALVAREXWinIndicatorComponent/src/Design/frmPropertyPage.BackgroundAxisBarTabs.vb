@@ -126,7 +126,14 @@ Partial Public Class frmPropertyPage
         If (aOpenFileDialog.ShowDialog = DialogResult.OK) AndAlso (aOpenFileDialog.FileName <> "") Then
             ' Image.FromFile keeps the file open until the image is disposed, and throws for a
             ' file GDI+ cannot read, which the "All files" filter allows.
-            cmdBackPicture.Image = Image.FromFile(aOpenFileDialog.FileName)
+            Dim aImage As Image
+            Try
+                aImage = Image.FromFile(aOpenFileDialog.FileName)
+            Catch ex As OutOfMemoryException
+                Exit Sub
+            End Try
+            If cmdBackPicture.Image IsNot Nothing Then cmdBackPicture.Image.Dispose()
+            cmdBackPicture.Image = aImage
             If m_BackgroundInitFlag = False Then
                 ' The button and the component are given the same Image object.
                 defMyControl.BackPicture = cmdBackPicture.Image
@@ -872,6 +879,7 @@ Partial Public Class frmPropertyPage
             ' Picking a fill colour drops the bar picture, on the button and on the bar; this runs
             ' whether or not m_BarInitFlag is set.
             If cmdBarPicture.Image IsNot Nothing Then
+                cmdBarPicture.Image.Dispose()
                 cmdBarPicture.Image = Nothing
                 defMyControl.Bars.Item(lstBarCollection.SelectedIndex).Picture = Nothing
             End If
