@@ -108,7 +108,7 @@ Public Class CaptionItem
         End Set
     End Property
 
-    <DefaultValue(0)> _
+    <DefaultValue(4)> _
     Public Property AlignMode() As Integer
         Get
             Return m_AlignMode
