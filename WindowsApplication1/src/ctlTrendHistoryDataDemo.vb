@@ -93,15 +93,21 @@ Public Class ctlTrendHistoryDataDemo
         End If
 
         With Trend5
-            ' Old points are cleared first so that loaded history is not merged with live data.
+            ' The live feed is stopped and old points are cleared first so that loaded history is
+            ' not merged with live data.
+            Timer5.Enabled = False
+            btnPause.Text = "Run the realtime demo"
             .cstClearAll()
 
             Me.Cursor = Cursors.WaitCursor
-            Call LoadDataFromDatabase(FileName)
-            ' The display is reset because LoadDataFromTable changed XMin and XMax.
-            .cstSetXDisplay(.XMin, .XMax)
-            .cstRedrawDynamic()
-            Me.Cursor = Cursors.Default
+            Try
+                Call LoadDataFromDatabase(FileName)
+                ' The display is reset because LoadDataFromTable changed XMin and XMax.
+                .cstSetXDisplay(.XMin, .XMax)
+                .cstRedrawDynamic()
+            Finally
+                Me.Cursor = Cursors.Default
+            End Try
         End With
     End Sub
     Private Sub LoadDataFromDatabase(ByVal strFileName As String)
@@ -114,10 +120,13 @@ Public Class ctlTrendHistoryDataDemo
         cn.ConnectionString = strCn
         cn.Open()
 
-        For i = 0 To Trend5.Vars.Count - 1
-            Call LoadDataFromTable(i, cn)
-        Next
-        cn.Close()
+        Try
+            For i = 0 To Trend5.Vars.Count - 1
+                Call LoadDataFromTable(i, cn)
+            Next
+        Finally
+            cn.Close()
+        End Try
         cn = Nothing
     End Sub
     Private Sub LoadDataFromTable(ByVal VarID As Integer, ByVal conn As OleDbConnection)
