@@ -42,7 +42,7 @@ Public Class ctlTrendLogDemo
         dataP(0, 8) = 60
         dataP(0, 9) = 70
         dataP(0, 10) = 80
-        dataP(0, 11) = 80
+        dataP(0, 11) = 90
         dataP(0, 12) = 100
         dataP(0, 13) = 1000
 
