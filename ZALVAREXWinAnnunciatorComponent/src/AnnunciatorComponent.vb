@@ -103,7 +103,7 @@ Public Class CaptionItem
     '7:MiddleLeft；
     '8:MiddleRight.
     Private m_AlignMode As Integer = 4
-    <System.ComponentModel.DefaultValue(0)> _
+    <System.ComponentModel.DefaultValue(4)> _
     Public Property AlignMode() As Integer
         Get
             Return m_AlignMode
