@@ -60,11 +60,12 @@ Public Class AnnunciatorComponentEditor
             End If
 
             Try
-                Dim Props As New frmPropertyPage(c)
+                Using Props As New frmPropertyPage(c)
 
                 If Props.ShowDialog(owner) = DialogResult.OK Then
                     didItOk = True
                 End If
+                End Using
             Finally
                 ' Raise a ComponentChanged event (must be called whenever you 
                 ' call OnComponentChanging)
