@@ -112,9 +112,11 @@ Partial Public Class frmPropertyPage
             If SelectPicture.FileName <> "" Then
                 ' FromFile keeps the file open until the image is disposed. A file that cannot be
                 ' read as an image throws here, before the button or the control has changed.
+                Dim OldBackPicture As Image = cmdBackPicture.Image
                 cmdBackPicture.Image = Image.FromFile(SelectPicture.FileName)
 
                 If Not m_BackgroundInitFlag Then defMyControl.BackPicture = cmdBackPicture.Image
+                If Not OldBackPicture Is Nothing Then OldBackPicture.Dispose()
             End If
         End If
     End Sub
@@ -492,6 +494,7 @@ Partial Public Class frmPropertyPage
             If SelectPicture.FileName <> "" Then
                 ' Same as the background picture: the file stays open while the image lives, and
                 ' an unreadable file throws before anything changes.
+                Dim OldAlarmPicture As Image = cmdAlarmPicture.Image
                 cmdAlarmPicture.Image = Image.FromFile(SelectPicture.FileName)
 
                 If Not m_AlarmInitFlag Then
@@ -501,6 +504,7 @@ Partial Public Class frmPropertyPage
                     defMyControl.Alarms.Item(lstAlarmCollection.SelectedIndex).Picture = cmdAlarmPicture.Image
                     defMyControl.cstRedraw()
                 End If
+                If Not OldAlarmPicture Is Nothing Then OldAlarmPicture.Dispose()
             End If
         End If
     End Sub
@@ -581,6 +585,7 @@ Partial Public Class frmPropertyPage
         ChooseFont.Font = defMyControl.Alarms.Item(lstAlarmCollection.SelectedIndex).TextFont
         If ChooseFont.ShowDialog() = DialogResult.OK Then
             defMyControl.Alarms.Item(lstAlarmCollection.SelectedIndex).TextFont = ChooseFont.Font
+            defMyControl.cstRedraw()
         End If
     End Sub
 
