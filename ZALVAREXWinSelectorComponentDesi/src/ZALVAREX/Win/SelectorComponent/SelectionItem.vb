@@ -42,6 +42,11 @@ Public Class SelectionItem
                 m_Picture = Nothing
             End If
 
+            If Not (m_OwnFont Is Nothing) Then
+                m_OwnFont.Dispose()
+                m_OwnFont = Nothing
+            End If
+
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
@@ -156,12 +161,17 @@ Public Class SelectionItem
     ''' Each item gets its own Font instance. The setter stores the given Font as is, with no null
     ''' check.
     ''' </summary>
-    Private m_Font As Font = New Font("Arial", 9, FontStyle.Regular)
+    Private m_OwnFont As Font = New Font("Arial", 9, FontStyle.Regular)
+    Private m_Font As Font = m_OwnFont
     Public Property Font() As Font
         Get
             Return m_Font
         End Get
         Set(ByVal Value As Font)
+            If Not (m_OwnFont Is Nothing) AndAlso Not (Value Is m_OwnFont) Then
+                m_OwnFont.Dispose()
+                m_OwnFont = Nothing
+            End If
             m_Font = Value
         End Set
     End Property
