@@ -122,9 +122,17 @@ Partial Public Class frmPropertyPage
 			If openPicture.FileName <> "" Then
 				' Image.FromFile keeps the file open until the image is disposed. The same
 				' instance is handed to the control below.
-				Me.cmdBackPicture.Image = Image.FromFile(openPicture.FileName)
+				Dim oldPicture As Image = Me.cmdBackPicture.Image
+				Try
+					Me.cmdBackPicture.Image = Image.FromFile(openPicture.FileName)
+				Catch ex As System.OutOfMemoryException
+					Exit Sub
+				End Try
 				If Not Me.m_BackgroundInitFlag Then
 					Me.defMyControl.BackPicture = Me.cmdBackPicture.Image
+				End If
+				If Not oldPicture Is Nothing Then
+					oldPicture.Dispose()
 				End If
 			End If
 		End If
@@ -479,9 +487,13 @@ Partial Public Class frmPropertyPage
 			If openPicture.FileName <> "" Then
 				' Image.FromFile keeps the file open until disposed. The button and the control
 				' share this instance.
+				Dim oldPicture As Image = Me.cmdFramePicture.Image
 				Me.cmdFramePicture.Image = Image.FromFile(openPicture.FileName)
 				If Not Me.m_FrameInitFlag Then
 					Me.defMyControl.FramePicture = Me.cmdFramePicture.Image
+				End If
+				If Not oldPicture Is Nothing Then
+					oldPicture.Dispose()
 				End If
 			End If
 		End If
@@ -760,10 +772,14 @@ Partial Public Class frmPropertyPage
 			If openPicture.FileName <> "" Then
 				' The button and the selected portion share this Image instance. The file stays
 				' open while it lives.
+				Dim oldPicture As Image = Me.cmdPortionPicture.Image
 				Me.cmdPortionPicture.Image = Image.FromFile(openPicture.FileName)
 				If Not Me.m_PortionInitFlag Then
 					Me.defMyControl.Portions.Item(Me.lstPortionCollection.SelectedIndex).Picture = Me.cmdPortionPicture.Image
 					Me.defMyControl.cstRedraw()
+				End If
+				If Not oldPicture Is Nothing Then
+					oldPicture.Dispose()
 				End If
 			End If
 		End If
