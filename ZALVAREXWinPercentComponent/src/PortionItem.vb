@@ -40,6 +40,10 @@ Public Class PortionItem
                 m_Picture.Dispose()
                 m_Picture = Nothing
             End If
+            If Not m_OwnedDigitalFont Is Nothing Then
+                m_OwnedDigitalFont.Dispose()
+                m_OwnedDigitalFont = Nothing
+            End If
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
@@ -213,6 +217,7 @@ Public Class PortionItem
 
     Private m_DigitalFont As System.Drawing.Font = _
         New System.Drawing.Font("Arial", 9, FontStyle.Regular)   '数据标签字体
+    Private m_OwnedDigitalFont As System.Drawing.Font = m_DigitalFont
     Public Property DigitalFont() As Font
         Get
             Return m_DigitalFont
