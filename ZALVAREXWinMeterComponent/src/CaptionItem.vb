@@ -73,7 +73,7 @@ Inherits System.ComponentModel.Component
 
     '对齐方式0左上/1上中/2右上/3左中/4居中/5右中/6左下/7下中/8右下'
     Private m_AlignMode As Integer = 4
-    <DefaultValue(0)> _
+    <DefaultValue(4)> _
     Public Property AlignMode() As Integer
         Get
             Return m_AlignMode
