@@ -75,7 +75,7 @@ Public Class MeterComponentEditor
             End If
 
             Try
-                Dim dlg As New frmPropertyPage(baseControl)
+                Using dlg As New frmPropertyPage(baseControl)
 
                 ' Only OK counts as a change; any other result leaves the component reported as
                 ' unchanged.
@@ -86,6 +86,7 @@ Public Class MeterComponentEditor
                     componentChanged = False
                     Return False
                 End If
+                End Using
             Finally
                 ' Runs before the outer Finally, so the Changed notifications are raised inside
                 ' the still-open transaction.
