@@ -154,12 +154,18 @@ Partial Public Class frmPropertyPage
         ' Image.FromFile keeps the file locked until the image is disposed. It throws
         ' OutOfMemoryException for a file GDI+ cannot decode, which the "All files" filter allows
         ' the user to pick.
-        cmdBackPicture.Image = System.Drawing.Image.FromFile(myOpenFileDialog.FileName)
+        Dim OldPicture As System.Drawing.Image = cmdBackPicture.Image
+        Try
+            cmdBackPicture.Image = System.Drawing.Image.FromFile(myOpenFileDialog.FileName)
+        Catch ex As OutOfMemoryException
+            Exit Sub
+        End Try
         If m_BackgroundInitFlag = False Then
             ' The button and the gauge hold the same Image instance, so disposing it through one
             ' disposes it for the other.
             defMyControl.BackPicture = cmdBackPicture.Image
         End If
+        If Not OldPicture Is Nothing Then OldPicture.Dispose()
     End Sub
 
     Private Sub vscOutLineWidth_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vscOutLineWidth.ValueChanged
@@ -522,12 +528,14 @@ Partial Public Class frmPropertyPage
         If myOpenFileDialog.ShowDialog <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         If myOpenFileDialog.FileName = "" Then Exit Sub
 
+        Dim OldPanelPicture As System.Drawing.Image = cmdPanelBackPicture.Image
         cmdPanelBackPicture.Image = System.Drawing.Image.FromFile(myOpenFileDialog.FileName)
         If m_PanelInitFlag = False Then
             ' The panel receives the same Image object the button shows.
             defMyControl.Panels(lstPanelCollection.SelectedIndex).BackPicture = cmdPanelBackPicture.Image
             defMyControl.cstRedraw()
         End If
+        If Not OldPanelPicture Is Nothing Then OldPanelPicture.Dispose()
     End Sub
 
     Private Sub chkPanelBackPictureTransparent_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkPanelBackPictureTransparent.CheckedChanged
