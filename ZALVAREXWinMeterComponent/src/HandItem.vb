@@ -48,6 +48,8 @@ Public Class HandItem
             If Me.m_Picture IsNot Nothing Then Me.m_Picture.Dispose() : Me.m_Picture = Nothing
             If Me.m_RotorPicture IsNot Nothing Then Me.m_RotorPicture.Dispose() : Me.m_RotorPicture = Nothing
             If (components IsNot Nothing) Then components.Dispose()
+            ' The default DigitalFont created by the item is disposed here as well.
+            If Me.m_OwnDigitalFont IsNot Nothing Then Me.m_OwnDigitalFont.Dispose()
         End If
 
         MyBase.Dispose(disposing)
@@ -435,7 +437,8 @@ Public Class HandItem
             m_DigitalFont = value
         End Set
     End Property
-    Private m_DigitalFont As Font = New Font("Arial", 9, FontStyle.Regular)
+    Private ReadOnly m_OwnDigitalFont As Font = New Font("Arial", 9, FontStyle.Regular)
+    Private m_DigitalFont As Font = m_OwnDigitalFont
 
     ''' <summary>
     ''' 指针显示标签是否可见
