@@ -72,10 +72,11 @@ Namespace Design
                 ' Show the Dialog property page
                 ' and set changed to true if the selection changed.
                 Try
-                    Dim dlgPropertyPage As New frmPropertyPage(Toggle)
-                    If dlgPropertyPage.ShowDialog(owner) = DialogResult.OK Then
-                        changed = True
-                    End If
+                    Using dlgPropertyPage As New frmPropertyPage(Toggle)
+                        If dlgPropertyPage.ShowDialog(owner) = DialogResult.OK Then
+                            changed = True
+                        End If
+                    End Using
                 Finally
                     ' Enable the Windows Forms
                     ' Designer to show changes
