@@ -290,7 +290,14 @@ Partial Public Class frmPropertyPage
             If d.FileName <> "" Then
                 ' Image.FromFile keeps the file open for the life of the image. It throws on a
                 ' file it cannot decode, which the "All files" filter permits.
-                Me.cmdOffPicture.Image = Image.FromFile(d.FileName)
+                Dim img As Image
+                Try
+                    img = Image.FromFile(d.FileName)
+                Catch ex As OutOfMemoryException
+                    MessageBox.Show("The selected file is not a valid image.")
+                    Exit Sub
+                End Try
+                Me.cmdOffPicture.Image = img
                 If Not m_OnOffInitFlag Then
                     ' The same Image instance is shown on the button and handed to the control.
                     defMyControl.OffPicture = Me.cmdOffPicture.Image
@@ -344,7 +351,14 @@ Partial Public Class frmPropertyPage
 
         If d.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If d.FileName <> "" Then
-                Me.cmdOnPicture.Image = Image.FromFile(d.FileName)
+                Dim img As Image
+                Try
+                    img = Image.FromFile(d.FileName)
+                Catch ex As OutOfMemoryException
+                    MessageBox.Show("The selected file is not a valid image.")
+                    Exit Sub
+                End Try
+                Me.cmdOnPicture.Image = img
                 If Not m_OnOffInitFlag Then
                     defMyControl.OnPicture = Me.cmdOnPicture.Image
                 End If
