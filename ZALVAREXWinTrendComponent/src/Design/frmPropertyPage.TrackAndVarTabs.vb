@@ -159,13 +159,21 @@ Partial Public Class frmPropertyPage
             .RestoreDirectory = True
             If .ShowDialog() = DialogResult.OK Then
                 If .FileName <> "" Then
-                    ' Image.FromFile keeps the file open for as long as the Image lives. It raises
-                    ' OutOfMemoryException when the file is not an image GDI+ can read, which the
-                    ' "All files" filter allows.
-                    cmdTrackBackPicture.Image = Image.FromFile(frmDialog.FileName)
+                    ' The image is read from an in-memory copy, so the file is not kept open. It
+                    ' raises ArgumentException when the file is not an image GDI+ can read, which
+                    ' the "All files" filter allows; such a file is ignored.
+                    Dim oldImage As Image = cmdTrackBackPicture.Image
+                    Try
+                        cmdTrackBackPicture.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(frmDialog.FileName)))
+                    Catch ex As ArgumentException
+                        Return
+                    End Try
                     If m_TrackInitFlag = False Then
                         m_Track.BackPicture = cmdTrackBackPicture.Image
                         defMyControl.cstRedraw()
+                    End If
+                    If oldImage IsNot Nothing AndAlso oldImage IsNot m_Track.BackPicture Then
+                        oldImage.Dispose()
                     End If
                 End If
             End If
@@ -270,30 +278,42 @@ Partial Public Class frmPropertyPage
             ' This runs on every keystroke. CDbl raises InvalidCastException for text that is not
             ' a number, including an empty box or a lone "-". It parses with the current culture's
             ' decimal separator.
-            m_Scale.Min = CDbl(txtScaleMin.Text)
-            defMyControl.cstRedraw()
+            Try
+                m_Scale.Min = CDbl(txtScaleMin.Text)
+                defMyControl.cstRedraw()
+            Catch ex As InvalidCastException
+            End Try
         End If
     End Sub
 
     Private Sub txtScaleMax_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtScaleMax.TextChanged
         If (m_ScaleInitFlag = False) Then
             ' Same per-keystroke CDbl parsing as the minimum.
-            m_Scale.Max = CDbl(txtScaleMax.Text)
-            defMyControl.cstRedraw()
+            Try
+                m_Scale.Max = CDbl(txtScaleMax.Text)
+                defMyControl.cstRedraw()
+            Catch ex As InvalidCastException
+            End Try
         End If
     End Sub
 
     Private Sub txtScaleDisplayMin_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtScaleDisplayMin.TextChanged
         If (m_ScaleInitFlag = False) Then
-            m_Scale.DisplayMin = CDbl(txtScaleDisplayMin.Text)
-            defMyControl.cstRedraw()
+            Try
+                m_Scale.DisplayMin = CDbl(txtScaleDisplayMin.Text)
+                defMyControl.cstRedraw()
+            Catch ex As InvalidCastException
+            End Try
         End If
     End Sub
 
     Private Sub txtScaleDisplayMax_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtScaleDisplayMax.TextChanged
         If (m_ScaleInitFlag = False) Then
-            m_Scale.DisplayMax = CDbl(txtScaleDisplayMax.Text)
-            defMyControl.cstRedraw()
+            Try
+                m_Scale.DisplayMax = CDbl(txtScaleDisplayMax.Text)
+                defMyControl.cstRedraw()
+            Catch ex As InvalidCastException
+            End Try
         End If
     End Sub
 
@@ -435,9 +455,15 @@ Partial Public Class frmPropertyPage
             .RestoreDirectory = True
             If .ShowDialog() = DialogResult.OK Then
                 If .FileName <> "" Then
-                    ' Same loading behaviour as the track back picture: the file stays open, and a
-                    ' non-image file raises OutOfMemoryException.
-                    cmdTrackBandPicture.Image = Image.FromFile(frmDialog.FileName)
+                    ' Same loading behaviour as the track back picture: the file is not kept open,
+                    ' and a non-image file is ignored.
+                    Dim tmpImage As Image
+                    Try
+                        tmpImage = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(frmDialog.FileName)))
+                    Catch ex As ArgumentException
+                        Return
+                    End Try
+                    cmdTrackBandPicture.Image = tmpImage
                     If (m_TrackBandInitFlag = False) Then
                         m_TrackBand.Picture = cmdTrackBandPicture.Image
                         defMyControl.cstRedraw()
@@ -451,15 +477,21 @@ Partial Public Class frmPropertyPage
         If (m_TrackBandInitFlag = False) Then
             ' Parsed on every keystroke as with the scale limits, so empty or partial text is
             ' rejected by CDbl.
-            m_TrackBand.StartValue = CDbl(txtTrackBandStartValue.Text)
-            defMyControl.cstRedraw()
+            Try
+                m_TrackBand.StartValue = CDbl(txtTrackBandStartValue.Text)
+                defMyControl.cstRedraw()
+            Catch ex As InvalidCastException
+            End Try
         End If
     End Sub
 
     Private Sub txtTrackBandStopValue_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTrackBandStopValue.TextChanged
         If (m_TrackBandInitFlag = False) Then
-            m_TrackBand.StopValue = CDbl(txtTrackBandStopValue.Text)
-            defMyControl.cstRedraw()
+            Try
+                m_TrackBand.StopValue = CDbl(txtTrackBandStopValue.Text)
+                defMyControl.cstRedraw()
+            Catch ex As InvalidCastException
+            End Try
         End If
     End Sub
 
