@@ -570,10 +570,12 @@ Namespace Design
                 ' A band shows either a color or a picture. Choosing a color drops any picture
                 ' from both the button and the band, whether or not the init flag is set.
                 If Not cmdXBandPicture.Image Is Nothing Then
+                    Dim OldImage As Image = cmdXBandPicture.Image
                     cmdXBandPicture.Image = Nothing
                     ' The band's picture is cleared together with the button image, so the redraw
                     ' shows the color alone.
                     defMyControl.XBands(lstXBandCollection.SelectedIndex).Picture = Nothing
+                    OldImage.Dispose()
                 End If
                 If m_XBandInitFlag = False Then
                     defMyControl.XBands(lstXBandCollection.SelectedIndex).Color = cmdXBandColor.BackColor
@@ -591,10 +593,12 @@ Namespace Design
                 If Not m_dlgOpen.FileName = "" Then
                     ' Only the selected band receives the picture, and only outside
                     ' initialisation.
+                    Dim OldImage As Image = cmdXBandPicture.Image
                     cmdXBandPicture.Image = Image.FromFile(m_dlgOpen.FileName)
                     If m_XBandInitFlag = False Then
                         defMyControl.XBands(lstXBandCollection.SelectedIndex).Picture = cmdXBandPicture.Image
                         defMyControl.cstRedraw()
+                        If Not OldImage Is Nothing Then OldImage.Dispose()
                     End If
                 End If
             End If
