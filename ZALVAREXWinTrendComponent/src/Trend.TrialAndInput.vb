@@ -39,15 +39,22 @@ Partial Public Class Trend
             mPath.Transform(mMatrix)
             mRect = Rectangle.Truncate(mPath.GetBounds)
             DrawGradientPath(g, mPath, mRect, nShadowColor, nShadowColor, 0)
-            If nBorderWidth > 0 Then g.DrawPath(New Pen(nShadowColor, nBorderWidth), mPath)
+            If nBorderWidth > 0 Then
+                Using shadowPen As New Pen(nShadowColor, nBorderWidth)
+                    g.DrawPath(shadowPen, mPath)
+                End Using
+            End If
             ' Text align 0 puts the text 2 px right of the shape. Any other value ends it 2 px
             ' left of the shape, using the measured text width.
-            If nTextAlign = 0 Then
-                g.DrawString(nText, nTextFont, New SolidBrush(nShadowColor), mRect.Right + 2 + nTextXOffset, mRect.Top - 2 + nTextYOffset)
-            Else
-                Dim StrLen As Integer = CInt(g.MeasureString(nText, nTextFont).Width)
-                g.DrawString(nText, nTextFont, New SolidBrush(nShadowColor), mRect.Left - 2 - StrLen + nTextXOffset, mRect.Top - 2 + nTextYOffset)
-            End If
+            Using shadowBrush As New SolidBrush(nShadowColor)
+                If nTextAlign = 0 Then
+                    g.DrawString(nText, nTextFont, shadowBrush, mRect.Right + 2 + nTextXOffset, mRect.Top - 2 + nTextYOffset)
+                Else
+                    Dim StrLen As Integer = CInt(g.MeasureString(nText, nTextFont).Width)
+                    g.DrawString(nText, nTextFont, shadowBrush, mRect.Left - 2 - StrLen + nTextXOffset, mRect.Top - 2 + nTextYOffset)
+                End If
+            End Using
+            mPath.Dispose()
             If mMatrix IsNot Nothing Then mMatrix.Dispose()
             mMatrix = Nothing
         End If
@@ -64,13 +71,19 @@ Partial Public Class Trend
         Else
             g.DrawImage(nPicture, mRect)
         End If
-        If nBorderWidth > 0 Then g.DrawPath(New Pen(nBorderColor, nBorderWidth), nPath)
-        If nTextAlign = 0 Then
-            g.DrawString(nText, nTextFont, New SolidBrush(nTextColor), mRect.Right + 2 + nTextXOffset, mRect.Top - 2 + nTextYOffset)
-        Else
-            Dim StrLen As Integer = CInt(g.MeasureString(nText, nTextFont).Width)
-            g.DrawString(nText, nTextFont, New SolidBrush(nTextColor), mRect.Left - 2 - StrLen + nTextXOffset, mRect.Top - 2 + nTextYOffset)
+        If nBorderWidth > 0 Then
+            Using borderPen As New Pen(nBorderColor, nBorderWidth)
+                g.DrawPath(borderPen, nPath)
+            End Using
         End If
+        Using textBrush As New SolidBrush(nTextColor)
+            If nTextAlign = 0 Then
+                g.DrawString(nText, nTextFont, textBrush, mRect.Right + 2 + nTextXOffset, mRect.Top - 2 + nTextYOffset)
+            Else
+                Dim StrLen As Integer = CInt(g.MeasureString(nText, nTextFont).Width)
+                g.DrawString(nText, nTextFont, textBrush, mRect.Left - 2 - StrLen + nTextXOffset, mRect.Top - 2 + nTextYOffset)
+            End If
+        End Using
     End Sub
 
     Private Sub DrawLegend(ByVal g As Graphics)
@@ -566,9 +579,11 @@ Partial Public Class Trend
                         Else
                             bIsKeyMet = False
                             mi_DataCursorPosX = mi_DataCursorPosX - 1
-                            With m_Tracks(m_ClickTrackID).Rect
-                                If mi_DataCursorPosX < .Left Then mi_DataCursorPosX = .Left
-                            End With
+                            If m_ClickTrackID > -1 Then
+                                With m_Tracks(m_ClickTrackID).Rect
+                                    If mi_DataCursorPosX < .Left Then mi_DataCursorPosX = .Left
+                                End With
+                            End If
                         End If
                     End If
                     If e.KeyCode = Keys.Up Then
