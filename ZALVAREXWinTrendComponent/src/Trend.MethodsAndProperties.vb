@@ -78,7 +78,7 @@ Partial Public Class Trend
             ' so the nearest sample is held instead of extrapolating.
             If (nNewlatestX = 0 And mi_DataCursorX < nPreviousX) Then
                 nPreviousY = nNewY
-            ElseIf (nNewlatestX = LatestBufIndex(nVarID) And mi_DataCursorX > nPreviousX) Then
+            ElseIf (nNewlatestX = GetDispLatestBufIndex(nVarID) And mi_DataCursorX > nPreviousX) Then
                 nPreviousY = nNewY
             ElseIf (mi_DataCursorX = nPreviousX) Then
                 nPreviousY = nNewY
@@ -88,6 +88,7 @@ Partial Public Class Trend
                 ' falls between the two.
                 If mi_DataCursorX > nPreviousX Then
                     nNewlatestX2 = nNewlatestX + 1
+                    If nNewlatestX2 > m_BufferSize - 1 Then nNewlatestX2 = 0
                 Else
                     nNewlatestX2 = nNewlatestX - 1
                 End If
@@ -300,28 +301,33 @@ ERROR_:
 
     ''' <summary>
     ''' Keeps samples with X at or below X and drops the rest for every variable. The latest index
-    ''' of each variable is read before ClearAllBuf resets it. The kept samples are then re-added in
-    ''' buffer order and statistics are rebuilt. An X outside XMin to XMax does nothing.
+    ''' of each variable is read before ClearAllBuf resets it. The kept samples are then re-added
+    ''' from oldest to latest and statistics are rebuilt. An X outside XMin to XMax does nothing.
     ''' </summary>
     Sub cstClearAfter(ByVal X As Double)
         On Error GoTo ERROR_
         If X < m_XMin Or X > m_XMax Then Exit Sub
         If mi_YDataBuf Is Nothing Then Exit Sub
 
-        Dim i As Integer, j As Integer, nIndex() As Integer
+        Dim i As Integer, j As Integer, k As Integer, nIndex() As Integer, nCount() As Integer
         Dim m_Arr1(,) As Double, m_Arr2(,) As Double
 
         m_Arr1 = mi_XDataBuf
         m_Arr2 = mi_YDataBuf
         ReDim nIndex(m_Vars.Count - 1)
+        ReDim nCount(m_Vars.Count - 1)
         For i = 0 To m_Vars.Count - 1
-            nIndex(i) = LatestBufIndex(i)
+            nIndex(i) = GetDispLatestBufIndex(i)
+            nCount(i) = nIndex(i) + 1
+            If m_Vars.Item(i).m_IsBufferFull Then nCount(i) = m_BufferSize
         Next
         ClearAllBuf()
         For i = 0 To m_Vars.Count - 1
-            For j = 0 To nIndex(i)
+            For j = 0 To nCount(i) - 1
+                k = nIndex(i) - nCount(i) + 1 + j
+                If k < 0 Then k += m_BufferSize
                 ' A sample exactly at X is kept here and also in cstClearBefore.
-                If m_Arr1(j, i) <= X Then SaveDataToBuf(i, m_Arr1(j, i), m_Arr2(j, i))
+                If m_Arr1(k, i) <= X Then SaveDataToBuf(i, m_Arr1(k, i), m_Arr2(k, i))
             Next
             If m_StatEnabled Then GetFullStatistic(i)
         Next
@@ -335,7 +341,7 @@ ERROR_:
     ''' </summary>
     Sub cstClearBefore(ByVal X As Double)
         On Error GoTo ERROR_
-        Dim i As Integer, j As Integer, nIndex() As Integer
+        Dim i As Integer, j As Integer, k As Integer, nIndex() As Integer, nCount() As Integer
         Dim m_Arr1(,) As Double, m_Arr2(,) As Double
 
         If X < m_XMin Or X > m_XMax Then Exit Sub
@@ -344,13 +350,18 @@ ERROR_:
         m_Arr1 = mi_XDataBuf
         m_Arr2 = mi_YDataBuf
         ReDim nIndex(m_Vars.Count - 1)
+        ReDim nCount(m_Vars.Count - 1)
         For i = 0 To m_Vars.Count - 1
-            nIndex(i) = LatestBufIndex(i)
+            nIndex(i) = GetDispLatestBufIndex(i)
+            nCount(i) = nIndex(i) + 1
+            If m_Vars.Item(i).m_IsBufferFull Then nCount(i) = m_BufferSize
         Next
         ClearAllBuf()
         For i = 0 To m_Vars.Count - 1
-            For j = 0 To nIndex(i)
-                If m_Arr1(j, i) >= X Then SaveDataToBuf(i, m_Arr1(j, i), m_Arr2(j, i))
+            For j = 0 To nCount(i) - 1
+                k = nIndex(i) - nCount(i) + 1 + j
+                If k < 0 Then k += m_BufferSize
+                If m_Arr1(k, i) >= X Then SaveDataToBuf(i, m_Arr1(k, i), m_Arr2(k, i))
             Next
             If m_StatEnabled Then GetFullStatistic(i)
         Next
