@@ -189,6 +189,10 @@ Partial Public Class Trend
                 mi_tmpXMax = m_XMax
 
             Else
+                ' Without a snapshot (paused before the buffers existed) there is nothing to
+                ' restore.
+                If mi_tmpYDataBuf Is Nothing Then Exit Property
+
                 ' Resuming copies the tmp buffers back over the live ones and restores each
                 ' write position and m_XMax from the tmp copies.
                 Array.Copy(mi_tmpYDataBuf, mi_YDataBuf, mi_tmpYDataBuf.Length)
@@ -1151,16 +1155,18 @@ Editor(GetType(System.ComponentModel.Design.CollectionEditor), GetType(UITypeEdi
         ' black on the top and left and m_BorderColor on the bottom and right. For example,
         ' with Rect at (10,10) and size 100x50, the outer outline runs through x 10 and 110
         ' and the inner one through x 11 and 109.
-        With g
-            .DrawLine(New Pen(m_BorderShadow), TrackRect.Left, TrackRect.Top, TrackRect.Right, TrackRect.Top)
-            .DrawLine(New Pen(Color.White), TrackRect.Right, TrackRect.Top, TrackRect.Right, TrackRect.Bottom)
-            .DrawLine(New Pen(Color.White), TrackRect.Right, TrackRect.Bottom, TrackRect.Left, TrackRect.Bottom)
-            .DrawLine(New Pen(m_BorderShadow), TrackRect.Left, TrackRect.Bottom, TrackRect.Left, TrackRect.Top)
-            .DrawLine(New Pen(Color.Black), TrackRect.Left + 1, TrackRect.Top + 1, TrackRect.Right - 1, TrackRect.Top + 1)
-            .DrawLine(New Pen(m_BorderColor), TrackRect.Right - 1, TrackRect.Top + 1, TrackRect.Right - 1, TrackRect.Bottom - 1)
-            .DrawLine(New Pen(m_BorderColor), TrackRect.Right - 1, TrackRect.Bottom - 1, TrackRect.Left + 1, TrackRect.Bottom - 1)
-            .DrawLine(New Pen(Color.Black), TrackRect.Left + 1, TrackRect.Bottom - 1, TrackRect.Left + 1, TrackRect.Top + 1)
-        End With
+        Using ShadowPen As New Pen(m_BorderShadow), WhitePen As New Pen(Color.White), BlackPen As New Pen(Color.Black), BorderPen As New Pen(m_BorderColor)
+            With g
+                .DrawLine(ShadowPen, TrackRect.Left, TrackRect.Top, TrackRect.Right, TrackRect.Top)
+                .DrawLine(WhitePen, TrackRect.Right, TrackRect.Top, TrackRect.Right, TrackRect.Bottom)
+                .DrawLine(WhitePen, TrackRect.Right, TrackRect.Bottom, TrackRect.Left, TrackRect.Bottom)
+                .DrawLine(ShadowPen, TrackRect.Left, TrackRect.Bottom, TrackRect.Left, TrackRect.Top)
+                .DrawLine(BlackPen, TrackRect.Left + 1, TrackRect.Top + 1, TrackRect.Right - 1, TrackRect.Top + 1)
+                .DrawLine(BorderPen, TrackRect.Right - 1, TrackRect.Top + 1, TrackRect.Right - 1, TrackRect.Bottom - 1)
+                .DrawLine(BorderPen, TrackRect.Right - 1, TrackRect.Bottom - 1, TrackRect.Left + 1, TrackRect.Bottom - 1)
+                .DrawLine(BlackPen, TrackRect.Left + 1, TrackRect.Bottom - 1, TrackRect.Left + 1, TrackRect.Top + 1)
+            End With
+        End Using
 
     End Sub
 
