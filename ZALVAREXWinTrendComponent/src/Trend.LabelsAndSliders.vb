@@ -165,10 +165,14 @@ Partial Public Class Trend
                             End If
 
                             If oScale.DataType = 0 Then
-                                g.DrawString(sValue, oScale.LabelFont, New SolidBrush(oScale.LabelColor), rc.Left, rc.Top)
+                                Using br As New SolidBrush(oScale.LabelColor)
+                                    g.DrawString(sValue, oScale.LabelFont, br, rc.Left, rc.Top)
+                                End Using
                             Else
                                 If InStr(oScale.LabelFormat, "E") > 0 Then
-                                    g.DrawString(sValue, oScale.LabelFont, New SolidBrush(oScale.LabelColor), rc.Left, rc.Top)
+                                    Using br As New SolidBrush(oScale.LabelColor)
+                                        g.DrawString(sValue, oScale.LabelFont, br, rc.Left, rc.Top)
+                                    End Using
                                 Else
                                     ' The exponent uses the scale's own LabelFormat.
                                     s_sYLogLabel = Format(dCurValue, oScale.LabelFormat)
@@ -277,10 +281,14 @@ Partial Public Class Trend
             End If
 
             If m_XDataType = 0 Then
-                g.DrawString(s_sLabelValue, m_XLabelFont, New SolidBrush(m_XLabelColor), m_rcXLabel.Left, m_rcXLabel.Top)
+                Using br As New SolidBrush(m_XLabelColor)
+                    g.DrawString(s_sLabelValue, m_XLabelFont, br, m_rcXLabel.Left, m_rcXLabel.Top)
+                End Using
             Else
                 If InStr(m_XLabelFormat, "E") > 0 Then
-                    g.DrawString(s_sLabelValue, m_XLabelFont, New SolidBrush(m_XLabelColor), m_rcXLabel.Left, m_rcXLabel.Top)
+                    Using br As New SolidBrush(m_XLabelColor)
+                        g.DrawString(s_sLabelValue, m_XLabelFont, br, m_rcXLabel.Left, m_rcXLabel.Top)
+                    End Using
                 Else
                     s_sXLogLabel = Format(s_dCurValue, m_XLabelFormat)
                     DrawLog10(g, "10", s_sXLogLabel, m_XLabelFont, m_XLabelColor, m_rcXLabel)
@@ -389,7 +397,7 @@ Partial Public Class Trend
                 For j = 0 To m_Tracks(i).Scales.Count - 1
                     oScaleItem = m_Tracks(i).Scales(j)
 
-                    If oScaleItem.SliderVisible Then
+                    If oScaleItem.Visible And oScaleItem.SliderVisible Then
                         ' Slider 0 marks the display max and slider 1 the display min.
                         ' Inverting a scale swaps their screen order, so both orders are
                         ' accepted. The rectangles are the ones stored by the last
@@ -413,7 +421,7 @@ Partial Public Class Trend
                 For j = 0 To m_Tracks(i).Scales.Count - 1
                     oScaleItem = m_Tracks(i).Scales(j)
 
-                    If oScaleItem.SliderVisible Then
+                    If oScaleItem.Visible And oScaleItem.SliderVisible Then
                         If (X >= oScaleItem.rcYDisplaySld(0).Left + oScaleItem.rcYDisplaySld(0).Width / 2 And X <= oScaleItem.rcYDisplaySld(1).Left + oScaleItem.rcYDisplaySld(1).Width / 2) _
                             Or (X <= oScaleItem.rcYDisplaySld(0).Left + oScaleItem.rcYDisplaySld(0).Width / 2 And X >= oScaleItem.rcYDisplaySld(1).Left + oScaleItem.rcYDisplaySld(1).Width / 2) Then
                             If Y >= oScaleItem.rcYDisplaySld(0).Top And Y <= oScaleItem.rcYDisplaySld(0).Bottom Then
@@ -775,13 +783,17 @@ out:
                                 ' drawn.
                                 g.DrawIcon(mi_YDispSldLeftPic, rcSld(i).Left, rcSld(i).Top)
                             Else
-                                g.DrawRectangle(New Pen(Color.Black, 1), rcSld(i))
+                                Using p As New Pen(Color.Black, 1)
+                                    g.DrawRectangle(p, rcSld(i))
+                                End Using
                             End If
                         Else
                             If mi_YDispSldRightPic IsNot Nothing Then
                                 g.DrawIcon(mi_YDispSldRightPic, rcSld(i).Left, rcSld(i).Top)
                             Else
-                                g.DrawRectangle(New Pen(Color.Black, 1), rcSld(i))
+                                Using p As New Pen(Color.Black, 1)
+                                    g.DrawRectangle(p, rcSld(i))
+                                End Using
                             End If
                         End If
                     Else
@@ -790,13 +802,17 @@ out:
                             If mi_XDispSldUpPic IsNot Nothing Then
                                 g.DrawIcon(mi_XDispSldUpPic, rcSld(i).Left, rcSld(i).Top)
                             Else
-                                g.DrawRectangle(New Pen(Color.Black, 1), rcSld(i))
+                                Using p As New Pen(Color.Black, 1)
+                                    g.DrawRectangle(p, rcSld(i))
+                                End Using
                             End If
                         Else
                             If mi_XDispSldDownPic IsNot Nothing Then
                                 g.DrawIcon(mi_XDispSldDownPic, rcSld(i).Left, rcSld(i).Top)
                             Else
-                                g.DrawRectangle(New Pen(Color.Black, 1), rcSld(i))
+                                Using p As New Pen(Color.Black, 1)
+                                    g.DrawRectangle(p, rcSld(i))
+                                End Using
                             End If
                         End If
 
@@ -830,7 +846,7 @@ out:
 
         For i = 0 To m_Tracks.Count - 1
             For j = 0 To m_Tracks(i).Scales.Count - 1
-                If m_Tracks(i).Scales(j).SliderVisible Then
+                If m_Tracks(i).Scales(j).Visible And m_Tracks(i).Scales(j).SliderVisible Then
                     For k = 0 To 1
                         rc = m_Tracks(i).Scales(j).rcYDisplaySld(k)
                         If rc.Contains(X, Y) Then
