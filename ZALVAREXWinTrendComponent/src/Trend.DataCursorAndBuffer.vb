@@ -435,14 +435,18 @@ Partial Public Class Trend
                 path1.AddRectangle(rectTmp1)
                 DrawGradientPath(g, path1, rectTmp1, Color.FromArgb(96, Color.Black), Color.FromArgb(96, Color.Black), ShowMode.None)
                 If m_DataCursorWindowBorderWidth > 0 Then
-                    g.DrawPath(New Pen(Color.FromArgb(96, Color.Black), m_DataCursorWindowBorderWidth), path1)
+                    Using shadowPen As New Pen(Color.FromArgb(96, Color.Black), m_DataCursorWindowBorderWidth)
+                        g.DrawPath(shadowPen, path1)
+                    End Using
                 End If
                 path1.Reset()
             End If
             path1.AddRectangle(rectWindow)
             DrawGradientPath(g, path1, rectWindow, m_DataCursorWindowBackFillStartColor, m_DataCursorWindowBackFillEndColor, m_DataCursorWindowBackGradientMode)
             If m_DataCursorWindowBorderWidth > 0 Then
-                g.DrawPath(New Pen(m_DataCursorWindowBorderColor, m_DataCursorWindowBorderWidth), path1)
+                Using borderPen As New Pen(m_DataCursorWindowBorderColor, m_DataCursorWindowBorderWidth)
+                    g.DrawPath(borderPen, path1)
+                End Using
             End If
             Draw3DText(g, m_DataCursorWindowText, m_DataCursorWindowTextFont, rectWindow, m_DataCursorWindowTextColor, 4, 0, 0, Color.FromArgb(96, Color.Black))
             If Not path1 Is Nothing Then
@@ -450,6 +454,7 @@ Partial Public Class Trend
                 path1 = Nothing
             End If
         End If
+        cPen.Dispose()
 
     End Sub
 
