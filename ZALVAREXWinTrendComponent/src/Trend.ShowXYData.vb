@@ -171,7 +171,9 @@ Partial Public Class Trend
                 rcLine.X = rcClient.Left
                 rcLine.Width = rcClient.Width
             End If
-            g.FillRectangle(New SolidBrush(m_SweepLineColor), rcLine)
+            Using br As New SolidBrush(m_SweepLineColor)
+                g.FillRectangle(br, rcLine)
+            End Using
         Next 'For nVarID = 0 To m_Tracks.Count - 1
     End Sub
 
@@ -224,13 +226,14 @@ Partial Public Class Trend
         Static nScaleStopPos As Integer     '刻度軸終止位置
         Dim rcBound As Rectangle            '填滿區域外框
 
-        Dim GP As Drawing2D.GraphicsPath = New Drawing2D.GraphicsPath
+        Dim GP As Drawing2D.GraphicsPath
 
         ' Nothing is drawn when the track has no scale, the curve has no stored samples, or the
         ' curve is hidden.
-        If m_Tracks(m_Vars(nVarID).TrackID).Scales.Count = 0 Then Exit Sub
+        If m_Tracks(Math.Min(m_Vars(nVarID).TrackID, m_Tracks.Count - 1)).Scales.Count = 0 Then Exit Sub
         If m_Vars(nVarID).m_BufIndex = 0 Then Exit Sub
         If m_Vars(nVarID).Visible = False Then Exit Sub
+        GP = New Drawing2D.GraphicsPath
 
         g_XSpanDisp = nXDispMax - nXDispMin
 
@@ -291,6 +294,7 @@ Partial Public Class Trend
             g_LineColor = .LineColor
             g_AreaFill = .AreaFill
             g_SetPointValue = .SetPointValue
+            If g_DataType <> 0 Then g_SetPointValue = MyLog10(g_SetPointValue)
             g_LineWidth = .LineWidth
             g_PointShape = .PointShape
             g_PointSize = .PointSize
@@ -432,7 +436,9 @@ Partial Public Class Trend
                             If pnt(1).Y <> pnt(0).Y Or pnt(2).Y <> pnt(0).Y Then
                                 If g_GradientMode = 0 Then
                                     'Draw Area
-                                    g.FillPolygon(New SolidBrush(g_FillStartColor), pnt)
+                                    Using sb As New SolidBrush(g_FillStartColor)
+                                        g.FillPolygon(sb, pnt)
+                                    End Using
                                 Else 'If g_GradientMode = 0 Then
                                     GP.AddPolygon(pnt)
                                     rcBound = Rectangle.Truncate(GP.GetBounds)
@@ -452,7 +458,9 @@ Partial Public Class Trend
                             If g_LineWidth > 0 Then
                                 If nCurPntX <> nPrePntX Or nCurPntY <> nPrePntY Then
                                     'Draw Line
-                                    g.DrawLine(New Pen(g_LineColor, nLineWidth), nCurPntX, nCurPntY, nPrePntX, nPrePntY)
+                                    Using pn As New Pen(g_LineColor, nLineWidth)
+                                        g.DrawLine(pn, nCurPntX, nCurPntY, nPrePntX, nPrePntY)
+                                    End Using
                                 End If 'If nCurPntX <> nPrePntX Or nCurPntY <> nPrePntY Then
                             End If 'If g_LineWidth > 0 Then
                         End If 'If b_IsBrokenX = False Then
