@@ -23,12 +23,12 @@ Partial Public Class Trend
         ' Static, so the array is shared by every call; each use below sets all four points before
         ' reading them.
         Static p(3) As Point
-        Dim gp As New Drawing2D.GraphicsPath
-        If m_Tracks(m_Vars(nVarID).TrackID).Scales.Count = 0 Then Exit Sub
+        If m_Tracks(Math.Min(m_Vars(nVarID).TrackID, m_Tracks.Count - 1)).Scales.Count = 0 Then Exit Sub
         ' SaveDataToBuf never leaves m_BufIndex at 0 after a write, so 0 here means nothing has
         ' been stored yet.
         If m_Vars(nVarID).m_BufIndex = 0 Then Exit Sub
         If Not m_Vars(nVarID).Visible Then Exit Sub
+        Dim gp As New Drawing2D.GraphicsPath
         Dim nTrackID As Integer
         Dim nScaleID As Integer
         Dim rcTrack As Rectangle
@@ -147,6 +147,7 @@ Partial Public Class Trend
             nPointBorderColor = .PointBorderColor
             nPointShadowWidth = .PointShadowWidth
         End With
+        If nYDataType <> 0 Then nSetPointValue = MyLog10(nSetPointValue)
         If Not bInvert Then
             ' X is the pixel column of the set point, the base of area fills and target bars.
             ' Example: band Left 100, Width 200, scale 0 to 10, set point 2 gives column 140, or
@@ -299,7 +300,9 @@ Partial Public Class Trend
                                 End If
                             End If
                             If (Not IsGap1) And nLineWidth > 0 And ((nPreviousX <> nCurrentX) Or (nPreviousY <> nCurrentY)) Then
-                                g.DrawLine(New Pen(nLineColor, nLinePointBorderWidth), nPreviousX, nPreviousY, nCurrentX, nCurrentY)
+                                Using linePen As New Pen(nLineColor, nLinePointBorderWidth)
+                                    g.DrawLine(linePen, nPreviousX, nPreviousY, nCurrentX, nCurrentY)
+                                End Using
                             End If
                             If nPointShape > 0 Then
                                 If nPointShadowWidth > 0 Then
