@@ -18,8 +18,10 @@ Partial Public Class Trend
                 g.DrawIcon(mi_XDispSldUpPic, mi_rcRightSld.Left, _
                 mi_rcRightSld.Top)
             Else
-                g.DrawRectangle(New Pen(Color.Black, 1.0F), mi_rcLeftSld)
-                g.DrawRectangle(New Pen(Color.Black, 1.0F), mi_rcRightSld)
+                Using pn As New Pen(Color.Black, 1.0F)
+                    g.DrawRectangle(pn, mi_rcLeftSld)
+                    g.DrawRectangle(pn, mi_rcRightSld)
+                End Using
             End If
         Else
             If (Not (mi_YDispSldLeftPic Is Nothing)) Then
@@ -28,8 +30,10 @@ Partial Public Class Trend
                 g.DrawIcon(mi_YDispSldLeftPic, mi_rcRightSld.Left, _
                 mi_rcRightSld.Top)
             Else
-                g.DrawRectangle(New Pen(Color.Black, 1.0F), mi_rcLeftSld)
-                g.DrawRectangle(New Pen(Color.Black, 1.0F), mi_rcRightSld)
+                Using pn As New Pen(Color.Black, 1.0F)
+                    g.DrawRectangle(pn, mi_rcLeftSld)
+                    g.DrawRectangle(pn, mi_rcRightSld)
+                End Using
             End If
         End If
     End Sub
@@ -461,8 +465,11 @@ sub_end:
         Dim fntSmallFont As Font
 
         fntSmallFont = New Font(fntFont.Name, fntFont.Size - 2, fntFont.Style)
-        g.DrawString(a, fntFont, New SolidBrush(nColor), rc.Left, rc.Top)
-        g.DrawString(b, fntSmallFont, New SolidBrush(nColor), rc.Right - 6, rc.Top - fntSmallFont.Height + 4)
+        Using br As New SolidBrush(nColor)
+            g.DrawString(a, fntFont, br, rc.Left, rc.Top)
+            g.DrawString(b, fntSmallFont, br, rc.Right - 6, rc.Top - fntSmallFont.Height + 4)
+        End Using
+        fntSmallFont.Dispose()
     End Sub
     Private Sub DrawAnnotation(ByVal g As Graphics)
         Dim tagSizeF As SizeF
@@ -472,6 +479,7 @@ sub_end:
         Dim mark_y As Integer
         Dim trackrc As Rectangle
         Dim mark_xvalue As Double
+        Dim mark_yvalue As Double
 
         Dim old_y1 As Integer
         Dim old_y2 As Integer
@@ -526,6 +534,11 @@ sub_end:
                 trackrc = m_Tracks.Item(ao.TrackID).Rect
                 Y_Convert(m_Tracks.Item(ao.TrackID).Scales.Item(ao.ScaleID), True)
                 xLen = (mi_YDisplayMax - mi_YDisplayMin)
+                If m_Tracks.Item(ao.TrackID).Scales.Item(ao.ScaleID).DataType > 0 Then
+                    mark_yvalue = MyLog10(ao.YValue)
+                Else
+                    mark_yvalue = ao.YValue
+                End If
                 If m_Orientation = TrendOrientation.Landscape Then   '底部横向刻度
                     ' A scale occupies only the StartPos..StopPos band of its track. The swap
                     ' keeps the band ordered even when StartPos > StopPos.
@@ -559,9 +572,9 @@ sub_end:
                         ' Maps the value linearly into the band. For example, with a height of
                         ' 100, a display range of 0..50 and a YValue of 25, the mark sits 50
                         ' pixels below the top. Invert measures from the opposite edge.
-                        mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - ao.YValue) / xLen))                 '将Y值转换为纵坐标值
+                        mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
                     Else
-                        mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - ao.YValue) / xLen))                  '将Y值转换为纵坐标值
+                        mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                  '将Y值转换为纵坐标值
                     End If
 
                     If ao.YAlignMode = 0 Then  '上对齐
@@ -582,9 +595,9 @@ sub_end:
                         mark_y = mark_x - CInt(mark_h / 2)
                     End If
                     If m_Tracks.Item(ao.TrackID).Scales.Item(ao.ScaleID).Invert = False Then
-                        mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - ao.YValue) / xLen))                 '将Y值转换为纵坐标值
+                        mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
                     Else
-                        mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - ao.YValue) / xLen))                 '将Y值转换为纵坐标值
+                        mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
                     End If
 
                     If ao.YAlignMode = 0 Then  '左对齐
@@ -626,9 +639,13 @@ sub_end:
                         End If
                     End If
                     If (.BorderWidth > 0) Then
-                        g.DrawRectangle(New Pen(.BorderColor, .BorderWidth), shadowrc)
+                        Using pn As New Pen(.BorderColor, .BorderWidth)
+                            g.DrawRectangle(pn, shadowrc)
+                        End Using
                     End If
-                    g.DrawString(ao.Text, ao.Font, New SolidBrush(.TextColor), shadowrc.X + 1, shadowrc.Y)
+                    Using br As New SolidBrush(.TextColor)
+                        g.DrawString(ao.Text, ao.Font, br, shadowrc.X + 1, shadowrc.Y)
+                    End Using
                 End With
 
             End If
@@ -640,6 +657,7 @@ sub_end:
         Dim trackrc As Rectangle
         Dim markrc As Rectangle
         Dim mark_xvalue As Double
+        Dim mark_yvalue As Double
 
         Dim old_y1 As Integer
         Dim old_y2 As Integer
@@ -682,6 +700,11 @@ sub_end:
                     trackrc = m_Tracks.Item(.TrackID).Rect
                     Y_Convert(m_Tracks.Item(.TrackID).Scales.Item(.ScaleID), True)
                     xLen = (mi_YDisplayMax - mi_YDisplayMin)
+                    If m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).DataType > 0 Then
+                        mark_yvalue = MyLog10(.YValue)
+                    Else
+                        mark_yvalue = .YValue
+                    End If
                     If m_Orientation = TrendOrientation.Landscape Then   '底部横向刻度
                         old_y1 = trackrc.Top + CInt(m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).StartPos * trackrc.Height)
                         old_y2 = trackrc.Top + CInt(m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).StopPos * trackrc.Height)
@@ -710,9 +733,9 @@ sub_end:
                         End If
 
                         If m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).Invert = False Then
-                            mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - .YValue) / xLen))                 '将Y值转换为纵坐标值
+                            mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
                         Else
-                            mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - .YValue) / xLen))                  '将Y值转换为纵坐标值
+                            mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                  '将Y值转换为纵坐标值
                         End If
 
                         If .YAlignMode = MarkAlignModeEnum.Start Then  '上对齐
@@ -732,9 +755,9 @@ sub_end:
                         End If
 
                         If m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).Invert = False Then
-                            mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - .YValue) / xLen))                 '将Y值转换为纵坐标值
+                            mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
                         Else
-                            mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - .YValue) / xLen))                 '将Y值转换为纵坐标值
+                            mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
                         End If
 
                         If .YAlignMode = MarkAlignModeEnum.Start Then  '左对齐
@@ -754,6 +777,9 @@ sub_end:
                         DrawMarkPath(g, path, .FillStartColor, .FillEndColor, .GradientMode, .BorderColor, _
                         .BorderWidth, .Picture, .PictureTransparent, .PictureTransColor, .ShadowWidth, _
                         Color.FromArgb(96, Color.Black))
+                        If (Not path Is Nothing) Then
+                            path.Dispose()
+                        End If
                     End If
                 End If
             End With
