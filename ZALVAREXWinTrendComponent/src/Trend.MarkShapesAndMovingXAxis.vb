@@ -44,19 +44,25 @@ Partial Public Class Trend
             ' follows the path outline even when a picture is drawn.
             DrawGradientPath(g, path2, Rectangle.Truncate(path2.GetBounds), nShadowColor, nShadowColor, 0)
             If nBorderWidth > 0 Then
-                g.DrawPath(New Pen(nShadowColor, nBorderWidth), path2)
+                Using shadowPen As New Pen(nShadowColor, nBorderWidth)
+                    g.DrawPath(shadowPen, path2)
+                End Using
             End If
             If Not (matrix Is Nothing) Then
                 matrix.Dispose()
                 matrix = Nothing
             End If
+            path2.Dispose()
+            path2 = Nothing
         End If
         ' Truncate drops fractional bounds, and a picture is stretched into this rectangle.
         nSize = Rectangle.Truncate(nPath.GetBounds)
         If nPicture Is Nothing Then
             DrawGradientPath(g, nPath, nSize, nStartColor, nEndColor, nGradientMode)
             If (nBorderWidth > 0) Then
-                g.DrawPath(New Pen(nBorderColor, nBorderWidth), nPath)
+                Using borderPen As New Pen(nBorderColor, nBorderWidth)
+                    g.DrawPath(borderPen, nPath)
+                End Using
             End If
         Else
             If nPictureTransparent Then
@@ -220,11 +226,11 @@ Partial Public Class Trend
                         nPts7(6).Y = rc.Bottom
 
                         nPts7(2).X = nPts7(1).X
-                        ' The shaft half-thickness here is rc.Width/6, taken from the width even
+                        ' The shaft half-thickness here is rc.Height/6, taken from the height
                         ' for this sideways arrow.
-                        nPts7(2).Y = nPts7(0).Y - CInt(rc.Width / 6)
+                        nPts7(2).Y = nPts7(0).Y - CInt(rc.Height / 6)
                         nPts7(5).X = nPts7(1).X
-                        nPts7(5).Y = nPts7(0).Y + CInt(rc.Width / 6)
+                        nPts7(5).Y = nPts7(0).Y + CInt(rc.Height / 6)
 
                         nPts7(3).X = rc.Left
                         nPts7(3).Y = nPts7(2).Y
@@ -254,9 +260,9 @@ Partial Public Class Trend
                         nPts7(6).Y = rc.Bottom
 
                         nPts7(2).X = nPts7(1).X
-                        nPts7(2).Y = nPts7(0).Y - CInt(rc.Width / 6)
+                        nPts7(2).Y = nPts7(0).Y - CInt(rc.Height / 6)
                         nPts7(5).X = nPts7(1).X
-                        nPts7(5).Y = nPts7(0).Y + CInt(rc.Width / 6)
+                        nPts7(5).Y = nPts7(0).Y + CInt(rc.Height / 6)
 
                         nPts7(3).X = rc.Right
                         nPts7(3).Y = nPts7(2).Y
@@ -432,6 +438,8 @@ Partial Public Class Trend
             End If
 
         Next i
+        nPen.Dispose()
+        nPen = Nothing
         SetGraphicSmooth(g, True)
     End Sub
 
@@ -639,7 +647,9 @@ Partial Public Class Trend
 
 
         If m_XDataType = 0 Then
-            g.DrawString(wstr, m_XLabelFont, New SolidBrush(m_XLabelColor), TextRect.Left, TextRect.Top)
+            Using labelBrush As New SolidBrush(m_XLabelColor)
+                g.DrawString(wstr, m_XLabelFont, labelBrush, TextRect.Left, TextRect.Top)
+            End Using
         Else
             title = Format(Value, m_XLabelFormat)
             DrawLog10(g, "10", title, m_XLabelFont, m_XLabelColor, TextRect)
