@@ -572,29 +572,47 @@ Partial Public Class Trend
         If nXY = 0 Then
             Select Case nStyle
                 Case 1
-                    g.DrawLine(New Pen(Color.FromArgb(160, Color.White)), X1 - 1, Y1, X2 - 1, Y2)
+                    Using p As New Pen(Color.FromArgb(160, Color.White))
+                        g.DrawLine(p, X1 - 1, Y1, X2 - 1, Y2)
+                    End Using
                 Case 2
-                    g.DrawLine(New Pen(Color.FromArgb(128, Color.White)), X1 + 1, Y1, X2 + 1, Y2)
+                    Using p As New Pen(Color.FromArgb(128, Color.White))
+                        g.DrawLine(p, X1 + 1, Y1, X2 + 1, Y2)
+                    End Using
                 Case 3
-                    g.DrawLine(New Pen(Color.FromArgb(160, Color.Black)), X1 + 1, Y1, X2 + 1, Y2)
+                    Using p As New Pen(Color.FromArgb(160, Color.Black))
+                        g.DrawLine(p, X1 + 1, Y1, X2 + 1, Y2)
+                    End Using
                 Case 4
-                    g.DrawLine(New Pen(Color.FromArgb(160, Color.Black)), X1 - 1, Y1, X2 - 1, Y2)
+                    Using p As New Pen(Color.FromArgb(160, Color.Black))
+                        g.DrawLine(p, X1 - 1, Y1, X2 - 1, Y2)
+                    End Using
             End Select
         Else
             Select Case nStyle
                 Case 1
-                    g.DrawLine(New Pen(Color.FromArgb(160, Color.White)), X1, Y1 - 1, X2, Y2 - 1)
+                    Using p As New Pen(Color.FromArgb(160, Color.White))
+                        g.DrawLine(p, X1, Y1 - 1, X2, Y2 - 1)
+                    End Using
                 Case 2
-                    g.DrawLine(New Pen(Color.FromArgb(128, Color.White)), X1, Y1 + 1, X2, Y2 + 1)
+                    Using p As New Pen(Color.FromArgb(128, Color.White))
+                        g.DrawLine(p, X1, Y1 + 1, X2, Y2 + 1)
+                    End Using
                 Case 3
-                    g.DrawLine(New Pen(Color.FromArgb(160, Color.Black)), X1, Y1 + 1, X2, Y2 + 1)
+                    Using p As New Pen(Color.FromArgb(160, Color.Black))
+                        g.DrawLine(p, X1, Y1 + 1, X2, Y2 + 1)
+                    End Using
                 Case 4
-                    g.DrawLine(New Pen(Color.FromArgb(160, Color.Black)), X1, Y1 - 1, X2, Y2 - 1)
+                    Using p As New Pen(Color.FromArgb(160, Color.Black))
+                        g.DrawLine(p, X1, Y1 - 1, X2, Y2 - 1)
+                    End Using
             End Select
         End If
 
         ' The main line is always drawn in nColor, whatever the style.
-        g.DrawLine(New Pen(nColor), X1, Y1, X2, Y2)
+        Using p As New Pen(nColor)
+            g.DrawLine(p, X1, Y1, X2, Y2)
+        End Using
 
     End Sub
 
