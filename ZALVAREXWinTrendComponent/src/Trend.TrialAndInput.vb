@@ -592,9 +592,11 @@ Partial Public Class Trend
                         Else
                             bIsKeyMet = False
                             mi_DataCursorPosY = mi_DataCursorPosY - 1
-                            With m_Tracks(m_ClickTrackID).Rect
-                                If mi_DataCursorPosY < .Top Then mi_DataCursorPosY = .Top
-                            End With
+                            If m_ClickTrackID > -1 Then
+                                With m_Tracks(m_ClickTrackID).Rect
+                                    If mi_DataCursorPosY < .Top Then mi_DataCursorPosY = .Top
+                                End With
+                            End If
                         End If
                     End If
 
@@ -663,9 +665,11 @@ Partial Public Class Trend
                         Else
                             bIsKeyMet = False
                             mi_DataCursorPosX = mi_DataCursorPosX + 1
-                            With m_Tracks(m_ClickTrackID).Rect
-                                If mi_DataCursorPosX > .Right Then mi_DataCursorPosX = .Right
-                            End With
+                            If m_ClickTrackID > -1 Then
+                                With m_Tracks(m_ClickTrackID).Rect
+                                    If mi_DataCursorPosX > .Right Then mi_DataCursorPosX = .Right
+                                End With
+                            End If
                         End If
                     End If
                     If e.KeyCode = Keys.Down Then
@@ -674,9 +678,11 @@ Partial Public Class Trend
                         Else
                             bIsKeyMet = False
                             mi_DataCursorPosY = mi_DataCursorPosY + 1
-                            With m_Tracks(m_ClickTrackID).Rect
-                                If mi_DataCursorPosY > .Bottom Then mi_DataCursorPosY = .Bottom
-                            End With
+                            If m_ClickTrackID > -1 Then
+                                With m_Tracks(m_ClickTrackID).Rect
+                                    If mi_DataCursorPosY > .Bottom Then mi_DataCursorPosY = .Bottom
+                                End With
+                            End If
                         End If
                     End If
 
