@@ -491,7 +491,9 @@ Partial Public Class Trend
                             If pnt(1).Y <> pnt(0).Y Then
                                 If g_GradientMode = 0 Then
                                     'Draw Area
-                                    g.FillPolygon(New SolidBrush(g_FillStartColor), pnt)
+                                    Using sb As New SolidBrush(g_FillStartColor)
+                                        g.FillPolygon(sb, pnt)
+                                    End Using
                                 Else 'If g_GradientMode = 0 Then
                                     GP.AddPolygon(pnt)
                                     rcBound = Rectangle.Truncate(GP.GetBounds)

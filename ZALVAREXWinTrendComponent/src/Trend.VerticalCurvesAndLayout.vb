@@ -279,7 +279,9 @@ Partial Public Class Trend
                                 p(3).X = X
                                 If (p(1).X <> p(0).X) Or (p(2).X <> p(0).X) Then
                                     If nPointGradientMode = 0 Then
-                                        g.FillPolygon(New SolidBrush(nPointFillStartColor), p)
+                                        Using fillBrush As New SolidBrush(nPointFillStartColor)
+                                            g.FillPolygon(fillBrush, p)
+                                        End Using
                                     Else
                                         gp.AddPolygon(p)
                                         rcVar = Rectangle.Truncate(gp.GetBounds)
@@ -338,7 +340,9 @@ Partial Public Class Trend
                                 p(3).X = X
                                 If (p(1).X <> p(0).X) Then
                                     If nPointGradientMode = 0 Then
-                                        g.FillPolygon(New SolidBrush(nPointFillStartColor), p)
+                                        Using fillBrush As New SolidBrush(nPointFillStartColor)
+                                            g.FillPolygon(fillBrush, p)
+                                        End Using
                                     Else
                                         gp.AddPolygon(p)
                                         rcVar = Rectangle.Truncate(gp.GetBounds)
