@@ -88,15 +88,20 @@ Partial Public Class frmPropertyPage
     End Function
 
     ''' <summary>
-    ''' Opens a picture file and shows it on the button; True when one was loaded. Image.FromFile
-    ''' keeps the file open while the picture lives.
+    ''' Opens a picture file and shows it on the button; True when one was loaded. The picture is
+    ''' read from an in-memory copy, so the file is not kept open; a file that is not an image
+    ''' gives False.
     ''' </summary>
     Private Function PickPicture(ByVal Button As Button) As Boolean
         Dim dlg As New OpenFileDialog
         dlg.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
         dlg.RestoreDirectory = True
         If dlg.ShowDialog() <> DialogResult.OK OrElse dlg.FileName = "" Then Return False
-        Button.Image = Image.FromFile(dlg.FileName)
+        Try
+            Button.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(dlg.FileName)))
+        Catch ex As ArgumentException
+            Return False
+        End Try
         Return True
     End Function
 

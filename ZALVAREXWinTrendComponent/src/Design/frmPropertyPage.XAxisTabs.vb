@@ -594,7 +594,11 @@ Namespace Design
                     ' Only the selected band receives the picture, and only outside
                     ' initialisation.
                     Dim OldImage As Image = cmdXBandPicture.Image
-                    cmdXBandPicture.Image = Image.FromFile(m_dlgOpen.FileName)
+                    Try
+                        cmdXBandPicture.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(m_dlgOpen.FileName)))
+                    Catch ex As ArgumentException
+                        Return
+                    End Try
                     If m_XBandInitFlag = False Then
                         defMyControl.XBands(lstXBandCollection.SelectedIndex).Picture = cmdXBandPicture.Image
                         defMyControl.cstRedraw()
