@@ -135,15 +135,23 @@ private void btnPause_Click(object sender, System.EventArgs e)
             {
                 return;
             }
-            // Clearing first keeps the loaded points from mixing with points already in the
-            // buffers.
+            // The live feed is stopped and clearing comes first, so the loaded points do not mix
+            // with points already in the buffers or added later by the timer.
+            Timer5.Enabled = false;
+            btnPause.Text = "Run the realtime demo";
             Trend5.cstClearAll();
             this.Cursor = Cursors.WaitCursor;
-            LoadDataFromDatabase(strFileName);
-            // Applies the XMin and XMax that LoadDataFromTable took from the stored rows.
-            Trend5.cstSetXDisplay(Trend5.XMin,Trend5.XMax);
-            Trend5.cstRedrawDynamic();
-            this.Cursor = Cursors.Default;
+            try
+            {
+                LoadDataFromDatabase(strFileName);
+                // Applies the XMin and XMax that LoadDataFromTable took from the stored rows.
+                Trend5.cstSetXDisplay(Trend5.XMin,Trend5.XMax);
+                Trend5.cstRedrawDynamic();
+            }
+            finally
+            {
+                this.Cursor = Cursors.Default;
+            }
         }
        private void LoadDataFromDatabase(string strFileName)
         {
@@ -153,11 +161,17 @@ private void btnPause_Click(object sender, System.EventArgs e)
            conn.Open();
            // Variable i is read from table VarItem(i+1), the same 1-based naming used by
            // CreateAccessDB and WriteTable.
-           for (int i=0;i<=this.Trend5.Vars.Count-1;i++)
-               {
-                   LoadDataFromTable(i,conn);
-               }
-           conn.Close();
+           try
+           {
+               for (int i=0;i<=this.Trend5.Vars.Count-1;i++)
+                   {
+                       LoadDataFromTable(i,conn);
+                   }
+           }
+           finally
+           {
+               conn.Close();
+           }
             conn=null;
         }
         private void LoadDataFromTable(int VarID,OleDbConnection conn)
