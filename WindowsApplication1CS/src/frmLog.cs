@@ -54,7 +54,7 @@ namespace WindowsApplication1
 			TempXY[0,8]=60;TempXY[1,8]=-3+TempRnd.Next(5);
 			TempXY[0,9]=70;TempXY[1,9]=1+TempRnd.Next(5);
 			TempXY[0,10]=80;TempXY[1,10]=-2+TempRnd.Next(5);
-			TempXY[0,11]=80;TempXY[1,11]=TempRnd.Next(5);
+			TempXY[0,11]=90;TempXY[1,11]=TempRnd.Next(5);
 			TempXY[0,12]=100;TempXY[1,12]=4+TempRnd.Next(5);
 			TempXY[0,13]=1000;TempXY[1,13]=5+TempRnd.Next(5);
 			Trend4.cstAddXYArray(0,ref TempXY);
