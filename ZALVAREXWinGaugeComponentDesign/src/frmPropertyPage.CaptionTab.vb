@@ -39,7 +39,12 @@ Partial Public Class frmPropertyPage
             If NewDialog.FileName <> "" Then
                 ' The button shows the picture even when m_BandInitFlag is set. The band
                 ' itself only gets the picture when the flag is clear.
-                cmdBandPicture.Image = Image.FromFile(NewDialog.FileName)
+                Try
+                    cmdBandPicture.Image = Image.FromFile(NewDialog.FileName)
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Exit Sub
+                End Try
                 If Not m_BandInitFlag Then
                     defMyControl.Bands(lstBandCollection.SelectedIndex).Picture = cmdBandPicture.Image
                     defMyControl.cstRedraw()

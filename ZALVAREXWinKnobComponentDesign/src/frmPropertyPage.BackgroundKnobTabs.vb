@@ -34,7 +34,11 @@ Partial Public Class frmPropertyPage
         odf.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
         odf.RestoreDirectory = True
         If odf.ShowDialog() <> DialogResult.OK OrElse odf.FileName = "" Then Return False
-        button.Image = Image.FromFile(odf.FileName)
+        Try
+            button.Image = Image.FromFile(odf.FileName)
+        Catch ex As OutOfMemoryException
+            Return False
+        End Try
         Return True
     End Function
 
