@@ -131,6 +131,7 @@ Partial Public Class frmPropertyPage
             If dlg.FileName <> "" Then
                 ' Image.FromFile keeps the file open until the image is disposed, and it
                 ' throws on a file it cannot read as an image.
+                Dim oldImage As Image = cmdBackPicture.Image
                 Try
                     cmdBackPicture.Image = Bitmap.FromFile(dlg.FileName)
                 Catch ex As OutOfMemoryException
@@ -140,6 +141,9 @@ Partial Public Class frmPropertyPage
                     ' The control gets the same Image object as the button preview, not a
                     ' copy.
                     defMyControl.BackPicture = cmdBackPicture.Image
+                End If
+                If Not oldImage Is Nothing Then
+                    oldImage.Dispose()
                 End If
             End If
         End If
@@ -357,7 +361,11 @@ Partial Public Class frmPropertyPage
             If dlg.FileName <> "" Then
                 ' Same file rules as the background picture. The control then shares this
                 ' Image object with the button.
-                cmdResetPicture.Image = Bitmap.FromFile(dlg.FileName)
+                Try
+                    cmdResetPicture.Image = Bitmap.FromFile(dlg.FileName)
+                Catch ex As OutOfMemoryException
+                    Return
+                End Try
                 If m_GeneralInitFlag = False Then
                     defMyControl.ResetPicture = cmdResetPicture.Image
                 End If
@@ -579,7 +587,11 @@ Partial Public Class frmPropertyPage
             If dlg.FileName <> "" Then
                 ' Same file rules as the background picture. The control gets the same Image
                 ' object.
-                cmdWheelPicture.Image = Bitmap.FromFile(dlg.FileName)
+                Try
+                    cmdWheelPicture.Image = Bitmap.FromFile(dlg.FileName)
+                Catch ex As OutOfMemoryException
+                    Return
+                End Try
                 If m_WheelInitFlag = False Then
                     defMyControl.WheelPicture = cmdWheelPicture.Image
                 End If

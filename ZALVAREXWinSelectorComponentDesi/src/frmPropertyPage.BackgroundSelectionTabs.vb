@@ -132,9 +132,15 @@ Partial Public Class frmPropertyPage
             ' Image.FromFile keeps the file open for as long as the image exists. The "All files"
             ' filter lets a file be chosen that is not a supported image, and FromFile throws for
             ' such a file.
-            cmdBackPicture.Image = Image.FromFile(odf.FileName)
+            Dim oldImage As Image = cmdBackPicture.Image
+            Try
+                cmdBackPicture.Image = Image.FromFile(odf.FileName)
+            Catch ex As OutOfMemoryException
+                Exit Sub
+            End Try
 
             If m_BackgroundInitFlag = False Then defMyControl.BackPicture = cmdBackPicture.Image
+            If Not (oldImage Is Nothing) Then oldImage.Dispose()
 
         End If
 
@@ -738,7 +744,11 @@ Partial Public Class frmPropertyPage
                   odf.FileName <> "" Then
             ' This is the same FromFile call as for the background picture: the file stays open
             ' while the image exists.
-            cmdSelectionPicture.Image = Image.FromFile(odf.FileName)
+            Try
+                cmdSelectionPicture.Image = Image.FromFile(odf.FileName)
+            Catch ex As OutOfMemoryException
+                Exit Sub
+            End Try
 
             If (m_SelectionInitFlag = False) Then
                 defMyControl.Selections(lstSelectionCollection.SelectedIndex).Picture = cmdSelectionPicture.Image

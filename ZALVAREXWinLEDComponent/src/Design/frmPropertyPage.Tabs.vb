@@ -140,7 +140,11 @@ Partial Public Class frmPropertyPage
                 ' object is handed to the control, so the button and the control share one
                 ' instance.
                 Dim pOldImage As Image = cmdBackPicture.Image
-                cmdBackPicture.Image = Image.FromFile(pDlg.FileName)
+                Try
+                    cmdBackPicture.Image = Image.FromFile(pDlg.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
                 If m_BackgroundInitFlag = False Then
                     defMyControl.BackPicture = cmdBackPicture.Image
                 End If
@@ -601,7 +605,11 @@ Partial Public Class frmPropertyPage
             If pDlg.FileName <> "" Then
                 ' The file stays locked while this image exists. The same Image object becomes the
                 ' style's OffPicture.
-                cmdLedStyleOffPicture.Image = Image.FromFile(pDlg.FileName)
+                Try
+                    cmdLedStyleOffPicture.Image = Image.FromFile(pDlg.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
                 If m_LEDStyleInitFlag = False Then
                     defMyControl.LedStyles(lstLedStyleCollection.SelectedIndex).OffPicture = cmdLedStyleOffPicture.Image
                     defMyControl.cstRedraw()
@@ -645,7 +653,11 @@ Partial Public Class frmPropertyPage
             If pDlg.FileName <> "" Then
                 ' The file stays locked while this image exists. The same Image object becomes the
                 ' style's OnPicture.
-                cmdLedStyleOnPicture.Image = Image.FromFile(pDlg.FileName)
+                Try
+                    cmdLedStyleOnPicture.Image = Image.FromFile(pDlg.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
                 If m_LEDStyleInitFlag = False Then
                     defMyControl.LedStyles(lstLedStyleCollection.SelectedIndex).OnPicture = cmdLedStyleOnPicture.Image
                     defMyControl.cstRedraw()

@@ -150,6 +150,7 @@ Namespace Design
                     ' Image.FromFile keeps the file open until the image is disposed. A file it
                     ' cannot decode, which the All files filter allows, raises
                     ' OutOfMemoryException, and the current picture is then kept.
+                    Dim oldImage As Image = cmdBackPicture.Image
                     Try
                         cmdBackPicture.Image = System.Drawing.Image.FromFile(dlgFileOpen.FileName)
                     Catch ex As OutOfMemoryException
@@ -160,6 +161,9 @@ Namespace Design
                         ' The same Image object is shared by the button and the control.
                         defMyControl.BackPicture = cmdBackPicture.Image
 
+                    End If
+                    If Not (oldImage Is Nothing) Then
+                        oldImage.Dispose()
                     End If
                 End If
             End If
@@ -476,7 +480,11 @@ Namespace Design
 
             If (dlgFileOpen.ShowDialog() = DialogResult.OK) Then
                 If (dlgFileOpen.FileName <> "") Then
-                    cmdBarOnPicture.Image = System.Drawing.Image.FromFile(dlgFileOpen.FileName)
+                    Try
+                        cmdBarOnPicture.Image = System.Drawing.Image.FromFile(dlgFileOpen.FileName)
+                    Catch ex As OutOfMemoryException
+                        Exit Sub
+                    End Try
 
                     If Not (m_BarInitFlag) Then
                         defMyControl.BarOnPicture = cmdBarOnPicture.Image
@@ -535,7 +543,11 @@ Namespace Design
 
             If (dlgFileOpen.ShowDialog() = DialogResult.OK) Then
                 If (dlgFileOpen.FileName <> "") Then
-                    cmdBarOffPicture.Image = System.Drawing.Image.FromFile(dlgFileOpen.FileName)
+                    Try
+                        cmdBarOffPicture.Image = System.Drawing.Image.FromFile(dlgFileOpen.FileName)
+                    Catch ex As OutOfMemoryException
+                        Exit Sub
+                    End Try
 
                     If Not (m_BarInitFlag) Then
                         defMyControl.BarOffPicture = cmdBarOffPicture.Image
