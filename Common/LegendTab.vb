@@ -211,6 +211,7 @@ Partial Public Class frmPropertyPage
     Private Sub cmdLegendFillStartColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLegendFillStartColor.Click
         Dim c As Color? = PickLegendColor(cmdLegendFillStartColor, Convert.ToInt32(vscLegendFillStartColorAlpha.Value))
         If c.HasValue AndAlso m_LegendInitFlag = False Then
+            If cmdLegendPicture.Image IsNot Nothing Then cmdLegendPicture.Image.Dispose()
             cmdLegendPicture.Image = Nothing
             SelectedLegend.Picture = Nothing
             SelectedLegend.FillStartColor = c.Value
@@ -221,6 +222,7 @@ Partial Public Class frmPropertyPage
     Private Sub cmdLegendFillEndColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLegendFillEndColor.Click
         Dim c As Color? = PickLegendColor(cmdLegendFillEndColor, Convert.ToInt32(vscLegendFillEndColorAlpha.Value))
         If c.HasValue AndAlso m_LegendInitFlag = False Then
+            If cmdLegendPicture.Image IsNot Nothing Then cmdLegendPicture.Image.Dispose()
             cmdLegendPicture.Image = Nothing
             SelectedLegend.Picture = Nothing
             SelectedLegend.FillEndColor = c.Value
@@ -293,7 +295,14 @@ Partial Public Class frmPropertyPage
         dlg.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
         dlg.RestoreDirectory = True
         If dlg.ShowDialog() = DialogResult.OK AndAlso dlg.FileName <> "" Then
-            cmdLegendPicture.Image = Image.FromFile(dlg.FileName)
+            Dim aImage As Image
+            Try
+                aImage = Image.FromFile(dlg.FileName)
+            Catch ex As OutOfMemoryException
+                Exit Sub
+            End Try
+            If cmdLegendPicture.Image IsNot Nothing Then cmdLegendPicture.Image.Dispose()
+            cmdLegendPicture.Image = aImage
             If m_LegendInitFlag = False Then
                 SelectedLegend.Picture = cmdLegendPicture.Image
                 defMyControl.cstRedraw()

@@ -113,7 +113,11 @@ Partial Public Class frmPropertyPage
                 ' FromFile keeps the file open until the image is disposed. A file that cannot be
                 ' read as an image throws here, before the button or the control has changed.
                 Dim OldBackPicture As Image = cmdBackPicture.Image
-                cmdBackPicture.Image = Image.FromFile(SelectPicture.FileName)
+                Try
+                    cmdBackPicture.Image = Image.FromFile(SelectPicture.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
 
                 If Not m_BackgroundInitFlag Then defMyControl.BackPicture = cmdBackPicture.Image
                 If Not OldBackPicture Is Nothing Then OldBackPicture.Dispose()
@@ -495,7 +499,11 @@ Partial Public Class frmPropertyPage
                 ' Same as the background picture: the file stays open while the image lives, and
                 ' an unreadable file throws before anything changes.
                 Dim OldAlarmPicture As Image = cmdAlarmPicture.Image
-                cmdAlarmPicture.Image = Image.FromFile(SelectPicture.FileName)
+                Try
+                    cmdAlarmPicture.Image = Image.FromFile(SelectPicture.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
 
                 If Not m_AlarmInitFlag Then
                     ' The item receives the same Image object the button shows. That shared object

@@ -382,7 +382,14 @@ Partial Public Class frmPropertyPage
             "|All files (*.*)|*.*"
         aOpenFileDialog.RestoreDirectory = True
         If (aOpenFileDialog.ShowDialog() = DialogResult.OK) AndAlso (aOpenFileDialog.FileName <> "") Then
-            cmdAreaBackPicture.Image = Image.FromFile(aOpenFileDialog.FileName)
+            Dim aImage As Image
+            Try
+                aImage = Image.FromFile(aOpenFileDialog.FileName)
+            Catch ex As OutOfMemoryException
+                Exit Sub
+            End Try
+            If cmdAreaBackPicture.Image IsNot Nothing Then cmdAreaBackPicture.Image.Dispose()
+            cmdAreaBackPicture.Image = aImage
             If m_GeneralInitFlag = False Then
                 defMyControl.AreaBackPicture = cmdAreaBackPicture.Image
             End If

@@ -26,6 +26,7 @@ Partial Public Class frmPropertyPage
         If PickBarColor(cmdBarFillEndColor, CInt(vscBarFillEndColorAlpha.Value)) Then
             ' As with the start colour, a fill colour drops the bar's picture.
             If cmdBarPicture.Image IsNot Nothing Then
+                cmdBarPicture.Image.Dispose()
                 cmdBarPicture.Image = Nothing
                 SelectedBar.Picture = Nothing
             End If
@@ -66,7 +67,14 @@ Partial Public Class frmPropertyPage
             "|All files (*.*)|*.*"
         aOpenFileDialog.RestoreDirectory = True
         If (aOpenFileDialog.ShowDialog() = DialogResult.OK) AndAlso (aOpenFileDialog.FileName <> "") Then
-            cmdBarPicture.Image = Image.FromFile(aOpenFileDialog.FileName)
+            Dim aImage As Image
+            Try
+                aImage = Image.FromFile(aOpenFileDialog.FileName)
+            Catch ex As OutOfMemoryException
+                Exit Sub
+            End Try
+            If cmdBarPicture.Image IsNot Nothing Then cmdBarPicture.Image.Dispose()
+            cmdBarPicture.Image = aImage
             If m_BarInitFlag = False Then
                 SelectedBar.Picture = cmdBarPicture.Image
                 defMyControl.cstRedraw()
@@ -197,6 +205,7 @@ Partial Public Class frmPropertyPage
             cmdBandColor.BackColor = aColorDialog.Color
             ' A band shows either its colour or its picture: a colour drops the picture.
             If cmdBandPicture.Image IsNot Nothing Then
+                cmdBandPicture.Image.Dispose()
                 cmdBandPicture.Image = Nothing
                 defMyControl.Bands(lstBandCollection.SelectedIndex).Picture = Nothing
             End If
@@ -213,7 +222,14 @@ Partial Public Class frmPropertyPage
             "|All files (*.*)|*.*"
         aOpenFileDialog.RestoreDirectory = True
         If (aOpenFileDialog.ShowDialog() = DialogResult.OK) AndAlso (aOpenFileDialog.FileName <> "") Then
-            cmdBandPicture.Image = Image.FromFile(aOpenFileDialog.FileName)
+            Dim aImage As Image
+            Try
+                aImage = Image.FromFile(aOpenFileDialog.FileName)
+            Catch ex As OutOfMemoryException
+                Exit Sub
+            End Try
+            If cmdBandPicture.Image IsNot Nothing Then cmdBandPicture.Image.Dispose()
+            cmdBandPicture.Image = aImage
             If m_BandInitFlag = False Then
                 defMyControl.Bands(lstBandCollection.SelectedIndex).Picture = cmdBandPicture.Image
                 defMyControl.cstRedraw()

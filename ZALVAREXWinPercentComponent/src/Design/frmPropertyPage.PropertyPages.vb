@@ -488,7 +488,11 @@ Partial Public Class frmPropertyPage
 				' Image.FromFile keeps the file open until disposed. The button and the control
 				' share this instance.
 				Dim oldPicture As Image = Me.cmdFramePicture.Image
-				Me.cmdFramePicture.Image = Image.FromFile(openPicture.FileName)
+				Try
+					Me.cmdFramePicture.Image = Image.FromFile(openPicture.FileName)
+				Catch ex As System.OutOfMemoryException
+					Exit Sub
+				End Try
 				If Not Me.m_FrameInitFlag Then
 					Me.defMyControl.FramePicture = Me.cmdFramePicture.Image
 				End If
@@ -773,7 +777,11 @@ Partial Public Class frmPropertyPage
 				' The button and the selected portion share this Image instance. The file stays
 				' open while it lives.
 				Dim oldPicture As Image = Me.cmdPortionPicture.Image
-				Me.cmdPortionPicture.Image = Image.FromFile(openPicture.FileName)
+				Try
+					Me.cmdPortionPicture.Image = Image.FromFile(openPicture.FileName)
+				Catch ex As System.OutOfMemoryException
+					Exit Sub
+				End Try
 				If Not Me.m_PortionInitFlag Then
 					Me.defMyControl.Portions.Item(Me.lstPortionCollection.SelectedIndex).Picture = Me.cmdPortionPicture.Image
 					Me.defMyControl.cstRedraw()
