@@ -67,8 +67,9 @@ Public Class PercentComponentEditor
                 End If
             End If
 
-            Dim dlg As New frmPropertyPage(baseControl)
-            componentChanged = (dlg.ShowDialog(owner) = DialogResult.OK)
+            Using dlg As New frmPropertyPage(baseControl)
+                componentChanged = (dlg.ShowDialog(owner) = DialogResult.OK)
+            End Using
             ' The items are read again, so those added or removed on the page are the ones reported.
             If componentChanged AndAlso changeService IsNot Nothing Then
                 For Each item As Object In Parts(baseControl)
