@@ -529,7 +529,11 @@ Partial Public Class frmPropertyPage
         If myOpenFileDialog.FileName = "" Then Exit Sub
 
         Dim OldPanelPicture As System.Drawing.Image = cmdPanelBackPicture.Image
-        cmdPanelBackPicture.Image = System.Drawing.Image.FromFile(myOpenFileDialog.FileName)
+        Try
+            cmdPanelBackPicture.Image = System.Drawing.Image.FromFile(myOpenFileDialog.FileName)
+        Catch ex As OutOfMemoryException
+            Exit Sub
+        End Try
         If m_PanelInitFlag = False Then
             ' The panel receives the same Image object the button shows.
             defMyControl.Panels(lstPanelCollection.SelectedIndex).BackPicture = cmdPanelBackPicture.Image

@@ -156,13 +156,19 @@ Partial Public Class frmPropertyPage
                 ' Image.FromFile keeps the file locked until the image is disposed. A file that is
                 ' not a readable image makes FromFile throw, and the "All files" filter lets such
                 ' a file be chosen.
-                cmdHandPicture.Image = Image.FromFile(myOpenFileDialog.FileName)
+                Dim OldPicture As Image = cmdHandPicture.Image
+                Try
+                    cmdHandPicture.Image = Image.FromFile(myOpenFileDialog.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
                 ' The button shows the new picture even while m_HandInitFlag is set; only the
                 ' write into the hand and the redraw are gated.
                 If m_HandInitFlag = False Then
                     Me.defMyControl.Hands(lstHandCollection.SelectedIndex).Picture = cmdHandPicture.Image
                     Me.defMyControl.cstRedraw()
                 End If
+                If Not OldPicture Is Nothing Then OldPicture.Dispose()
             End If
         End If
     End Sub
@@ -462,11 +468,17 @@ Partial Public Class frmPropertyPage
         myOpenFileDialog.RestoreDirectory = True
         If myOpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If myOpenFileDialog.FileName <> "" Then
-                cmdHandRotorPicture.Image = Image.FromFile(myOpenFileDialog.FileName)
+                Dim OldRotorPicture As Image = cmdHandRotorPicture.Image
+                Try
+                    cmdHandRotorPicture.Image = Image.FromFile(myOpenFileDialog.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
                 If m_HandInitFlag = False Then
                     Me.defMyControl.Hands(lstHandCollection.SelectedIndex).RotorPicture = cmdHandRotorPicture.Image
                     Me.defMyControl.cstRedraw()
                 End If
+                If Not OldRotorPicture Is Nothing Then OldRotorPicture.Dispose()
             End If
         End If
     End Sub
