@@ -34,8 +34,9 @@ Public Class KnobComponentEditor
             End If
 
             Try
-                Dim dlg As New frmPropertyPage(baseControl)
-                componentChanged = (dlg.ShowDialog(owner) = System.Windows.Forms.DialogResult.OK)
+                Using dlg As New frmPropertyPage(baseControl)
+                    componentChanged = (dlg.ShowDialog(owner) = System.Windows.Forms.DialogResult.OK)
+                End Using
                 Return componentChanged
             Finally
                 If componentChanged AndAlso changeService IsNot Nothing Then

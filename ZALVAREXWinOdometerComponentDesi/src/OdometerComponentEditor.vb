@@ -32,8 +32,9 @@ Public Class OdometerComponentEditor
                 End If
             End If
 
-            Dim dlg As New frmPropertyPage(baseControl)
-            componentChanged = (dlg.ShowDialog(owner) = System.Windows.Forms.DialogResult.OK)
+            Using dlg As New frmPropertyPage(baseControl)
+                componentChanged = (dlg.ShowDialog(owner) = System.Windows.Forms.DialogResult.OK)
+            End Using
             If componentChanged AndAlso changeService IsNot Nothing Then
                 changeService.OnComponentChanged(baseControl, Nothing, Nothing, Nothing)
             End If

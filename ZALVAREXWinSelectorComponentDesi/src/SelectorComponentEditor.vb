@@ -44,8 +44,9 @@ Namespace Global.ZALVAREX.Win.SelectorComponent.Design
                 End If
 
                 Try
-                    Dim dlg As New frmPropertyPage(baseControl)
-                    componentChanged = (dlg.ShowDialog(owner) = System.Windows.Forms.DialogResult.OK)
+                    Using dlg As New frmPropertyPage(baseControl)
+                        componentChanged = (dlg.ShowDialog(owner) = System.Windows.Forms.DialogResult.OK)
+                    End Using
                     Return componentChanged
                 Finally
                     If componentChanged AndAlso changeService IsNot Nothing Then

@@ -32,8 +32,9 @@ Public Class GaugeComponentEditor
             End If
 
             Try
-                Dim dlg As New frmPropertyPage(baseControl)
-                componentChanged = (dlg.ShowDialog(owner) = System.Windows.Forms.DialogResult.OK)
+                Using dlg As New frmPropertyPage(baseControl)
+                    componentChanged = (dlg.ShowDialog(owner) = System.Windows.Forms.DialogResult.OK)
+                End Using
                 Return componentChanged
             Finally
                 ' Inside the still-open transaction, so the changes make one undo unit.

@@ -46,8 +46,9 @@ Public Class TrendComponentEditor
             End If
 
             Try
-                Dim dlg As New frmPropertyPage(baseControl)
-                componentChanged = (dlg.ShowDialog(owner) = System.Windows.Forms.DialogResult.OK)
+                Using dlg As New frmPropertyPage(baseControl)
+                    componentChanged = (dlg.ShowDialog(owner) = System.Windows.Forms.DialogResult.OK)
+                End Using
                 Return componentChanged
             Finally
                 If componentChanged AndAlso (Not changeService Is Nothing) Then
