@@ -22,7 +22,7 @@ Public Class ctlTrendLogDemo
         xyData(0, 8) = 60
         xyData(0, 9) = 70
         xyData(0, 10) = 80
-        xyData(0, 11) = 80
+        xyData(0, 11) = 90
         xyData(0, 12) = 100
         xyData(0, 13) = 1000
 
