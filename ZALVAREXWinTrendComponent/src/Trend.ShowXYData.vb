@@ -58,17 +58,21 @@ Partial Public Class Trend
         Static d_XDispMin, d_XDispMax, g_StartValue, g_StopValue As Double
         Static nVarID As Integer                        '資料軌編號，Index從零開始
 
+        ' mi_InitXMin stays linear; on a log X axis it is taken as log10 here, as X_Convert takes
+        ' the display limits.
+        Dim nInitXMin As Double = mi_InitXMin
+        If m_XDataType > 0 Then nInitXMin = MyLog10(mi_InitXMin)
         'Sweep模式用
-        mi_SpanValue = (mi_XDisplayMax - mi_InitXMin) / (mi_XDisplayMax - mi_XDisplayMin)
+        mi_SpanValue = (mi_XDisplayMax - nInitXMin) / (mi_XDisplayMax - mi_XDisplayMin)
         ' Page start for the sweep is found by counting whole display widths from mi_InitXMin to
         ' mi_XDisplayMax. Example: InitXMin 0 and a display of 150 to 250 (width 100) give 2.5, so
         ' the page covers 200 to 300. An exact count such as 3.0 steps back one page, so a value
         ' landing on a page end stays on the full page instead of opening an empty one. The
         ' display width must not be zero.
         If Fix(mi_SpanValue) < mi_SpanValue Then
-            mi_SpanValue = mi_InitXMin + Fix(mi_SpanValue) * (mi_XDisplayMax - mi_XDisplayMin)
+            mi_SpanValue = nInitXMin + Fix(mi_SpanValue) * (mi_XDisplayMax - mi_XDisplayMin)
         Else
-            mi_SpanValue = mi_InitXMin + (Fix(mi_SpanValue) - 1) * (mi_XDisplayMax - mi_XDisplayMin)
+            mi_SpanValue = nInitXMin + (Fix(mi_SpanValue) - 1) * (mi_XDisplayMax - mi_XDisplayMin)
         End If
 
         d_XDispMin = mi_SpanValue

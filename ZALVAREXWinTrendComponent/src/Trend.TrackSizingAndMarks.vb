@@ -389,7 +389,7 @@ sub_end:
     ''' <summary>
     ''' Flag True copies the public X range into the mi_ fields, taking log10 when m_XDataType &gt;
     ''' 0. Flag False writes them back, using 10^ for the log case. For example, m_XMax=1000 becomes
-    ''' mi_XMax=3. mi_InitXMin is converted in place from its own value.
+    ''' mi_XMax=3.
     ''' </summary>
     Private Sub X_Convert(ByVal Flag As Boolean)
         '将时间值进行对数化处理
@@ -400,7 +400,6 @@ sub_end:
                 mi_XDisplayMax = MyLog10(m_XDisplayMax)
                 mi_XDisplayMin = MyLog10(m_XDisplayMin)
                 mi_DataCursorX = MyLog10(m_DataCursorX)
-                mi_InitXMin = MyLog10(mi_InitXMin)
             Else
                 mi_XMax = m_XMax
                 mi_XMin = m_XMin
