@@ -103,6 +103,18 @@ Public Class AnnunciatorTests
     End Sub
 
     <Fact>
+    Sub DesignerKeepsACaptionAlignModeOfZero()
+        ' The designer writes a property only where ShouldSerializeValue says so; a reload starts
+        ' from a new item, whose AlignMode is 4.
+        Dim prop = System.ComponentModel.TypeDescriptor.GetProperties(GetType(CaptionItem))("AlignMode")
+        Dim saved As New CaptionItem With {.AlignMode = 0}
+        Dim reloaded As New CaptionItem
+        If prop.ShouldSerializeValue(saved) Then prop.SetValue(reloaded, prop.GetValue(saved))
+        Assert.Equal(0, reloaded.AlignMode)
+        Assert.False(prop.ShouldSerializeValue(New CaptionItem))
+    End Sub
+
+    <Fact>
     Sub AboutVerbShowsTheAboutBox()
         Dim surface As DesignSurface = Nothing
         Dim designer = DesignHost.DesignHost.Design(GetType(Annunciator), surface)

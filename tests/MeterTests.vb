@@ -120,6 +120,18 @@ Public Class MeterTests
     End Sub
 
     <Fact>
+    Sub CaptionAlignModeSurvivesTheDesignerCode()
+        ' The designer writes a value only where ShouldSerializeValue says so; reloading sets it on a new caption.
+        Dim align = System.ComponentModel.TypeDescriptor.GetProperties(GetType(CaptionItem))("AlignMode")
+        For Each mode As Integer In {0, 4, 8}
+            Dim saved As New CaptionItem With {.AlignMode = mode}
+            Dim loaded As New CaptionItem()
+            If align.ShouldSerializeValue(saved) Then align.SetValue(loaded, align.GetValue(saved))
+            Assert.Equal(mode, loaded.AlignMode)
+        Next
+    End Sub
+
+    <Fact>
     Sub TicsAndNumbersFollowTheArcInBothDirections()
         Using f As New Form()
             Dim m = NewMeter(f)

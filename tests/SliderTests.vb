@@ -145,6 +145,18 @@ Public Class SliderTests
     End Sub
 
     <Fact>
+    Sub MajorTicNumIsKeptWhenSetBeforeNumAsDesignerCodeDoes()
+        ' Designer code writes MajorTicNum before Num (alphabetical order).
+        Using t As New TicItem()
+            t.MajorTicNum = 12
+            t.Num = 24
+            Assert.Equal(12, t.MajorTicNum)
+            t.MajorTicNum = 1
+            Assert.Equal(12, t.MajorTicNum)
+        End Using
+    End Sub
+
+    <Fact>
     Sub LibraryPictureStandsForTheCustomPicture()
         Using s As New Slider(), custom As New Bitmap(4, 4)
             s.BarOnPicture = custom
