@@ -58,17 +58,21 @@ Partial Public Class Trend
         Static d_XDispMin, d_XDispMax, g_StartValue, g_StopValue As Double
         Static nVarID As Integer                        '資料軌編號，Index從零開始
 
+        ' mi_InitXMin stays linear; on a log X axis it is taken as log10 here, as X_Convert takes
+        ' the display limits.
+        Dim nInitXMin As Double = mi_InitXMin
+        If m_XDataType > 0 Then nInitXMin = MyLog10(mi_InitXMin)
         'Sweep模式用
-        mi_SpanValue = (mi_XDisplayMax - mi_InitXMin) / (mi_XDisplayMax - mi_XDisplayMin)
+        mi_SpanValue = (mi_XDisplayMax - nInitXMin) / (mi_XDisplayMax - mi_XDisplayMin)
         ' Page start for the sweep is found by counting whole display widths from mi_InitXMin to
         ' mi_XDisplayMax. Example: InitXMin 0 and a display of 150 to 250 (width 100) give 2.5, so
         ' the page covers 200 to 300. An exact count such as 3.0 steps back one page, so a value
         ' landing on a page end stays on the full page instead of opening an empty one. The
         ' display width must not be zero.
         If Fix(mi_SpanValue) < mi_SpanValue Then
-            mi_SpanValue = mi_InitXMin + Fix(mi_SpanValue) * (mi_XDisplayMax - mi_XDisplayMin)
+            mi_SpanValue = nInitXMin + Fix(mi_SpanValue) * (mi_XDisplayMax - mi_XDisplayMin)
         Else
-            mi_SpanValue = mi_InitXMin + (Fix(mi_SpanValue) - 1) * (mi_XDisplayMax - mi_XDisplayMin)
+            mi_SpanValue = nInitXMin + (Fix(mi_SpanValue) - 1) * (mi_XDisplayMax - mi_XDisplayMin)
         End If
 
         d_XDispMin = mi_SpanValue
@@ -171,7 +175,9 @@ Partial Public Class Trend
                 rcLine.X = rcClient.Left
                 rcLine.Width = rcClient.Width
             End If
-            g.FillRectangle(New SolidBrush(m_SweepLineColor), rcLine)
+            Using br As New SolidBrush(m_SweepLineColor)
+                g.FillRectangle(br, rcLine)
+            End Using
         Next 'For nVarID = 0 To m_Tracks.Count - 1
     End Sub
 
@@ -224,13 +230,14 @@ Partial Public Class Trend
         Static nScaleStopPos As Integer     '刻度軸終止位置
         Dim rcBound As Rectangle            '填滿區域外框
 
-        Dim GP As Drawing2D.GraphicsPath = New Drawing2D.GraphicsPath
+        Dim GP As Drawing2D.GraphicsPath
 
         ' Nothing is drawn when the track has no scale, the curve has no stored samples, or the
         ' curve is hidden.
-        If m_Tracks(m_Vars(nVarID).TrackID).Scales.Count = 0 Then Exit Sub
+        If m_Tracks(Math.Min(m_Vars(nVarID).TrackID, m_Tracks.Count - 1)).Scales.Count = 0 Then Exit Sub
         If m_Vars(nVarID).m_BufIndex = 0 Then Exit Sub
         If m_Vars(nVarID).Visible = False Then Exit Sub
+        GP = New Drawing2D.GraphicsPath
 
         g_XSpanDisp = nXDispMax - nXDispMin
 
@@ -291,6 +298,7 @@ Partial Public Class Trend
             g_LineColor = .LineColor
             g_AreaFill = .AreaFill
             g_SetPointValue = .SetPointValue
+            If g_DataType <> 0 Then g_SetPointValue = MyLog10(g_SetPointValue)
             g_LineWidth = .LineWidth
             g_PointShape = .PointShape
             g_PointSize = .PointSize
@@ -432,7 +440,9 @@ Partial Public Class Trend
                             If pnt(1).Y <> pnt(0).Y Or pnt(2).Y <> pnt(0).Y Then
                                 If g_GradientMode = 0 Then
                                     'Draw Area
-                                    g.FillPolygon(New SolidBrush(g_FillStartColor), pnt)
+                                    Using sb As New SolidBrush(g_FillStartColor)
+                                        g.FillPolygon(sb, pnt)
+                                    End Using
                                 Else 'If g_GradientMode = 0 Then
                                     GP.AddPolygon(pnt)
                                     rcBound = Rectangle.Truncate(GP.GetBounds)
@@ -452,7 +462,9 @@ Partial Public Class Trend
                             If g_LineWidth > 0 Then
                                 If nCurPntX <> nPrePntX Or nCurPntY <> nPrePntY Then
                                     'Draw Line
-                                    g.DrawLine(New Pen(g_LineColor, nLineWidth), nCurPntX, nCurPntY, nPrePntX, nPrePntY)
+                                    Using pn As New Pen(g_LineColor, nLineWidth)
+                                        g.DrawLine(pn, nCurPntX, nCurPntY, nPrePntX, nPrePntY)
+                                    End Using
                                 End If 'If nCurPntX <> nPrePntX Or nCurPntY <> nPrePntY Then
                             End If 'If g_LineWidth > 0 Then
                         End If 'If b_IsBrokenX = False Then
@@ -483,7 +495,9 @@ Partial Public Class Trend
                             If pnt(1).Y <> pnt(0).Y Then
                                 If g_GradientMode = 0 Then
                                     'Draw Area
-                                    g.FillPolygon(New SolidBrush(g_FillStartColor), pnt)
+                                    Using sb As New SolidBrush(g_FillStartColor)
+                                        g.FillPolygon(sb, pnt)
+                                    End Using
                                 Else 'If g_GradientMode = 0 Then
                                     GP.AddPolygon(pnt)
                                     rcBound = Rectangle.Truncate(GP.GetBounds)

@@ -112,9 +112,15 @@ Partial Public Class frmPropertyPage
             If SelectPicture.FileName <> "" Then
                 ' FromFile keeps the file open until the image is disposed. A file that cannot be
                 ' read as an image throws here, before the button or the control has changed.
-                cmdBackPicture.Image = Image.FromFile(SelectPicture.FileName)
+                Dim OldBackPicture As Image = cmdBackPicture.Image
+                Try
+                    cmdBackPicture.Image = Image.FromFile(SelectPicture.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
 
                 If Not m_BackgroundInitFlag Then defMyControl.BackPicture = cmdBackPicture.Image
+                If Not OldBackPicture Is Nothing Then OldBackPicture.Dispose()
             End If
         End If
     End Sub
@@ -492,7 +498,12 @@ Partial Public Class frmPropertyPage
             If SelectPicture.FileName <> "" Then
                 ' Same as the background picture: the file stays open while the image lives, and
                 ' an unreadable file throws before anything changes.
-                cmdAlarmPicture.Image = Image.FromFile(SelectPicture.FileName)
+                Dim OldAlarmPicture As Image = cmdAlarmPicture.Image
+                Try
+                    cmdAlarmPicture.Image = Image.FromFile(SelectPicture.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
 
                 If Not m_AlarmInitFlag Then
                     ' The item receives the same Image object the button shows. That shared object
@@ -501,6 +512,7 @@ Partial Public Class frmPropertyPage
                     defMyControl.Alarms.Item(lstAlarmCollection.SelectedIndex).Picture = cmdAlarmPicture.Image
                     defMyControl.cstRedraw()
                 End If
+                If Not OldAlarmPicture Is Nothing Then OldAlarmPicture.Dispose()
             End If
         End If
     End Sub
@@ -581,6 +593,7 @@ Partial Public Class frmPropertyPage
         ChooseFont.Font = defMyControl.Alarms.Item(lstAlarmCollection.SelectedIndex).TextFont
         If ChooseFont.ShowDialog() = DialogResult.OK Then
             defMyControl.Alarms.Item(lstAlarmCollection.SelectedIndex).TextFont = ChooseFont.Font
+            defMyControl.cstRedraw()
         End If
     End Sub
 

@@ -139,9 +139,17 @@ Partial Public Class frmPropertyPage
                 ' Image.FromFile keeps the file locked until the image is disposed. The same Image
                 ' object is handed to the control, so the button and the control share one
                 ' instance.
-                cmdBackPicture.Image = Image.FromFile(pDlg.FileName)
+                Dim pOldImage As Image = cmdBackPicture.Image
+                Try
+                    cmdBackPicture.Image = Image.FromFile(pDlg.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
                 If m_BackgroundInitFlag = False Then
                     defMyControl.BackPicture = cmdBackPicture.Image
+                End If
+                If pOldImage IsNot Nothing Then
+                    pOldImage.Dispose()
                 End If
             End If
         End If
@@ -597,7 +605,11 @@ Partial Public Class frmPropertyPage
             If pDlg.FileName <> "" Then
                 ' The file stays locked while this image exists. The same Image object becomes the
                 ' style's OffPicture.
-                cmdLedStyleOffPicture.Image = Image.FromFile(pDlg.FileName)
+                Try
+                    cmdLedStyleOffPicture.Image = Image.FromFile(pDlg.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
                 If m_LEDStyleInitFlag = False Then
                     defMyControl.LedStyles(lstLedStyleCollection.SelectedIndex).OffPicture = cmdLedStyleOffPicture.Image
                     defMyControl.cstRedraw()
@@ -641,7 +653,11 @@ Partial Public Class frmPropertyPage
             If pDlg.FileName <> "" Then
                 ' The file stays locked while this image exists. The same Image object becomes the
                 ' style's OnPicture.
-                cmdLedStyleOnPicture.Image = Image.FromFile(pDlg.FileName)
+                Try
+                    cmdLedStyleOnPicture.Image = Image.FromFile(pDlg.FileName)
+                Catch ex As OutOfMemoryException
+                    Exit Sub
+                End Try
                 If m_LEDStyleInitFlag = False Then
                     defMyControl.LedStyles(lstLedStyleCollection.SelectedIndex).OnPicture = cmdLedStyleOnPicture.Image
                     defMyControl.cstRedraw()
