@@ -43,98 +43,98 @@ Partial Public Class Trend
     ''' </summary>
     Function cstCursorValue(ByVal nVarID As Integer) As Double
         Dim nResult As Double
-        Dim nNewlatestX As Integer
-        Dim nPreviousX As Double
-        Dim nNewY As Double
-        Dim nPreviousY As Double
+        Dim nIndex As Integer
+        Dim nX As Double
+        Dim nY As Double
+        Dim nCursorY As Double
         On Error GoTo ERROR_
 
         If m_DataCursorMode = 0 Then Exit Function
         If nVarID < 0 Or nVarID > m_Vars.Count - 1 Then Exit Function
         If mi_YDataBuf Is Nothing Then Exit Function
         If DoT2() = False Then Exit Function
-        nNewlatestX = GetIndexByCursorX(m_DataCursorX, nVarID)
+        nIndex = GetIndexByCursorX(m_DataCursorX, nVarID)
 
         If Me.m_Tracks.Item(Me.m_Vars.Item(nVarID).TrackID).Scales.Item(Me.m_Vars.Item(nVarID).ScaleID).DataType = 0 Then
-            nNewY = mi_YDataBuf(nNewlatestX, nVarID)
+            nY = mi_YDataBuf(nIndex, nVarID)
         Else
             ' On a log scale the value is taken as log10 here and raised back with 10^ at the end,
             ' so interpolation is linear in log space. Example: 10 at X 2 and 1000 at X 4 give 100
             ' at X 3, not 505.
-            nNewY = MyLog10(mi_YDataBuf(nNewlatestX, nVarID))
+            nY = MyLog10(mi_YDataBuf(nIndex, nVarID))
         End If
 
         If m_XDataType = 0 Then
-            nPreviousX = mi_XDataBuf(nNewlatestX, nVarID)
+            nX = mi_XDataBuf(nIndex, nVarID)
             ' The cursor is kept in the same space as the buffered X (log10 when XDataType is
             ' non-zero), so the comparisons below stay consistent.
             mi_DataCursorX = m_DataCursorX
         Else
-            nPreviousX = MyLog10(mi_XDataBuf(nNewlatestX, nVarID))
+            nX = MyLog10(mi_XDataBuf(nIndex, nVarID))
             mi_DataCursorX = MyLog10(m_DataCursorX)
         End If
         If m_DataCursorMode = 1 Then
             ' Cursor before the first sample or past the latest one has no neighbour on that side,
             ' so the nearest sample is held instead of extrapolating.
-            If (nNewlatestX = 0 And mi_DataCursorX < nPreviousX) Then
-                nPreviousY = nNewY
-            ElseIf (nNewlatestX = GetDispLatestBufIndex(nVarID) And mi_DataCursorX > nPreviousX) Then
-                nPreviousY = nNewY
-            ElseIf (mi_DataCursorX = nPreviousX) Then
-                nPreviousY = nNewY
+            If (nIndex = 0 And mi_DataCursorX < nX) Then
+                nCursorY = nY
+            ElseIf (nIndex = GetDispLatestBufIndex(nVarID) And mi_DataCursorX > nX) Then
+                nCursorY = nY
+            ElseIf (mi_DataCursorX = nX) Then
+                nCursorY = nY
             Else
-                Dim nNewlatestX2 As Integer
+                Dim nIndex2 As Integer
                 ' The second sample is taken on the side where the cursor lies, so the cursor
                 ' falls between the two.
-                If mi_DataCursorX > nPreviousX Then
-                    nNewlatestX2 = nNewlatestX + 1
-                    If nNewlatestX2 > m_BufferSize - 1 Then nNewlatestX2 = 0
+                If mi_DataCursorX > nX Then
+                    nIndex2 = nIndex + 1
+                    If nIndex2 > m_BufferSize - 1 Then nIndex2 = 0
                 Else
-                    nNewlatestX2 = nNewlatestX - 1
+                    nIndex2 = nIndex - 1
                 End If
-                Dim nNewY2 As Double
-                Dim nPreviousX2 As Double
+                Dim nY2 As Double
+                Dim nX2 As Double
                 If Me.m_Tracks.Item(Me.m_Vars.Item(nVarID).TrackID).Scales.Item(Me.m_Vars.Item(nVarID).ScaleID).DataType = 0 Then
-                    nNewY2 = mi_YDataBuf(nNewlatestX2, nVarID)
+                    nY2 = mi_YDataBuf(nIndex2, nVarID)
                 Else
-                    nNewY2 = MyLog10(mi_YDataBuf(nNewlatestX2, nVarID))
+                    nY2 = MyLog10(mi_YDataBuf(nIndex2, nVarID))
                 End If
                 If m_XDataType = 0 Then
-                    nPreviousX2 = mi_XDataBuf(nNewlatestX2, nVarID)
+                    nX2 = mi_XDataBuf(nIndex2, nVarID)
                 Else
-                    nPreviousX2 = MyLog10(mi_XDataBuf(nNewlatestX2, nVarID))
+                    nX2 = MyLog10(mi_XDataBuf(nIndex2, nVarID))
                 End If
                 Select Case m_Vars.Item(nVarID).GraphType
                     Case 0
                         ' Two samples with the same X would divide by zero, so the first value is
                         ' used.
-                        If nPreviousX2 = nPreviousX Then
-                            nPreviousY = nNewY
+                        If nX2 = nX Then
+                            nCursorY = nY
                         Else
                             ' Linear interpolation. Example: Y 10 at X 2 and Y 30 at X 4 with the
                             ' cursor at 3 give 10 + 1 * 20 / 2 = 20.
-                            nPreviousY = nNewY + (mi_DataCursorX - nPreviousX) * (nNewY2 - nNewY) / (nPreviousX2 - nPreviousX)
+                            nCursorY = nY + (mi_DataCursorX - nX) * (nY2 - nY) / (nX2 - nX)
                         End If
                     Case 1, 2 ' stair
                         ' Stair lines hold a value until the next sample: right of the found
                         ' sample its own value applies, left of it the earlier sample's value.
-                        If mi_DataCursorX > nPreviousX Then
-                            nPreviousY = nNewY
+                        If mi_DataCursorX > nX Then
+                            nCursorY = nY
                         Else
-                            nPreviousY = nNewY2
+                            nCursorY = nY2
                         End If
                     Case 3 ' bar
-                        nPreviousY = nNewY
+                        nCursorY = nY
                 End Select
             End If
         Else
-            nPreviousY = nNewY
+            nCursorY = nY
         End If
 
         If Me.m_Tracks.Item(Me.m_Vars.Item(nVarID).TrackID).Scales.Item(Me.m_Vars.Item(nVarID).ScaleID).DataType > 0 Then
-            nResult = CDbl(Math.Pow(10, nPreviousY))
+            nResult = CDbl(Math.Pow(10, nCursorY))
         Else
-            nResult = nPreviousY
+            nResult = nCursorY
         End If
         Return nResult
         Exit Function
