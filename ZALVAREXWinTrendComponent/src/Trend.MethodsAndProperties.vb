@@ -310,10 +310,10 @@ ERROR_:
         If mi_YDataBuf Is Nothing Then Exit Sub
 
         Dim i As Integer, j As Integer, k As Integer, nIndex() As Integer, nCount() As Integer
-        Dim m_Arr1(,) As Double, m_Arr2(,) As Double
+        Dim nOldXBuf(,) As Double, nOldYBuf(,) As Double
 
-        m_Arr1 = mi_XDataBuf
-        m_Arr2 = mi_YDataBuf
+        nOldXBuf = mi_XDataBuf
+        nOldYBuf = mi_YDataBuf
         ReDim nIndex(m_Vars.Count - 1)
         ReDim nCount(m_Vars.Count - 1)
         For i = 0 To m_Vars.Count - 1
@@ -327,7 +327,7 @@ ERROR_:
                 k = nIndex(i) - nCount(i) + 1 + j
                 If k < 0 Then k += m_BufferSize
                 ' A sample exactly at X is kept here and also in cstClearBefore.
-                If m_Arr1(k, i) <= X Then SaveDataToBuf(i, m_Arr1(k, i), m_Arr2(k, i))
+                If nOldXBuf(k, i) <= X Then SaveDataToBuf(i, nOldXBuf(k, i), nOldYBuf(k, i))
             Next
             If m_StatEnabled Then GetFullStatistic(i)
         Next
@@ -342,13 +342,13 @@ ERROR_:
     Sub cstClearBefore(ByVal X As Double)
         On Error GoTo ERROR_
         Dim i As Integer, j As Integer, k As Integer, nIndex() As Integer, nCount() As Integer
-        Dim m_Arr1(,) As Double, m_Arr2(,) As Double
+        Dim nOldXBuf(,) As Double, nOldYBuf(,) As Double
 
         If X < m_XMin Or X > m_XMax Then Exit Sub
         If mi_YDataBuf Is Nothing Then Exit Sub
 
-        m_Arr1 = mi_XDataBuf
-        m_Arr2 = mi_YDataBuf
+        nOldXBuf = mi_XDataBuf
+        nOldYBuf = mi_YDataBuf
         ReDim nIndex(m_Vars.Count - 1)
         ReDim nCount(m_Vars.Count - 1)
         For i = 0 To m_Vars.Count - 1
@@ -361,7 +361,7 @@ ERROR_:
             For j = 0 To nCount(i) - 1
                 k = nIndex(i) - nCount(i) + 1 + j
                 If k < 0 Then k += m_BufferSize
-                If m_Arr1(k, i) >= X Then SaveDataToBuf(i, m_Arr1(k, i), m_Arr2(k, i))
+                If nOldXBuf(k, i) >= X Then SaveDataToBuf(i, nOldXBuf(k, i), nOldYBuf(k, i))
             Next
             If m_StatEnabled Then GetFullStatistic(i)
         Next
