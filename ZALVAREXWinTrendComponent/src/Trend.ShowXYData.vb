@@ -336,50 +336,50 @@ Partial Public Class Trend
         '顯示最小與最大索引範圍內所有趨勢資訊
         For nIdx = mi_MinBufIndex To mi_MaxBufIndex
             '計算顯示現職值、實際值
-            nCurBufIdx = mi_BufOffset + nIdx - 1
-            ' Ring buffer: each step joins sample nIdx-1 (nCurBufIdx) to sample nIdx (nPreBufIdx).
+            nPreBufIdx = mi_BufOffset + nIdx - 1
+            ' Ring buffer: each step joins sample nIdx-1 (nPreBufIdx) to sample nIdx (nCurBufIdx).
             ' A single subtraction wraps only once, so mi_BufOffset plus an index must stay below
             ' twice m_BufferSize. Example: size 1000, offset 990 and nIdx 15 give slots 4 and 5.
-            If nCurBufIdx > (m_BufferSize - 1) Then
-                nCurBufIdx = nCurBufIdx - m_BufferSize
-            End If
-            ' The older sample is read only after the first index. On the first index nCurBufIdx
-            ' may point outside the stored range, and nothing derived from it is used there.
-            If nIdx > mi_MinBufIndex Then
-                If m_XDataType = 0 Then
-                    dCur_PntXVal = mi_XDataBuf(nCurBufIdx, nVarID)
-                Else 'If m_XDataType = 0 Then
-                    dCur_PntXVal = MyLog10(mi_XDataBuf(nCurBufIdx, nVarID))
-                End If 'If m_XDataType = 0 Then
-                If g_DataType = 0 Then
-                    dCur_PntYVal = mi_YDataBuf(nCurBufIdx, nVarID)
-                Else 'If g_DataType = 0 Then
-                    dCur_PntYVal = MyLog10(mi_YDataBuf(nCurBufIdx, nVarID))
-                End If 'If g_DataType = 0 Then
-                b_IsVisibleX = dCur_PntXVal >= nXDispMin And dCur_PntXVal <= nXDispMax
-                If l_HasBrokenData Then b_IsBrokenX = IsBrokenX(mi_XDataBuf(nCurBufIdx, nVarID))
-            End If 'If nIdx > mi_MinBufIndex Then
-
-            nPreBufIdx = mi_BufOffset + nIdx
             If nPreBufIdx > (m_BufferSize - 1) Then
                 nPreBufIdx = nPreBufIdx - m_BufferSize
             End If
+            ' The older sample is read only after the first index. On the first index nPreBufIdx
+            ' may point outside the stored range, and nothing derived from it is used there.
+            If nIdx > mi_MinBufIndex Then
+                If m_XDataType = 0 Then
+                    dPre_PntXVal = mi_XDataBuf(nPreBufIdx, nVarID)
+                Else 'If m_XDataType = 0 Then
+                    dPre_PntXVal = MyLog10(mi_XDataBuf(nPreBufIdx, nVarID))
+                End If 'If m_XDataType = 0 Then
+                If g_DataType = 0 Then
+                    dPre_PntYVal = mi_YDataBuf(nPreBufIdx, nVarID)
+                Else 'If g_DataType = 0 Then
+                    dPre_PntYVal = MyLog10(mi_YDataBuf(nPreBufIdx, nVarID))
+                End If 'If g_DataType = 0 Then
+                b_IsVisibleX = dPre_PntXVal >= nXDispMin And dPre_PntXVal <= nXDispMax
+                If l_HasBrokenData Then b_IsBrokenX = IsBrokenX(mi_XDataBuf(nPreBufIdx, nVarID))
+            End If 'If nIdx > mi_MinBufIndex Then
+
+            nCurBufIdx = mi_BufOffset + nIdx
+            If nCurBufIdx > (m_BufferSize - 1) Then
+                nCurBufIdx = nCurBufIdx - m_BufferSize
+            End If
             If m_XDataType = 0 Then
-                dPre_PntXVal = mi_XDataBuf(nPreBufIdx, nVarID)
+                dCur_PntXVal = mi_XDataBuf(nCurBufIdx, nVarID)
             Else 'If m_XDataType = 0 Then
-                dPre_PntXVal = MyLog10(mi_XDataBuf(nPreBufIdx, nVarID))
+                dCur_PntXVal = MyLog10(mi_XDataBuf(nCurBufIdx, nVarID))
             End If 'If m_XDataType = 0 Then
             If g_DataType = 0 Then
-                dPre_PntYVal = mi_YDataBuf(nPreBufIdx, nVarID)
+                dCur_PntYVal = mi_YDataBuf(nCurBufIdx, nVarID)
             Else 'If g_DataType = 0 Then
-                dPre_PntYVal = MyLog10(mi_YDataBuf(nPreBufIdx, nVarID))
+                dCur_PntYVal = MyLog10(mi_YDataBuf(nCurBufIdx, nVarID))
             End If 'If g_DataType = 0 Then
-            b_IsCrossVisibleR = dPre_PntXVal >= nXDispMin And dPre_PntXVal <= nXDispMax
+            b_IsCrossVisibleR = dCur_PntXVal >= nXDispMin And dCur_PntXVal <= nXDispMax
             If nIdx > mi_MinBufIndex Then
                 ' A segment whose ends lie on opposite sides of the window is still drawn, because
                 ' it crosses the whole visible range.
-                b_IsCrossVisibleL = (dCur_PntXVal < nXDispMin And dPre_PntXVal > nXDispMax) _
-                    Or (dPre_PntXVal < nXDispMin And dCur_PntXVal > nXDispMax)
+                b_IsCrossVisibleL = (dPre_PntXVal < nXDispMin And dCur_PntXVal > nXDispMax) _
+                    Or (dCur_PntXVal < nXDispMin And dPre_PntXVal > nXDispMax)
             End If 'If nIdx > mi_MinBufIndex Then
 
             ' Draw when the newer end is visible, the older end is visible, or the segment spans
@@ -394,25 +394,25 @@ Partial Public Class Trend
                         ' clamped; the clip hides what lies outside. Assigning a Double to an
                         ' Integer rounds and throws OverflowException for NaN or out-of-range
                         ' values, so a zero X or Y span fails here.
-                        nCurPntX = rcScale.Right - rcScale.Width * (nXDispMax - dCur_PntXVal) / g_XSpanDisp
+                        nPrePntX = rcScale.Right - rcScale.Width * (nXDispMax - dPre_PntXVal) / g_XSpanDisp
                     Else
-                        nCurPntX = rcScale.Left + rcScale.Width * (nXDispMax - dCur_PntXVal) / g_XSpanDisp
+                        nPrePntX = rcScale.Left + rcScale.Width * (nXDispMax - dPre_PntXVal) / g_XSpanDisp
                     End If
                     If g_IsInvert = False Then
-                        nCurPntY = rcScale.Top + rcScale.Height * (Sub1LogMax - dCur_PntYVal) / g_YSpanDispSub1
+                        nPrePntY = rcScale.Top + rcScale.Height * (Sub1LogMax - dPre_PntYVal) / g_YSpanDispSub1
                     Else
-                        nCurPntY = rcScale.Bottom - rcScale.Height * (Sub1LogMax - dCur_PntYVal) / g_YSpanDispSub1
+                        nPrePntY = rcScale.Bottom - rcScale.Height * (Sub1LogMax - dPre_PntYVal) / g_YSpanDispSub1
                     End If
                 End If
                 If m_Direction = 0 Then
-                    nPrePntX = rcScale.Right - rcScale.Width * (nXDispMax - dPre_PntXVal) / g_XSpanDisp
+                    nCurPntX = rcScale.Right - rcScale.Width * (nXDispMax - dCur_PntXVal) / g_XSpanDisp
                 Else
-                    nPrePntX = rcScale.Left + rcScale.Width * (nXDispMax - dPre_PntXVal) / g_XSpanDisp
+                    nCurPntX = rcScale.Left + rcScale.Width * (nXDispMax - dCur_PntXVal) / g_XSpanDisp
                 End If
                 If g_IsInvert = False Then
-                    nPrePntY = rcScale.Top + rcScale.Height * (Sub1LogMax - dPre_PntYVal) / g_YSpanDispSub1
+                    nCurPntY = rcScale.Top + rcScale.Height * (Sub1LogMax - dCur_PntYVal) / g_YSpanDispSub1
                 Else
-                    nPrePntY = rcScale.Bottom - rcScale.Height * (Sub1LogMax - dPre_PntYVal) / g_YSpanDispSub1
+                    nCurPntY = rcScale.Bottom - rcScale.Height * (Sub1LogMax - dCur_PntYVal) / g_YSpanDispSub1
                 End If
 
                 Select Case g_GraphType
@@ -421,10 +421,10 @@ Partial Public Class Trend
                         If nIdx = mi_MinBufIndex Then
                             ' The first sample has no older neighbour. Draw a dot of line width so
                             ' a lone sample stays visible, add its marker, then move on.
-                            If g_LineWidth > 0 Then DrawPoint(g, 1, g_LineWidth, g_LineColor, g_LineColor, 0, 0, g_LineColor, nPrePntX, nPrePntY)
+                            If g_LineWidth > 0 Then DrawPoint(g, 1, g_LineWidth, g_LineColor, g_LineColor, 0, 0, g_LineColor, nCurPntX, nCurPntY)
                             If g_PointShape > 0 Then
-                                If g_ShadowWidth > 0 Then DrawPoint(g, g_PointShape, g_PointSize, Color.FromArgb(96, Color.Black), Color.FromArgb(96, Color.Black), 0, g_BorderSize, Color.FromArgb(96, Color.Black), nPrePntX + g_ShadowWidth, nPrePntY + g_ShadowWidth)
-                                DrawPoint(g, g_PointShape, g_PointSize, g_FillStartColor, g_FillEndColor, g_GradientMode, g_BorderSize, g_BorderColor, nPrePntX, nPrePntY)
+                                If g_ShadowWidth > 0 Then DrawPoint(g, g_PointShape, g_PointSize, Color.FromArgb(96, Color.Black), Color.FromArgb(96, Color.Black), 0, g_BorderSize, Color.FromArgb(96, Color.Black), nCurPntX + g_ShadowWidth, nCurPntY + g_ShadowWidth)
+                                DrawPoint(g, g_PointShape, g_PointSize, g_FillStartColor, g_FillEndColor, g_GradientMode, g_BorderSize, g_BorderColor, nCurPntX, nCurPntY)
                             End If
                             Continue For
                         End If 'If nIdx = mi_MinBufIndex Then
@@ -433,9 +433,9 @@ Partial Public Class Trend
                         ' height. A broken X suppresses fill and line, but markers are still
                         ' drawn.
                         If b_IsBrokenX = False And g_AreaFill = True Then
-                            pnt(0).X = nCurPntX : pnt(0).Y = nSetPointPosY      '起始點用指定值
-                            pnt(1).X = pnt(0).X : pnt(1).Y = nCurPntY           '起點增加的Y值資料點
-                            pnt(2).X = nPrePntX : pnt(2).Y = nPrePntY           '當時趨勢值所在位置
+                            pnt(0).X = nPrePntX : pnt(0).Y = nSetPointPosY      '起始點用指定值
+                            pnt(1).X = pnt(0).X : pnt(1).Y = nPrePntY           '起點增加的Y值資料點
+                            pnt(2).X = nCurPntX : pnt(2).Y = nCurPntY           '當時趨勢值所在位置
                             pnt(3).X = pnt(2).X : pnt(3).Y = nSetPointPosY      '最終點用指定值
                             If pnt(1).Y <> pnt(0).Y Or pnt(2).Y <> pnt(0).Y Then
                                 If g_GradientMode = 0 Then
@@ -460,12 +460,12 @@ Partial Public Class Trend
                         End If 'If b_IsBrokenX = False And g_AreaFill = True Then
                         If b_IsBrokenX = False Then
                             If g_LineWidth > 0 Then
-                                If nCurPntX <> nPrePntX Or nCurPntY <> nPrePntY Then
+                                If nPrePntX <> nCurPntX Or nPrePntY <> nCurPntY Then
                                     'Draw Line
                                     Using pn As New Pen(g_LineColor, nLineWidth)
-                                        g.DrawLine(pn, nCurPntX, nCurPntY, nPrePntX, nPrePntY)
+                                        g.DrawLine(pn, nPrePntX, nPrePntY, nCurPntX, nCurPntY)
                                     End Using
-                                End If 'If nCurPntX <> nPrePntX Or nCurPntY <> nPrePntY Then
+                                End If 'If nPrePntX <> nCurPntX Or nPrePntY <> nCurPntY Then
                             End If 'If g_LineWidth > 0 Then
                         End If 'If b_IsBrokenX = False Then
                         ' Both ends get a marker on every segment, so inner samples are drawn
@@ -473,24 +473,24 @@ Partial Public Class Trend
                         ' width.
                         If g_PointShape > 0 Then
                             If g_ShadowWidth > 0 Then
-                                DrawPoint(g, g_PointShape, g_PointSize, Color.FromArgb(96, Color.Black), Color.FromArgb(96, Color.Black), 0, g_BorderSize, Color.FromArgb(96, Color.Black), nCurPntX + g_ShadowWidth, nCurPntY + g_ShadowWidth)
                                 DrawPoint(g, g_PointShape, g_PointSize, Color.FromArgb(96, Color.Black), Color.FromArgb(96, Color.Black), 0, g_BorderSize, Color.FromArgb(96, Color.Black), nPrePntX + g_ShadowWidth, nPrePntY + g_ShadowWidth)
+                                DrawPoint(g, g_PointShape, g_PointSize, Color.FromArgb(96, Color.Black), Color.FromArgb(96, Color.Black), 0, g_BorderSize, Color.FromArgb(96, Color.Black), nCurPntX + g_ShadowWidth, nCurPntY + g_ShadowWidth)
                             End If
-                            DrawPoint(g, g_PointShape, g_PointSize, g_FillStartColor, g_FillEndColor, g_GradientMode, g_BorderSize, g_BorderColor, nCurPntX, nCurPntY)
                             DrawPoint(g, g_PointShape, g_PointSize, g_FillStartColor, g_FillEndColor, g_GradientMode, g_BorderSize, g_BorderColor, nPrePntX, nPrePntY)
+                            DrawPoint(g, g_PointShape, g_PointSize, g_FillStartColor, g_FillEndColor, g_GradientMode, g_BorderSize, g_BorderColor, nCurPntX, nCurPntY)
                         End If 'If g_PointShape > 0 Then
                     Case 1
                         If nIdx = mi_MinBufIndex Then
-                            If g_LineWidth > 0 Then DrawPoint(g, 1, g_LineWidth, g_LineColor, g_LineColor, 0, 0, g_LineColor, nPrePntX, nPrePntY)
+                            If g_LineWidth > 0 Then DrawPoint(g, 1, g_LineWidth, g_LineColor, g_LineColor, 0, 0, g_LineColor, nCurPntX, nCurPntY)
                             Continue For
                         End If 'If nIdx = mi_MinBufIndex Then
                         ' Step: the older value holds until the newer sample's X. The fill uses
-                        ' nCurPntY across the whole width, and the line goes across first, then up
+                        ' nPrePntY across the whole width, and the line goes across first, then up
                         ' or down.
                         If b_IsBrokenX = False And g_AreaFill = True Then
-                            pnt(0).X = nCurPntX : pnt(0).Y = nSetPointPosY      '起始點用指定值
-                            pnt(1).X = pnt(0).X : pnt(1).Y = nCurPntY           '起點增加的Y值資料點
-                            pnt(2).X = nPrePntX : pnt(2).Y = pnt(1).Y           '當時趨勢值所在位置
+                            pnt(0).X = nPrePntX : pnt(0).Y = nSetPointPosY      '起始點用指定值
+                            pnt(1).X = pnt(0).X : pnt(1).Y = nPrePntY           '起點增加的Y值資料點
+                            pnt(2).X = nCurPntX : pnt(2).Y = pnt(1).Y           '當時趨勢值所在位置
                             pnt(3).X = pnt(2).X : pnt(3).Y = nSetPointPosY      '最終點用指定值
                             If pnt(1).Y <> pnt(0).Y Then
                                 If g_GradientMode = 0 Then
@@ -512,12 +512,12 @@ Partial Public Class Trend
                         End If 'If b_IsBrokenX = False And g_AreaFill = True Then
                         If b_IsBrokenX = False Then
                             If g_LineWidth > 0 Then
-                                If nCurPntX <> nPrePntX Or nCurPntY <> nPrePntY Then
+                                If nPrePntX <> nCurPntX Or nPrePntY <> nCurPntY Then
                                     'Draw Line_H
-                                    g.DrawLine(New Pen(g_LineColor, nLineWidth), nCurPntX, nCurPntY, nPrePntX, nCurPntY)
+                                    g.DrawLine(New Pen(g_LineColor, nLineWidth), nPrePntX, nPrePntY, nCurPntX, nPrePntY)
                                     'Draw Line_V
-                                    g.DrawLine(New Pen(g_LineColor, nLineWidth), nPrePntX, nCurPntY, nPrePntX, nPrePntY)
-                                End If 'If nCurPntX <> nPrePntX Or nCurPntY <> nPrePntY Then
+                                    g.DrawLine(New Pen(g_LineColor, nLineWidth), nCurPntX, nPrePntY, nCurPntX, nCurPntY)
+                                End If 'If nPrePntX <> nCurPntX Or nPrePntY <> nCurPntY Then
                             End If 'If g_LineWidth > 0 Then
                         End If 'If b_IsBrokenX = False Then
                     Case 2
@@ -527,18 +527,6 @@ Partial Public Class Trend
                                 ' pixels above the bottom and anything else 10 pixels below the
                                 ' top, swapped when inverted. The scale range does not affect
                                 ' these levels.
-                                If mi_YDataBuf(nPreBufIdx, nVarID) = 0 Then
-                                    nPrePntY = rcScale.Bottom - 10
-                                    If g_IsInvert = True Then nPrePntY = rcScale.Top + 10
-                                Else 'If mi_YDataBuf(nPreBufIdx, nVarID) = 0 Then
-                                    nPrePntY = rcScale.Top + 10
-                                    If g_IsInvert = True Then nPrePntY = rcScale.Bottom - 10
-                                End If 'If mi_YDataBuf(nPreBufIdx, nVarID) = 0 Then
-                                If nIdx = mi_MinBufIndex Then
-                                    'Draw Line
-                                    DrawPoint(g, 1, g_LineWidth, g_LineColor, g_LineColor, 0, 0, g_LineColor, nPrePntX, nPrePntY)
-                                    Continue For
-                                End If 'If nIdx = mi_MinBufIndex Then
                                 If mi_YDataBuf(nCurBufIdx, nVarID) = 0 Then
                                     nCurPntY = rcScale.Bottom - 10
                                     If g_IsInvert = True Then nCurPntY = rcScale.Top + 10
@@ -546,27 +534,39 @@ Partial Public Class Trend
                                     nCurPntY = rcScale.Top + 10
                                     If g_IsInvert = True Then nCurPntY = rcScale.Bottom - 10
                                 End If 'If mi_YDataBuf(nCurBufIdx, nVarID) = 0 Then
-                                If nCurPntX <> nPrePntX Or nCurPntY <> nPrePntY Then
-                                    If nPrePntY = nCurPntY Then
+                                If nIdx = mi_MinBufIndex Then
+                                    'Draw Line
+                                    DrawPoint(g, 1, g_LineWidth, g_LineColor, g_LineColor, 0, 0, g_LineColor, nCurPntX, nCurPntY)
+                                    Continue For
+                                End If 'If nIdx = mi_MinBufIndex Then
+                                If mi_YDataBuf(nPreBufIdx, nVarID) = 0 Then
+                                    nPrePntY = rcScale.Bottom - 10
+                                    If g_IsInvert = True Then nPrePntY = rcScale.Top + 10
+                                Else 'If mi_YDataBuf(nPreBufIdx, nVarID) = 0 Then
+                                    nPrePntY = rcScale.Top + 10
+                                    If g_IsInvert = True Then nPrePntY = rcScale.Bottom - 10
+                                End If 'If mi_YDataBuf(nPreBufIdx, nVarID) = 0 Then
+                                If nPrePntX <> nCurPntX Or nPrePntY <> nCurPntY Then
+                                    If nCurPntY = nPrePntY Then
                                         'Draw Line_H to End
-                                        g.DrawLine(New Pen(g_LineColor, nLineWidth), nCurPntX, nCurPntY, nPrePntX, nPrePntY)
-                                    Else 'If nPrePntY = nCurPntY Then
+                                        g.DrawLine(New Pen(g_LineColor, nLineWidth), nPrePntX, nPrePntY, nCurPntX, nCurPntY)
+                                    Else 'If nCurPntY = nPrePntY Then
                                         'Draw Line_H From Start
-                                        g.DrawLine(New Pen(g_LineColor, nLineWidth), nCurPntX, nCurPntY, nPrePntX, nCurPntY)
+                                        g.DrawLine(New Pen(g_LineColor, nLineWidth), nPrePntX, nPrePntY, nCurPntX, nPrePntY)
                                         'Draw Line_V to End
-                                        g.DrawLine(New Pen(g_LineColor, nLineWidth), nPrePntX, nCurPntY, nPrePntX, nPrePntY)
-                                    End If 'If nPrePntY = nCurPntY Then
-                                End If 'If nCurPntX <> nPrePntX Or nCurPntY <> nPrePntY Then
+                                        g.DrawLine(New Pen(g_LineColor, nLineWidth), nCurPntX, nPrePntY, nCurPntX, nCurPntY)
+                                    End If 'If nCurPntY = nPrePntY Then
+                                End If 'If nPrePntX <> nCurPntX Or nPrePntY <> nCurPntY Then
                             End If 'If g_LineWidth > 0 Then
                         End If 'If b_IsBrokenX = False Then
                     Case 3
                         ' A bar of width g_PointSize is centred on the sample and runs from the
                         ' baseline to the value. It is drawn for every index including the first,
                         ' and skipped when the value sits on the baseline.
-                        pnt(0).X = nPrePntX - g_PointSize / 2
+                        pnt(0).X = nCurPntX - g_PointSize / 2
                         pnt(0).Y = nSetPointPosY     '起始點用指定值
                         pnt(2).X = pnt(0).X + g_PointSize
-                        pnt(2).Y = nPrePntY          '當時趨勢值所在位置
+                        pnt(2).Y = nCurPntY          '當時趨勢值所在位置
                         pnt(1) = pnt(0)
                         pnt(3) = pnt(2)
                         If pnt(2).Y <> pnt(0).Y Then
@@ -614,9 +614,9 @@ Partial Public Class Trend
                         If nIdx > mi_MinBufIndex Then
                             If b_IsBrokenX = False Then
                                 If g_LineWidth > 0 Then
-                                    If nCurPntX <> nPrePntX Or nCurPntY <> nPrePntY Then
+                                    If nPrePntX <> nCurPntX Or nPrePntY <> nCurPntY Then
                                         'Draw Line
-                                        g.DrawLine(New Pen(g_LineColor, nLineWidth), nCurPntX, nCurPntY, nPrePntX, nPrePntY)
+                                        g.DrawLine(New Pen(g_LineColor, nLineWidth), nPrePntX, nPrePntY, nCurPntX, nCurPntY)
                                     End If
                                 End If 'If g_LineWidth > 0 Then
                             End If 'If b_IsBrokenX = False Then
