@@ -47,7 +47,7 @@ Partial Public Class Trend
         Dim nBufIndex As Integer
         Dim IsGap1 As Boolean
         Dim IsGap2 As Boolean
-        Dim IsGap As Boolean
+        Dim IsCrossVisible As Boolean
         Dim nPreviousXData As Double
         Dim nCurrentXData As Double
         Dim IsVXDisp1 As Boolean
@@ -213,10 +213,10 @@ Partial Public Class Trend
                 ' VB gives And higher precedence than Or, so this reads as (previous sample left
                 ' of the window and current right of it) or the reverse. Such a segment has both
                 ' ends outside yet crosses the whole visible band, so it must still be drawn.
-                IsGap = (nPreviousXData < nXDispMin) And (nCurrentXData > nXDispMax) Or (nCurrentXData < nXDispMin) And (nPreviousXData > nXDispMax)
+                IsCrossVisible = (nPreviousXData < nXDispMin) And (nCurrentXData > nXDispMax) Or (nCurrentXData < nXDispMin) And (nPreviousXData > nXDispMax)
             End If
             ';如果上一点或目前点在显示区内，或(上一点在区间左方且目前点在区间右方)或(目前点在区间左方且上一点在区间右方)
-            If IsVXDisp2 Or IsVXDisp1 Or IsGap Then
+            If IsVXDisp2 Or IsVXDisp1 Or IsCrossVisible Then
                 'if not the first visible point in the X display range then
                 If nBufIndex > mi_MinBufIndex Then
                     If m_Direction = 0 Then
