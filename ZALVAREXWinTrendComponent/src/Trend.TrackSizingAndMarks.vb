@@ -486,7 +486,7 @@ sub_end:
         Dim over_visible As Boolean
         Dim beyond_visible As Boolean
 
-        Dim xLen As Double
+        Dim yLen As Double
 
         Dim path As GraphicsPath = Nothing
 
@@ -532,7 +532,7 @@ sub_end:
 
                 trackrc = m_Tracks.Item(ao.TrackID).Rect
                 Y_Convert(m_Tracks.Item(ao.TrackID).Scales.Item(ao.ScaleID), True)
-                xLen = (mi_YDisplayMax - mi_YDisplayMin)
+                yLen = (mi_YDisplayMax - mi_YDisplayMin)
                 If m_Tracks.Item(ao.TrackID).Scales.Item(ao.ScaleID).DataType > 0 Then
                     mark_yvalue = MyLog10(ao.YValue)
                 Else
@@ -571,9 +571,9 @@ sub_end:
                         ' Maps the value linearly into the band. For example, with a height of
                         ' 100, a display range of 0..50 and a YValue of 25, the mark sits 50
                         ' pixels below the top. Invert measures from the opposite edge.
-                        mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                        mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                     Else
-                        mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                  '将Y值转换为纵坐标值
+                        mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / yLen))                  '将Y值转换为纵坐标值
                     End If
 
                     If ao.YAlignMode = 0 Then  '上对齐
@@ -594,9 +594,9 @@ sub_end:
                         mark_y = mark_x - CInt(mark_h / 2)
                     End If
                     If m_Tracks.Item(ao.TrackID).Scales.Item(ao.ScaleID).Invert = False Then
-                        mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                        mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                     Else
-                        mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                        mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                     End If
 
                     If ao.YAlignMode = 0 Then  '左对齐
@@ -666,7 +666,7 @@ sub_end:
 
         Dim mark_x As Integer
         Dim mark_y As Integer
-        Dim xLen As Double
+        Dim yLen As Double
 
         Dim bTrackVisible As Boolean
 
@@ -698,7 +698,7 @@ sub_end:
                     mark_x = GetXAxisByValue(mark_xvalue)
                     trackrc = m_Tracks.Item(.TrackID).Rect
                     Y_Convert(m_Tracks.Item(.TrackID).Scales.Item(.ScaleID), True)
-                    xLen = (mi_YDisplayMax - mi_YDisplayMin)
+                    yLen = (mi_YDisplayMax - mi_YDisplayMin)
                     If m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).DataType > 0 Then
                         mark_yvalue = MyLog10(.YValue)
                     Else
@@ -732,9 +732,9 @@ sub_end:
                         End If
 
                         If m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).Invert = False Then
-                            mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                            mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                         Else
-                            mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                  '将Y值转换为纵坐标值
+                            mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / yLen))                  '将Y值转换为纵坐标值
                         End If
 
                         If .YAlignMode = MarkAlignModeEnum.Start Then  '上对齐
@@ -754,9 +754,9 @@ sub_end:
                         End If
 
                         If m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).Invert = False Then
-                            mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                            mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                         Else
-                            mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                            mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                         End If
 
                         If .YAlignMode = MarkAlignModeEnum.Start Then  '左对齐
