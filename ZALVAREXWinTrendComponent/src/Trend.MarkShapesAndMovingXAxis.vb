@@ -31,7 +31,7 @@ Partial Public Class Trend
     Private Sub DrawMarkPath(ByVal g As Graphics, ByVal nPath As Drawing2D.GraphicsPath, ByVal nStartColor As Color, ByVal nEndColor As Color, ByVal nGradientMode As Integer, ByVal nBorderColor As Color, ByVal nBorderWidth As Integer, ByVal nPicture As Image, ByVal nPictureTransparent As Boolean, ByVal nPictureTransColor As Color, ByVal nShadowWidth As Integer, ByVal nShadowColor As Color)
         Dim matrix As System.Drawing.Drawing2D.Matrix
         Dim path2 As System.Drawing.Drawing2D.GraphicsPath
-        Dim nSize As Rectangle
+        Dim rcBound As Rectangle
         Dim iCompBmp As Bitmap
 
         If nShadowWidth > 0 Then
@@ -56,9 +56,9 @@ Partial Public Class Trend
             path2 = Nothing
         End If
         ' Truncate drops fractional bounds, and a picture is stretched into this rectangle.
-        nSize = Rectangle.Truncate(nPath.GetBounds)
+        rcBound = Rectangle.Truncate(nPath.GetBounds)
         If nPicture Is Nothing Then
-            DrawGradientPath(g, nPath, nSize, nStartColor, nEndColor, nGradientMode)
+            DrawGradientPath(g, nPath, rcBound, nStartColor, nEndColor, nGradientMode)
             If (nBorderWidth > 0) Then
                 Using borderPen As New Pen(nBorderColor, nBorderWidth)
                     g.DrawPath(borderPen, nPath)
@@ -70,13 +70,13 @@ Partial Public Class Trend
                 ' cast needs nPicture to be a Bitmap.
                 iCompBmp = CType(nPicture.Clone, Bitmap)
                 iCompBmp.MakeTransparent(nPictureTransColor)
-                g.DrawImage(iCompBmp, nSize)
+                g.DrawImage(iCompBmp, rcBound)
                 If Not (iCompBmp Is Nothing) Then
                     iCompBmp.Dispose()
                     iCompBmp = Nothing
                 End If
             Else
-                g.DrawImage(nPicture, nSize)
+                g.DrawImage(nPicture, rcBound)
             End If
         End If
     End Sub
