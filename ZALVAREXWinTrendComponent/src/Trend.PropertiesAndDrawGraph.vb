@@ -1051,9 +1051,9 @@ Editor(GetType(System.ComponentModel.Design.CollectionEditor), GetType(UITypeEdi
         ' new one is drawn.
         g.DrawImage(mi_BeforeDataCursorImage, 0, 0)
 
-        ' A right-button data-cursor click draws the cursor in style 1; every other click
+        ' A left-button data-cursor click draws the cursor in style 1; every other click
         ' state draws style 0.
-        If mi_MouseClick = MouseClickConst.mcDataCursorRightButtonClick Then
+        If mi_MouseClick = MouseClickConst.mcDataCursorLeftButtonClick Then
 
             DrawCursorLine(g, 1)
 

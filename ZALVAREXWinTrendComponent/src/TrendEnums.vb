@@ -46,7 +46,7 @@ End Enum
 
 ''' <summary>The drag that a mouse press starts: 5 moves the data cursor, which then follows the mouse freely in DataCursorMode 1.</summary>
 Friend Enum MouseClickConst
-    mcDataCursorRightButtonClick = 5
+    mcDataCursorLeftButtonClick = 5
 End Enum
 
 ''' <summary>Gradient mode 0: a solid fill.</summary>
