@@ -463,7 +463,7 @@ Partial Public Class Trend
             ' panning is enabled.
             If e.Button = System.Windows.Forms.MouseButtons.Left Then
                 If m_DataCursorMode > 0 Then
-                    mi_MouseClick = 5
+                    mi_MouseClick = MouseClickConst.mcDataCursorLeftButtonClick
                     ShowMouseCursorLine(e)
                 End If
             ElseIf m_EnablePanning Then
@@ -506,7 +506,7 @@ Partial Public Class Trend
                 ResizeTrack(e)
                 RaiseEvent cstTrackResized()
             End If
-            If mi_MouseClick = 5 Then
+            If mi_MouseClick = MouseClickConst.mcDataCursorLeftButtonClick Then
                 ShowMouseCursorLine(e)
             End If
             If mi_MouseClick = 6 Then
