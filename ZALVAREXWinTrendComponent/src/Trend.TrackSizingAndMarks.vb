@@ -330,7 +330,7 @@ sub_end:
             End If
         End If
 
-        ' ClientRect is rebuilt only for the tracks whose Rect changed. With a RaisedOuter border,
+        ' ClientRect is rebuilt only for the tracks whose Rect changed. With the track border drawn,
         ' it is inset 2 pixels on every side.
         Dim i2, i3 As Integer
         If (e.Button = MouseButtons.Left) Then
@@ -342,7 +342,7 @@ sub_end:
         End If
         For I = i2 To i3
             r2 = m_Tracks.Item(I).Rect
-            If m_TrackBorder = Border3DStyle.RaisedOuter Then
+            If m_TrackBorder = MySTTrackBorder.tbdDraw Then
                 r1.X = r2.Left + 2
                 r1.Width = r2.Width - 4
                 r1.Y = r2.Top + 2
