@@ -1089,7 +1089,7 @@ Editor(GetType(System.ComponentModel.Design.CollectionEditor), GetType(UITypeEdi
             End If
 
             ' A border is drawn only when m_TrackBorder is exactly 1.
-            If m_TrackBorder = 1 Then DrawTrackBorder(g, I)
+            If m_TrackBorder = MySTTrackBorder.tbdDraw Then DrawTrackBorder(g, I)
         Next
 
         PrintYLabel(g)

@@ -748,7 +748,7 @@ labDrawTarget:
         End If
         '(2)Set the ClientRect property of all tracks respectively according to m_TrackBorder's value
         For Each trackItem In m_Tracks
-            If m_TrackBorder = 1 Then
+            If m_TrackBorder = MySTTrackBorder.tbdDraw Then
                 rcTrack = trackItem.Rect
                 ' Border 1 insets two pixels on the left and top and one pixel on the right and
                 ' bottom.
