@@ -559,9 +559,9 @@ sub_end:
                 End If
 
                 If m_Orientation = TrendOrientation.Landscape Then   '底部横向刻度
-                    If ao.XAlignMode = 0 Then  '左对齐
+                    If ao.XAlignMode = MarkAlignModeEnum.Start Then  '左对齐
                         mark_x = mark_x
-                    ElseIf ao.XAlignMode = 1 Then  '右对齐
+                    ElseIf ao.XAlignMode = MarkAlignModeEnum.Stop Then  '右对齐
                         mark_x = mark_x - mark_w
                     Else
                         mark_x = mark_x - CInt(mark_w / 2)
@@ -576,9 +576,9 @@ sub_end:
                         mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / yLen))                  '将Y值转换为纵坐标值
                     End If
 
-                    If ao.YAlignMode = 0 Then  '上对齐
+                    If ao.YAlignMode = MarkAlignModeEnum.Start Then  '上对齐
                         mark_y = mark_y
-                    ElseIf ao.YAlignMode = 1 Then  '下对齐
+                    ElseIf ao.YAlignMode = MarkAlignModeEnum.Stop Then  '下对齐
                         mark_y = mark_y - mark_h
                     Else
                         mark_y = mark_y - CInt(mark_h / 2)
@@ -586,9 +586,9 @@ sub_end:
                 Else                                         '左侧纵向刻度
                     ' In this orientation X runs vertically, so XAlignMode places the item
                     ' vertically and YAlignMode places it horizontally.
-                    If ao.XAlignMode = 0 Then  '上对齐
+                    If ao.XAlignMode = MarkAlignModeEnum.Start Then  '上对齐
                         mark_y = mark_x
-                    ElseIf ao.XAlignMode = 1 Then  '下对齐
+                    ElseIf ao.XAlignMode = MarkAlignModeEnum.Stop Then  '下对齐
                         mark_y = mark_x - mark_h
                     Else
                         mark_y = mark_x - CInt(mark_h / 2)
@@ -599,9 +599,9 @@ sub_end:
                         mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                     End If
 
-                    If ao.YAlignMode = 0 Then  '左对齐
+                    If ao.YAlignMode = MarkAlignModeEnum.Start Then  '左对齐
                         mark_x = mark_x
-                    ElseIf ao.YAlignMode = 1 Then  '右对齐
+                    ElseIf ao.YAlignMode = MarkAlignModeEnum.Stop Then  '右对齐
                         mark_x = mark_x - mark_w
                     Else
                         mark_x = mark_x - CInt(mark_w / 2)

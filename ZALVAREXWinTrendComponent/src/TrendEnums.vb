@@ -27,7 +27,7 @@ Friend Enum XDataTypeConst
     dNoSpecial = 0
 End Enum
 
-''' <summary>A mark's XAlignMode and YAlignMode: 0 its start on the value, 1 its end, 2 (any other) its centre.</summary>
+''' <summary>A mark's or annotation's XAlignMode and YAlignMode: 0 its start on the value, 1 its end, 2 (any other) its centre.</summary>
 Friend Enum MarkAlignModeEnum
     Start = 0
     [Stop] = 1
