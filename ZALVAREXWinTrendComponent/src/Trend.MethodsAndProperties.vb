@@ -132,7 +132,7 @@ Partial Public Class Trend
         End If
 
         If Me.m_Tracks.Item(Me.m_Vars.Item(nVarID).TrackID).Scales.Item(Me.m_Vars.Item(nVarID).ScaleID).DataType > 0 Then
-            nResult = CDbl(Math.Pow(10, nCursorY))
+            nResult = Math.Pow(10, nCursorY)
         Else
             nResult = nCursorY
         End If

@@ -92,7 +92,7 @@ Partial Public Class Trend
             With curLegendItem
                 ' X and Y are fractions of the control size and Width/Height are pixels. Example:
                 ' X = 0.5 on a 400 px wide control places the legend at x = 200.
-                Dim curLegendItemRect As New Rectangle(CInt(.X * Width), CInt(.Y * Height), CInt(.Width), CInt(.Height))
+                Dim curLegendItemRect As New Rectangle(CInt(.X * Width), CInt(.Y * Height), .Width, .Height)
                 Dim Gp As GraphicsPath = CreateLegendPath(curLegendItemRect)
                 DrawLegendPath(g, Gp, .FillStartColor, .FillEndColor, .GradientMode, .BorderColor, .BorderWidth,
                                .Picture, .PictureTransparent, .PictureTransColor, .ShadowWidth, Color.FromArgb(96, Color.Black), .Text,
