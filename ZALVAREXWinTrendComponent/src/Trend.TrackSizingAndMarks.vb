@@ -43,15 +43,10 @@ Partial Public Class Trend
     Private Sub LoadSliderIcon()
         Dim rm As ResourceManager = New ResourceManager("ProjectResources", Reflection.Assembly.GetExecutingAssembly())
 
-        Dim graph As Drawing.Icon
-        graph = rm.GetObject("ico10")
-        mi_XDispSldUpPic = graph
-        graph = rm.GetObject("ico11")
-        mi_XDispSldDownPic = graph
-        graph = rm.GetObject("ico12")
-        mi_YDispSldRightPic = graph
-        graph = rm.GetObject("ico13")
-        mi_YDispSldLeftPic = graph
+        mi_XDispSldUpPic = rm.GetObject("ico10")
+        mi_XDispSldDownPic = rm.GetObject("ico11")
+        mi_YDispSldRightPic = rm.GetObject("ico12")
+        mi_YDispSldLeftPic = rm.GetObject("ico13")
         rm = Nothing
     End Sub
     ''' <summary>
