@@ -29,10 +29,10 @@ Namespace Design
             Dim m_dlgColor As New ColorDialog
             m_dlgColor.AllowFullOpen = True
             m_dlgColor.ShowHelp = False
-            Dim NewColor As Color = cmdVarPointBorderColor.BackColor
+            Dim OldColor As Color = cmdVarPointBorderColor.BackColor
             ' ColorDialog edits only RGB, so the dialog opens on the current color made fully
             ' opaque. Alpha is kept apart, on the scrollbar beside the button.
-            m_dlgColor.Color = Color.FromArgb(255, NewColor.R, NewColor.G, NewColor.B)
+            m_dlgColor.Color = Color.FromArgb(255, OldColor.R, OldColor.G, OldColor.B)
             If m_dlgColor.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' The picked RGB is joined with the scrollbar's alpha. For example, alpha 128 and
                 ' a picked pure red give ARGB(128, 255, 0, 0). The button shows that same
@@ -376,8 +376,8 @@ Namespace Design
             Dim m_dlgColor As New ColorDialog
             m_dlgColor.AllowFullOpen = True
             m_dlgColor.ShowHelp = False
-            Dim NewColor As Color = cmdDataCursorWindowBackFillStartColor.BackColor
-            m_dlgColor.Color = Color.FromArgb(255, NewColor.R, NewColor.G, NewColor.B)
+            Dim OldColor As Color = cmdDataCursorWindowBackFillStartColor.BackColor
+            m_dlgColor.Color = Color.FromArgb(255, OldColor.R, OldColor.G, OldColor.B)
             If m_dlgColor.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' Same split as the point border color: the dialog gives RGB, and the alpha comes
                 ' from the scrollbar. Alpha 64 with a picked white gives ARGB(64, 255, 255, 255).
@@ -403,8 +403,8 @@ Namespace Design
             Dim m_dlgColor As New ColorDialog
             m_dlgColor.AllowFullOpen = True
             m_dlgColor.ShowHelp = False
-            Dim NewColor As Color = cmdDataCursorWindowBackFillEndColor.BackColor
-            m_dlgColor.Color = Color.FromArgb(255, NewColor.R, NewColor.G, NewColor.B)
+            Dim OldColor As Color = cmdDataCursorWindowBackFillEndColor.BackColor
+            m_dlgColor.Color = Color.FromArgb(255, OldColor.R, OldColor.G, OldColor.B)
             If m_dlgColor.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 cmdDataCursorWindowBackFillEndColor.BackColor = Color.FromArgb(Convert.ToInt32(vscDataCursorWindowBackFillEndColorAlpha.Value), m_dlgColor.Color)
                 If m_DataCursorInitFlag = False Then
@@ -438,8 +438,8 @@ Namespace Design
             Dim m_dlgColor As New ColorDialog
             m_dlgColor.AllowFullOpen = True
             m_dlgColor.ShowHelp = False
-            Dim NewColor As Color = cmdDataCursorWindowBorderColor.BackColor
-            m_dlgColor.Color = Color.FromArgb(255, NewColor.R, NewColor.G, NewColor.B)
+            Dim OldColor As Color = cmdDataCursorWindowBorderColor.BackColor
+            m_dlgColor.Color = Color.FromArgb(255, OldColor.R, OldColor.G, OldColor.B)
             If m_dlgColor.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 cmdDataCursorWindowBorderColor.BackColor = Color.FromArgb(Convert.ToInt32(vscDataCursorWindowBorderColorAlpha.Value), m_dlgColor.Color)
                 If m_DataCursorInitFlag = False Then
