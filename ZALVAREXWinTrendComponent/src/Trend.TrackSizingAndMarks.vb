@@ -43,15 +43,10 @@ Partial Public Class Trend
     Private Sub LoadSliderIcon()
         Dim rm As ResourceManager = New ResourceManager("ProjectResources", Reflection.Assembly.GetExecutingAssembly())
 
-        Dim graph As Drawing.Icon
-        graph = rm.GetObject("ico10")
-        mi_XDispSldUpPic = graph
-        graph = rm.GetObject("ico11")
-        mi_XDispSldDownPic = graph
-        graph = rm.GetObject("ico12")
-        mi_YDispSldRightPic = graph
-        graph = rm.GetObject("ico13")
-        mi_YDispSldLeftPic = graph
+        mi_XDispSldUpPic = rm.GetObject("ico10")
+        mi_XDispSldDownPic = rm.GetObject("ico11")
+        mi_YDispSldRightPic = rm.GetObject("ico12")
+        mi_YDispSldLeftPic = rm.GetObject("ico13")
         rm = Nothing
     End Sub
     ''' <summary>
@@ -330,7 +325,7 @@ sub_end:
             End If
         End If
 
-        ' ClientRect is rebuilt only for the tracks whose Rect changed. With a RaisedOuter border,
+        ' ClientRect is rebuilt only for the tracks whose Rect changed. With the track border drawn,
         ' it is inset 2 pixels on every side.
         Dim i2, i3 As Integer
         If (e.Button = MouseButtons.Left) Then
@@ -342,7 +337,7 @@ sub_end:
         End If
         For I = i2 To i3
             r2 = m_Tracks.Item(I).Rect
-            If m_TrackBorder = Border3DStyle.RaisedOuter Then
+            If m_TrackBorder = MySTTrackBorder.tbdDraw Then
                 r1.X = r2.Left + 2
                 r1.Width = r2.Width - 4
                 r1.Y = r2.Top + 2
@@ -486,7 +481,7 @@ sub_end:
         Dim over_visible As Boolean
         Dim beyond_visible As Boolean
 
-        Dim xLen As Double
+        Dim yLen As Double
 
         Dim path As GraphicsPath = Nothing
 
@@ -532,7 +527,7 @@ sub_end:
 
                 trackrc = m_Tracks.Item(ao.TrackID).Rect
                 Y_Convert(m_Tracks.Item(ao.TrackID).Scales.Item(ao.ScaleID), True)
-                xLen = (mi_YDisplayMax - mi_YDisplayMin)
+                yLen = (mi_YDisplayMax - mi_YDisplayMin)
                 If m_Tracks.Item(ao.TrackID).Scales.Item(ao.ScaleID).DataType > 0 Then
                     mark_yvalue = MyLog10(ao.YValue)
                 Else
@@ -559,9 +554,9 @@ sub_end:
                 End If
 
                 If m_Orientation = TrendOrientation.Landscape Then   '底部横向刻度
-                    If ao.XAlignMode = 0 Then  '左对齐
+                    If ao.XAlignMode = MarkAlignModeEnum.Start Then  '左对齐
                         mark_x = mark_x
-                    ElseIf ao.XAlignMode = 1 Then  '右对齐
+                    ElseIf ao.XAlignMode = MarkAlignModeEnum.Stop Then  '右对齐
                         mark_x = mark_x - mark_w
                     Else
                         mark_x = mark_x - CInt(mark_w / 2)
@@ -571,14 +566,14 @@ sub_end:
                         ' Maps the value linearly into the band. For example, with a height of
                         ' 100, a display range of 0..50 and a YValue of 25, the mark sits 50
                         ' pixels below the top. Invert measures from the opposite edge.
-                        mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                        mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                     Else
-                        mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                  '将Y值转换为纵坐标值
+                        mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / yLen))                  '将Y值转换为纵坐标值
                     End If
 
-                    If ao.YAlignMode = 0 Then  '上对齐
+                    If ao.YAlignMode = MarkAlignModeEnum.Start Then  '上对齐
                         mark_y = mark_y
-                    ElseIf ao.YAlignMode = 1 Then  '下对齐
+                    ElseIf ao.YAlignMode = MarkAlignModeEnum.Stop Then  '下对齐
                         mark_y = mark_y - mark_h
                     Else
                         mark_y = mark_y - CInt(mark_h / 2)
@@ -586,22 +581,22 @@ sub_end:
                 Else                                         '左侧纵向刻度
                     ' In this orientation X runs vertically, so XAlignMode places the item
                     ' vertically and YAlignMode places it horizontally.
-                    If ao.XAlignMode = 0 Then  '上对齐
+                    If ao.XAlignMode = MarkAlignModeEnum.Start Then  '上对齐
                         mark_y = mark_x
-                    ElseIf ao.XAlignMode = 1 Then  '下对齐
+                    ElseIf ao.XAlignMode = MarkAlignModeEnum.Stop Then  '下对齐
                         mark_y = mark_x - mark_h
                     Else
                         mark_y = mark_x - CInt(mark_h / 2)
                     End If
                     If m_Tracks.Item(ao.TrackID).Scales.Item(ao.ScaleID).Invert = False Then
-                        mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                        mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                     Else
-                        mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                        mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                     End If
 
-                    If ao.YAlignMode = 0 Then  '左对齐
+                    If ao.YAlignMode = MarkAlignModeEnum.Start Then  '左对齐
                         mark_x = mark_x
-                    ElseIf ao.YAlignMode = 1 Then  '右对齐
+                    ElseIf ao.YAlignMode = MarkAlignModeEnum.Stop Then  '右对齐
                         mark_x = mark_x - mark_w
                     Else
                         mark_x = mark_x - CInt(mark_w / 2)
@@ -666,7 +661,7 @@ sub_end:
 
         Dim mark_x As Integer
         Dim mark_y As Integer
-        Dim xLen As Double
+        Dim yLen As Double
 
         Dim bTrackVisible As Boolean
 
@@ -698,7 +693,7 @@ sub_end:
                     mark_x = GetXAxisByValue(mark_xvalue)
                     trackrc = m_Tracks.Item(.TrackID).Rect
                     Y_Convert(m_Tracks.Item(.TrackID).Scales.Item(.ScaleID), True)
-                    xLen = (mi_YDisplayMax - mi_YDisplayMin)
+                    yLen = (mi_YDisplayMax - mi_YDisplayMin)
                     If m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).DataType > 0 Then
                         mark_yvalue = MyLog10(.YValue)
                     Else
@@ -732,9 +727,9 @@ sub_end:
                         End If
 
                         If m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).Invert = False Then
-                            mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                            mark_y = CInt(trackrc.Top + (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                         Else
-                            mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / xLen))                  '将Y值转换为纵坐标值
+                            mark_y = CInt(trackrc.Bottom - (trackrc.Height * (mi_YDisplayMax - mark_yvalue) / yLen))                  '将Y值转换为纵坐标值
                         End If
 
                         If .YAlignMode = MarkAlignModeEnum.Start Then  '上对齐
@@ -754,9 +749,9 @@ sub_end:
                         End If
 
                         If m_Tracks.Item(.TrackID).Scales.Item(.ScaleID).Invert = False Then
-                            mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                            mark_x = CInt(trackrc.Right - (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                         Else
-                            mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / xLen))                 '将Y值转换为纵坐标值
+                            mark_x = CInt(trackrc.Left + (trackrc.Width * (mi_YDisplayMax - mark_yvalue) / yLen))                 '将Y值转换为纵坐标值
                         End If
 
                         If .YAlignMode = MarkAlignModeEnum.Start Then  '左对齐

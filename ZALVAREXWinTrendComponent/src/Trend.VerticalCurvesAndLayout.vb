@@ -47,7 +47,7 @@ Partial Public Class Trend
         Dim nBufIndex As Integer
         Dim IsGap1 As Boolean
         Dim IsGap2 As Boolean
-        Dim IsGap As Boolean
+        Dim IsCrossVisible As Boolean
         Dim nPreviousXData As Double
         Dim nCurrentXData As Double
         Dim IsVXDisp1 As Boolean
@@ -213,10 +213,10 @@ Partial Public Class Trend
                 ' VB gives And higher precedence than Or, so this reads as (previous sample left
                 ' of the window and current right of it) or the reverse. Such a segment has both
                 ' ends outside yet crosses the whole visible band, so it must still be drawn.
-                IsGap = (nPreviousXData < nXDispMin) And (nCurrentXData > nXDispMax) Or (nCurrentXData < nXDispMin) And (nPreviousXData > nXDispMax)
+                IsCrossVisible = (nPreviousXData < nXDispMin) And (nCurrentXData > nXDispMax) Or (nCurrentXData < nXDispMin) And (nPreviousXData > nXDispMax)
             End If
             ';如果上一点或目前点在显示区内，或(上一点在区间左方且目前点在区间右方)或(目前点在区间左方且上一点在区间右方)
-            If IsVXDisp2 Or IsVXDisp1 Or IsGap Then
+            If IsVXDisp2 Or IsVXDisp1 Or IsCrossVisible Then
                 'if not the first visible point in the X display range then
                 If nBufIndex > mi_MinBufIndex Then
                     If m_Direction = 0 Then
@@ -748,7 +748,7 @@ labDrawTarget:
         End If
         '(2)Set the ClientRect property of all tracks respectively according to m_TrackBorder's value
         For Each trackItem In m_Tracks
-            If m_TrackBorder = 1 Then
+            If m_TrackBorder = MySTTrackBorder.tbdDraw Then
                 rcTrack = trackItem.Rect
                 ' Border 1 insets two pixels on the left and top and one pixel on the right and
                 ' bottom.

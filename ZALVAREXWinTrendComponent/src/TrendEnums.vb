@@ -27,7 +27,7 @@ Friend Enum XDataTypeConst
     dNoSpecial = 0
 End Enum
 
-''' <summary>A mark's XAlignMode and YAlignMode: 0 its start on the value, 1 its end, 2 (any other) its centre.</summary>
+''' <summary>A mark's or annotation's XAlignMode and YAlignMode: 0 its start on the value, 1 its end, 2 (any other) its centre.</summary>
 Friend Enum MarkAlignModeEnum
     Start = 0
     [Stop] = 1
@@ -46,7 +46,7 @@ End Enum
 
 ''' <summary>The drag that a mouse press starts: 5 moves the data cursor, which then follows the mouse freely in DataCursorMode 1.</summary>
 Friend Enum MouseClickConst
-    mcDataCursorRightButtonClick = 5
+    mcDataCursorLeftButtonClick = 5
 End Enum
 
 ''' <summary>Gradient mode 0: a solid fill.</summary>
