@@ -119,13 +119,13 @@ Partial Public Class frmPropertyPage
             ' Type index 0 shows the shape combo and the needle picture group. Index 2 hides all
             ' three, and any other index shows the mark group at Left 12. This switching runs only
             ' on user changes, not while m_HandInitFlag is set.
-            If cmbHandType.SelectedIndex = 0 Then
+            If cmbHandType.SelectedIndex = HandItem.HandTypeEnum.Needle Then
                 lblHandShape.Visible = True
                 cmbHandShape.Visible = True
 
                 grpHandNeedlePicture.Visible = True
                 grpHandMark.Visible = False
-            ElseIf cmbHandType.SelectedIndex = 2 Then
+            ElseIf cmbHandType.SelectedIndex = HandItem.HandTypeEnum.Digital Then
                 lblHandShape.Visible = False
                 cmbHandShape.Visible = False
 
