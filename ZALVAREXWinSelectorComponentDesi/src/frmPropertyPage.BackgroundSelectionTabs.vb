@@ -44,9 +44,9 @@ Partial Public Class frmPropertyPage
             cmdBackPicture.Image = .BackPicture
 
             ' The widths are loaded as integers, and the change handlers store them back as Int32.
-            vscOutLineWidth.Value = CInt(.OutLineWidth)
-            vscInLineWidth.Value = CInt(.InLineWidth)
-            vscBorderWidth.Value = CInt(.BorderWidth)
+            vscOutLineWidth.Value = .OutLineWidth
+            vscInLineWidth.Value = .InLineWidth
+            vscBorderWidth.Value = .BorderWidth
 
             cmdBorderLight.BackColor = .BorderLight
             cmdBorderShadow.BackColor = .BorderShadow
@@ -364,11 +364,11 @@ Partial Public Class frmPropertyPage
 
                 cmbSelectionGradientMode.SelectedIndex = .GradientMode
 
-                vscSelectionBorderWidth.Value = Convert.ToInt32(.BorderWidth)
+                vscSelectionBorderWidth.Value = .BorderWidth
                 cmdSelectionBorderColor.BackColor = .BorderColor
                 vscSelectionBorderColorAlpha.Value = Convert.ToInt32(.BorderColor.A)
 
-                vscSelectionShadowWidth.Value = Convert.ToInt32(.ShadowWidth)
+                vscSelectionShadowWidth.Value = .ShadowWidth
 
 
                 cmdSelectionPicture.Image = .Picture
