@@ -72,14 +72,11 @@ Partial Public Class frmPropertyPage
     '   BorderShape, BorderMode, BorderGradientMode, GraphicSmooth, Effect
     '----------------------------------------------------------------------------------------------------
     Private Sub tabBackground_InitValues()
-        Dim aDesignerControl As Gauge
-
         ' While this flag is set, the change events raised by filling the editors below do not
         ' write their values back into the gauge.
         m_BackgroundInitFlag = True
-        aDesignerControl = defMyControl
 
-        With aDesignerControl
+        With defMyControl
             cmdBackFillStartColor.BackColor = .BackFillStartColor
             cmdBackFillEndColor.BackColor = .BackFillEndColor
             ' The combo index is the enum value itself, so the combo items must be listed in
