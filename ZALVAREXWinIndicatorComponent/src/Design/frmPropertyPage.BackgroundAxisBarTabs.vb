@@ -44,25 +44,25 @@ Partial Public Class frmPropertyPage
             cmdBackFillEndColor.BackColor = .BackFillEndColor
             ' Combo item order must match the numeric values of the property: item N stands for
             ' value N.
-            cmbBackGradientMode.SelectedIndex = CInt(.BackGradientMode)
+            cmbBackGradientMode.SelectedIndex = .BackGradientMode
             cmdBackPicture.Image = .BackPicture
             ' Setting Value outside the control's Minimum to Maximum range throws, so the
             ' component's value must fit the range the control allows.
-            vscOutLineWidth.Value = CInt(.OutLineWidth)
-            vscInLineWidth.Value = CInt(.InLineWidth)
-            vscBorderWidth.Value = CInt(.BorderWidth)
+            vscOutLineWidth.Value = .OutLineWidth
+            vscInLineWidth.Value = .InLineWidth
+            vscBorderWidth.Value = .BorderWidth
             cmdBorderLight.BackColor = .BorderLight
             cmdBorderShadow.BackColor = .BorderShadow
             cmdBorderColor.BackColor = .BorderColor
             ' These two combos have no entry for style value 0: style 1 is item 0, style 2 is item
             ' 1. The change handlers add the 1 back.
-            cmbOutLineStyle.SelectedIndex = CInt(.OutLineStyle) - 1
-            cmbInlineStyle.SelectedIndex = CInt(.InLineStyle) - 1
-            cmbBorderShape.SelectedIndex = CInt(.BorderShape)
-            cmbBorderMode.SelectedIndex = CInt(.BorderMode)
-            cmbBorderGradientMode.SelectedIndex = CInt(.BorderGradientMode)
-            cmbGraphicSmooth.SelectedIndex = CInt(.GraphicSmooth)
-            cmbEffect.SelectedIndex = CInt(.Effect)
+            cmbOutLineStyle.SelectedIndex = .OutLineStyle - 1
+            cmbInlineStyle.SelectedIndex = .InLineStyle - 1
+            cmbBorderShape.SelectedIndex = .BorderShape
+            cmbBorderMode.SelectedIndex = .BorderMode
+            cmbBorderGradientMode.SelectedIndex = .BorderGradientMode
+            cmbGraphicSmooth.SelectedIndex = .GraphicSmooth
+            cmbEffect.SelectedIndex = .Effect
         End With
         m_BackgroundInitFlag = False
     End Sub
@@ -262,8 +262,8 @@ Partial Public Class frmPropertyPage
     Private Sub tabGeneral_InitValues()
         m_GeneralInitFlag = True
         With defMyControl
-            cmbOrientation.SelectedIndex = CInt(.Orientation)
-            cmbDirection.SelectedIndex = CInt(.Direction)
+            cmbOrientation.SelectedIndex = .Orientation
+            cmbDirection.SelectedIndex = .Direction
             ' The area values are converted to Decimal for the controls and back to Double in the
             ' change handlers.
             vscAreaLeft.Value = CDec(.AreaLeft)
@@ -272,12 +272,12 @@ Partial Public Class frmPropertyPage
             vscAreaHeight.Value = CDec(.AreaHeight)
             cmdAreaBackFillStartColor.BackColor = .AreaBackFillStartColor
             cmdAreaBackFillEndColor.BackColor = .AreaBackFillEndColor
-            cmbAreaBackGradientMode.SelectedIndex = CInt(.AreaBackGradientMode)
+            cmbAreaBackGradientMode.SelectedIndex = .AreaBackGradientMode
             cmdAreaBackPicture.Image = .AreaBackPicture
             ' AreaBorder and Slider are numeric flags here: any non-zero value shows as checked,
             ' and the handlers write back only 1 or 0.
             chkAreaBorder.Checked = CBool(.AreaBorder)
-            cmbGridStyle.SelectedIndex = CInt(.GridStyle)
+            cmbGridStyle.SelectedIndex = .GridStyle
             cmdGridColor.BackColor = .GridColor
             chkSlider.Checked = CBool(.Slider)
         End With
@@ -455,15 +455,15 @@ Partial Public Class frmPropertyPage
             txtYDisplayMin.Text = Format(.YDisplayMin, "#0.00")
             txtYDisplayMax.Text = Format(.YDisplayMax, "#0.00")
             txtSetPointValue.Text = Format(.SetPointValue, "#0.00")
-            vscYMinorTicNum.Value = CInt(.YMinorTicNum)
-            vscYMajorTicNum.Value = CInt(.YMajorTicNum)
-            vscYMinorTicLen.Value = CInt(.YMinorTicLen)
-            vscYMajorTicLen.Value = CInt(.YMajorTicLen)
-            cmbYTicStyle.SelectedIndex = CInt(.YTicStyle)
-            cmbYTicMode.SelectedIndex = CInt(.YTicMode)
+            vscYMinorTicNum.Value = .YMinorTicNum
+            vscYMajorTicNum.Value = .YMajorTicNum
+            vscYMinorTicLen.Value = .YMinorTicLen
+            vscYMajorTicLen.Value = .YMajorTicLen
+            cmbYTicStyle.SelectedIndex = .YTicStyle
+            cmbYTicMode.SelectedIndex = .YTicMode
             cmdYTicColor.BackColor = .YTicColor
-            vscYLabelOffset.Value = CInt(.YLabelOffset)
-            cmbYLabelAlign.SelectedIndex = CInt(.YLabelAlign)
+            vscYLabelOffset.Value = .YLabelOffset
+            cmbYLabelAlign.SelectedIndex = .YLabelAlign
             txtYLabelFormat.Text = .YLabelFormat
             chkYLabel.Checked = .YLabel
         End With
@@ -624,7 +624,7 @@ Partial Public Class frmPropertyPage
             End If
             ' By now m_BarInitFlag is False again, so cmbDigitalStyle_SelectedIndexChanged writes
             ' this same value back to DigitalStyle.
-            cmbDigitalStyle.SelectedIndex = CInt(.DigitalStyle)
+            cmbDigitalStyle.SelectedIndex = .DigitalStyle
         End With
     End Sub
 
@@ -639,22 +639,22 @@ Partial Public Class frmPropertyPage
         If (lstBarCollection.SelectedIndex >= 0) And (lstBarCollection.SelectedIndex < lstBarCollection.Items.Count) Then
             With defMyControl.Bars.Item(lstBarCollection.SelectedIndex)
                 txtBarValue.Text = Format(.Value, "#0.00")
-                cmbBarStyle.SelectedIndex = CInt(.Style)
-                vscBarStart.Value = CInt(.Start)
-                vscBarWidth.Value = CInt(.Width)
+                cmbBarStyle.SelectedIndex = .Style
+                vscBarStart.Value = .Start
+                vscBarWidth.Value = .Width
                 txtBarTag.Text = .Tag
                 cmdBarDigitalColor.BackColor = .DigitalColor
                 txtBarDigitalFormat.Text = .DigitalFormat
                 vscBarDigitalX.Value = CDec(.DigitalX)
                 vscBarDigitalY.Value = CDec(.DigitalY)
-                vscBarDigitalOffset.Value = CInt(.DigitalOffset)
+                vscBarDigitalOffset.Value = .DigitalOffset
                 cmdBarFillStartColor.BackColor = .FillStartColor
                 ' The colour buttons carry the alpha in BackColor, and the separate scroll
                 ' controls show that alpha so it can be edited on its own.
                 vscBarFillStartColorAlpha.Value = CInt(.FillStartColor.A)
                 cmdBarFillEndColor.BackColor = .FillEndColor
                 vscBarFillEndColorAlpha.Value = CInt(.FillEndColor.A)
-                cmbBarGradientMode.SelectedIndex = CInt(.GradientMode)
+                cmbBarGradientMode.SelectedIndex = .GradientMode
                 vscBarBorderWidth.Value = CDec(.BorderWidth)
                 cmdBarBorderColor.BackColor = .BorderColor
                 vscBarBorderColorAlpha.Value = CInt(.BorderColor.A)
