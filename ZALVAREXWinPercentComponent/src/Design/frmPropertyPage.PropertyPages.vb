@@ -673,7 +673,7 @@ Partial Public Class frmPropertyPage
 		Current = Me.lstPortionCollection.SelectedIndex
 		' The item is fetched before RemoveAt, while the index still points to it, so it can then
 		' be taken out of the container.
-		oldPortion = CType(Me.defMyControl.Portions.Item(Me.lstPortionCollection.SelectedIndex), PortionItem)
+		oldPortion = Me.defMyControl.Portions.Item(Me.lstPortionCollection.SelectedIndex)
 		Me.defMyControl.Portions.RemoveAt(Me.lstPortionCollection.SelectedIndex)
 		Me.defMyControl.Container.Remove(oldPortion)
 		Me.lstPortionCollection.Items.RemoveAt(Me.lstPortionCollection.SelectedIndex)
