@@ -18,7 +18,6 @@ Namespace Design
         ''' </summary>
         Public Overrides Function EditComponent(ByVal context As System.ComponentModel.ITypeDescriptorContext, ByVal component As Object, ByVal owner As System.Windows.Forms.IWin32Window) As Boolean
             Dim changed As Boolean
-            Dim changing As Boolean
 
             ' Get a ToggleComponent.Toggle object from the specified component.
             Dim Toggle As Toggle
@@ -61,8 +60,7 @@ Namespace Design
                             ' Finally cancels the transaction. Any other checkout failure is
                             ' rethrown.
                             If Object.Equals(ex, CheckoutException.Canceled) Then
-                                changing = False
-                                Return changing
+                                Return False
                             End If
                             Throw ex
                         End Try
