@@ -830,7 +830,7 @@ Public Class Indicator
             End Using
             DrawPicture(g, bar.Picture, rc, True, bar.PictureTransparent, bar.PictureTransColor)
         End If
-        If bar.Style <> 0 Then
+        If bar.Style <> BarStyleConstants.cstBar Then
             ' A cube: a lit face on the top edge and a dark one on the right, Width / 4 deep.
             Dim d As Single = bar.Width / 4.0F
             Using top As New SolidBrush(ControlPaint.Light(bar.FillStartColor)), side As New SolidBrush(ControlPaint.Dark(bar.FillEndColor))
