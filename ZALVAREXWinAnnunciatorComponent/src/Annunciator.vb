@@ -478,13 +478,13 @@ Public Class Annunciator
                 ' In the dark half of a blink the blinked parts are left out: the colour shows the
                 ' background, the picture and the text are not drawn.
                 If mi_BlinkOn OrElse m_BlinkMode <> 1 Then DrawGradientPath(g, mi_FacePath, face, .FillStartColor, .FillEndColor, .GradientMode)
-                If .Picture IsNot Nothing AndAlso (mi_BlinkOn OrElse (m_BlinkMode <> 2 And m_BlinkMode <> 4)) Then
+                If .Picture IsNot Nothing AndAlso (mi_BlinkOn OrElse (m_BlinkMode <> 2 And m_BlinkMode <> AnnunciatorComponent.BlinkMode.Text_And_Picture)) Then
                     Dim old As Region = g.Clip
                     g.SetClip(mi_FacePath, CombineMode.Intersect)
                     DrawPicture(g, .Picture, face, False, .PictureTransparent, .PictureTransColor)
                     g.Clip = old
                 End If
-                If .TextVisible AndAlso (mi_BlinkOn OrElse (m_BlinkMode <> 3 And m_BlinkMode <> 4)) Then
+                If .TextVisible AndAlso (mi_BlinkOn OrElse (m_BlinkMode <> 3 And m_BlinkMode <> AnnunciatorComponent.BlinkMode.Text_And_Picture)) Then
                     Draw3DText(g, .Text, .TextFont, New RectangleF(CSng(.TextX * Width), CSng(.TextY * Height), 0, 0), .TextColor, CaptionAlign.Center, 0, 0, Color.Empty)
                 End If
             End With
