@@ -38,10 +38,9 @@ Public Class ctlIndicatorDemo
 
     Private Sub radHorizontal_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles radVertical.Click, radHorizontal.Click
         If sender Is radHorizontal Then
-            ' 0 is horizontal and 1 vertical here; AdjustOrientation branches on the same numbers.
-            Indicator1.Orientation = 0
+            Indicator1.Orientation = ZALVAREX.Win.IndicatorComponent.Orientation.Horizontal
         ElseIf sender Is radVertical Then
-            Indicator1.Orientation = 1
+            Indicator1.Orientation = ZALVAREX.Win.IndicatorComponent.Orientation.Vertical
         End If
         Call AdjustOrientation()
         Indicator1.cstRedraw()
@@ -49,15 +48,15 @@ Public Class ctlIndicatorDemo
 
     Private Sub radForward_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles radBackward.Click, radForward.Click
         If sender Is radForward Then
-            Indicator1.Direction = 0
+            Indicator1.Direction = ZALVAREX.Win.IndicatorComponent.Direction.Forward
         ElseIf sender Is radBackward Then
-            Indicator1.Direction = 1
+            Indicator1.Direction = ZALVAREX.Win.IndicatorComponent.Direction.Backward
         End If
         Indicator1.cstRedraw()
     End Sub
 
     Private Sub AdjustOrientation()
-        If Indicator1.Orientation = 0 Then
+        If Indicator1.Orientation = ZALVAREX.Win.IndicatorComponent.Orientation.Horizontal Then
 
             ' These values repeat the designer's Start, Width and caption positions; change both
             ' together or switching back to horizontal will not restore the designed layout.
@@ -219,10 +218,11 @@ Public Class ctlIndicatorDemo
 
     Private Sub ctlIndicatorDemo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The designer sets Indicator1 to Horizontal and Forward, but radVertical and radBackward
-        ' start checked, so setting 1 and 1 here makes the chart agree with the radio buttons.
+        ' start checked, so setting Vertical and Backward here makes the chart agree with the radio
+        ' buttons.
         Indicator1.AutoRedraw = False
-        Indicator1.Orientation = 1
-        Indicator1.Direction = 1
+        Indicator1.Orientation = ZALVAREX.Win.IndicatorComponent.Orientation.Vertical
+        Indicator1.Direction = ZALVAREX.Win.IndicatorComponent.Direction.Backward
         AdjustOrientation()
     End Sub
 

@@ -64,9 +64,9 @@ Partial Public Class ctlLEDDemo
     Private led9Value As Integer
     Private Sub chkGlassEffect_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkGlassEffect.CheckedChanged
         If chkGlassEffect.Checked Then
-            Led9.Effect = 1
+            Led9.Effect = ZALVAREX.Win.LEDComponent.LedEffect.Glass
         Else
-            Led9.Effect = 0
+            Led9.Effect = ZALVAREX.Win.LEDComponent.LedEffect.Default
         End If
 
         Led9.cstRedrawDynamic()

@@ -17,9 +17,9 @@ Public Class ctlTrendAddArrayDemo
     Private Sub radHorizontal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radHorizontal.Click, radVertical.Click
 
         If sender Is radHorizontal Then
-            Trend2.Orientation = 0
+            Trend2.Orientation = ZALVAREX.Win.TrendComponent.cstOrientation.Horizontal
         Else
-            Trend2.Orientation = 1
+            Trend2.Orientation = ZALVAREX.Win.TrendComponent.cstOrientation.Vertical
         End If
         Trend2.cstRedraw()
     End Sub
@@ -27,9 +27,9 @@ Public Class ctlTrendAddArrayDemo
     Private Sub radForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radForward.Click, radBackward.Click
 
         If sender Is radForward Then
-            Trend2.Direction = 0
+            Trend2.Direction = ZALVAREX.Win.TrendComponent.cstDirection.Forward
         Else
-            Trend2.Direction = 1
+            Trend2.Direction = ZALVAREX.Win.TrendComponent.cstDirection.Backward
         End If
         Trend2.cstRedrawDynamic()
     End Sub
@@ -96,7 +96,7 @@ Public Class ctlTrendAddArrayDemo
             ' Alpha 128 makes the cursor window half transparent. Gradient mode 0 overrides the
             ' designer's 4.
             .DataCursorWindowBackFillStartColor = Color.FromArgb(128, Color.LightYellow)
-            .DataCursorWindowBackGradientMode = 0
+            .DataCursorWindowBackGradientMode = ZALVAREX.Win.TrendComponent.GradientMode.None
         End With
         LoadData()
 
