@@ -38,14 +38,14 @@ Partial Public Class ctlSelectorDemo
             End Select
         End With
     End Sub
-    Dim v As Integer
+    Dim selector5Value As Integer
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' v cycles 0 to 7, matching Selector5's eight selections.
-        Selector5.Value = v
+        ' selector5Value cycles 0 to 7, matching Selector5's eight selections.
+        Selector5.Value = selector5Value
         ' Load turns AutoRedraw off, so redraw here.
         Selector5.cstRedrawDynamic()
-        v += 1
-        If v > 7 Then v = 0
+        selector5Value += 1
+        If selector5Value > 7 Then selector5Value = 0
     End Sub
 
     Private Sub ctlSelectorDemo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
