@@ -3,16 +3,16 @@ Public Class ctlTrendTimeDemo
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
 
         Static iCount As Integer
-        Dim dblTh As Double
+        Dim dblNow As Double
         Dim s As Single
 
         'for add data 
-        dblTh = DateToDouble(Date.Now)
+        dblNow = DateToDouble(Date.Now)
 
         s = Math.Sin(3.14159265 * iCount / 52) * 9 * Rnd()
-        Trend3.cstAddXY(0, dblTh, s)
+        Trend3.cstAddXY(0, dblNow, s)
         s = 10 - Math.Sin(3.14159265 * iCount / 32) * 80 * Rnd()
-        Trend3.cstAddXY(1, dblTh, s)
+        Trend3.cstAddXY(1, dblNow, s)
 
         ' One redraw per tick, after both points are added.
         Trend3.cstRedrawDynamic()
@@ -27,14 +27,14 @@ Public Class ctlTrendTimeDemo
 
  
     Private Sub Trend3_cstDataCursorChanged(ByVal X As Double) Handles Trend3.cstDataCursorChanged
-        Dim tmp1, tmp2, tmp3, s3 As String
+        Dim strLine1, strX, strLine2, s3 As String
 
-        tmp1 = Format(Trend3.cstCursorValue(0), "##0.0")
-        tmp2 = DoubleToDate(X).ToString(Trend3.XLabelFormat)
-        tmp3 = Format(Trend3.cstCursorValue(1), "##0.0")
+        strLine1 = Format(Trend3.cstCursorValue(0), "##0.0")
+        strX = DoubleToDate(X).ToString(Trend3.XLabelFormat)
+        strLine2 = Format(Trend3.cstCursorValue(1), "##0.0")
 
-        s3 = tmp2
-        Trend3.DataCursorWindowtext = "[X=" & s3 & "] , [Line1=" & tmp1 & "] , [Line2=" & tmp3 & "]"
+        s3 = strX
+        Trend3.DataCursorWindowtext = "[X=" & s3 & "] , [Line1=" & strLine1 & "] , [Line2=" & strLine2 & "]"
 
     End Sub
 
