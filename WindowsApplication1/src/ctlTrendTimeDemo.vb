@@ -27,14 +27,13 @@ Public Class ctlTrendTimeDemo
 
  
     Private Sub Trend3_cstDataCursorChanged(ByVal X As Double) Handles Trend3.cstDataCursorChanged
-        Dim strLine1, strX, strLine2, s3 As String
+        Dim strLine1, strX, strLine2 As String
 
         strLine1 = Format(Trend3.cstCursorValue(0), "##0.0")
         strX = DoubleToDate(X).ToString(Trend3.XLabelFormat)
         strLine2 = Format(Trend3.cstCursorValue(1), "##0.0")
 
-        s3 = strX
-        Trend3.DataCursorWindowtext = "[X=" & s3 & "] , [Line1=" & strLine1 & "] , [Line2=" & strLine2 & "]"
+        Trend3.DataCursorWindowtext = "[X=" & strX & "] , [Line1=" & strLine1 & "] , [Line2=" & strLine2 & "]"
 
     End Sub
 
@@ -100,7 +99,6 @@ Public Class ctlTrendTimeDemo
     ' Purpose         : 把date时间转化成double
     '-----------------------------------------------------------------------------------
     Private Function DateToDouble(ByVal dt As DateTime) As Double
-        Dim obj As TimeSpan
         Dim tSpan As TimeSpan
 
         ' Offsets the ticks by the same constant DoubleToDate adds back, and the +0.5 here is
@@ -108,9 +106,7 @@ Public Class ctlTrendTimeDemo
         ' second is 1/86400.
         tSpan = New TimeSpan(dt.Ticks - 599264784000000000)
 
-        obj = tSpan
-
-        Return obj.TotalDays + 0.5
+        Return tSpan.TotalDays + 0.5
     End Function
 
     '-----------------------------------------------------------------------------------
@@ -118,16 +114,13 @@ Public Class ctlTrendTimeDemo
     ' Purpose         : 把double时间转化成date
     '-----------------------------------------------------------------------------------
     Private Function DoubleToDate(ByVal dt As Double) As DateTime
-        Dim obj As DateTime
         Dim d As DateTime
 
         ' Must stay equal to the constant in DateToDouble, or cursor and statistic times will
         ' shift.
         d = New DateTime(599264784000000000)
 
-        obj = d
-
-        Return obj.AddDays(dt - 0.5)
+        Return d.AddDays(dt - 0.5)
     End Function
 
     Private Sub chkYInvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkYInvert.Click
