@@ -11,7 +11,7 @@ Public Class ctlMeterDemo
             .Hands(1).Value = Minute(t) / 5
             ' The hour plus the fraction of the hour gives a smooth hour hand. For example, 14:30
             ' gives 2.5.
-            .Hands(2).Value = CDbl(Hour(t) Mod 12) + CDbl(Minute(t) / 60)
+            .Hands(2).Value = CDbl(Hour(t) Mod 12) + Minute(t) / 60
             .cstRedrawDynamic()
         End With
     End Sub
@@ -51,7 +51,7 @@ Public Class ctlMeterDemo
 
             ' The jitter spans -15 to +5 in the current direction. Turning at 950 and -80 keeps
             ' the reading between about -88 and 958, inside this hand's -100 to 1000 range.
-            .Hands(0).Value = value3 + step3 * (CSng(Rnd()) - 0.75) * 20
+            .Hands(0).Value = value3 + step3 * (Rnd() - 0.75) * 20
             .cstRedrawDynamic()
 
             If value3 > 950 Then
@@ -78,7 +78,7 @@ Public Class ctlMeterDemo
             Static value4 As Integer = 10
             Static step4 As Integer = 1
 
-            .Hands(0).Value = value4 + step4 * (CSng(Rnd()) - 0.75) * 6
+            .Hands(0).Value = value4 + step4 * (Rnd() - 0.75) * 6
             .Hands(1).Value = 30 + Rnd() * 5
             ' This reads back the jittered value, not value4, so the alarm colour can flicker near
             ' 60.
