@@ -149,11 +149,11 @@ namespace WindowsApplication1
         {
             if (sender == radHorizontal)
             {
-                Trend1.Orientation = (short)ZALVAREX.Win.TrendComponent.Trend.OrientationConstants.cstOrientationHorizontal;
+                Trend1.Orientation = ZALVAREX.Win.TrendComponent.Trend.OrientationConstants.cstOrientationHorizontal;
             }
             else
             {
-                Trend1.Orientation = (short)ZALVAREX.Win.TrendComponent.Trend.OrientationConstants.cstOrientationVertical;
+                Trend1.Orientation = ZALVAREX.Win.TrendComponent.Trend.OrientationConstants.cstOrientationVertical;
             }
             Trend1.cstRedraw();
         }
@@ -162,11 +162,11 @@ namespace WindowsApplication1
         {
             if (sender == radForward)
             {
-                Trend1.Direction = (short)ZALVAREX.Win.TrendComponent.Trend.DirectionConstants.cstForward;
+                Trend1.Direction = ZALVAREX.Win.TrendComponent.Trend.DirectionConstants.cstForward;
             }
             else
             {
-                Trend1.Direction = (short)ZALVAREX.Win.TrendComponent.Trend.DirectionConstants.cstBackward;
+                Trend1.Direction = ZALVAREX.Win.TrendComponent.Trend.DirectionConstants.cstBackward;
             }
             Trend1.cstRedrawDynamic();
         }
@@ -175,11 +175,11 @@ namespace WindowsApplication1
         {
             if (sender == radScroll)
             {
-                Trend1.DisplayMode = (short)ZALVAREX.Win.TrendComponent.Trend.DisplayModeConstants.cstScroll;
+                Trend1.DisplayMode = ZALVAREX.Win.TrendComponent.Trend.DisplayModeConstants.cstScroll;
             }
             else
             {
-                Trend1.DisplayMode = (short)ZALVAREX.Win.TrendComponent.Trend.DisplayModeConstants.cstSweep;
+                Trend1.DisplayMode = ZALVAREX.Win.TrendComponent.Trend.DisplayModeConstants.cstSweep;
             }
             // Setting the checkbox raises chkGridMove_CheckedChanged. That handler writes GridMove
             // back only in scroll mode, so in sweep mode the box just mirrors the component.
@@ -191,7 +191,7 @@ namespace WindowsApplication1
         {
             // GridMove is applied only in scroll mode, so toggling the box in sweep mode leaves
             // the chart unchanged.
-            if (Trend1.DisplayMode == (short)ZALVAREX.Win.TrendComponent.Trend.DisplayModeConstants.cstScroll)
+            if (Trend1.DisplayMode == ZALVAREX.Win.TrendComponent.Trend.DisplayModeConstants.cstScroll)
             {
                 Trend1.GridMove = chkGridMove.Checked;
                 Trend1.cstRedraw();
