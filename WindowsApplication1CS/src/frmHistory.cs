@@ -74,7 +74,7 @@ Trend5.XLabelFormat="HH:mm:ss";
 // Sets the start color for the data cursor window
 Trend5.DataCursorWindowBackFillStartColor=(Color.FromArgb(128,Color.LightYellow));
 // Changes the mode for the filling of the window
-Trend5.DataCursorWindowBackGradientMode=0;
+Trend5.DataCursorWindowBackGradientMode=ZALVAREX.Win.TrendComponent.GradientMode.None;
 }		private void btnClear_Click(object sender, System.EventArgs e)
 {
 	// Delete all data in the buffer

@@ -158,7 +158,7 @@ namespace WindowsApplication1
 			Trend4.AutoRedraw = false;
 			// The buffer is allocated before LoadLogData adds any points.
 			Trend4.cstAllocateBuffer();
-			Trend4.XDataType = 1; 
+			Trend4.XDataType = ZALVAREX.Win.TrendComponent.XDataType.LOG; 
 			Trend4.XMax = 1000;
 			Trend4.XMin = 0.01F;
 			Trend4.cstSetXDisplay(Trend4.XMin,Trend4.XMax);
