@@ -475,16 +475,16 @@ Partial Public Class frmPropertyPage
 
                 cmdCaptionColor.BackColor = .Color
                 vscCaptionColorAlpha.Value = Convert.ToDecimal(.Color.A)
-                ' Style and BackGradientMode are converted to Integer and used as combo indices,
-                ' so the combo items must follow the values' numeric order.
-                cmbCaptionStyle.SelectedIndex = Convert.ToInt32(.Style)
+                ' Style and BackGradientMode are used as combo indices, so the combo items must
+                ' follow the values' numeric order.
+                cmbCaptionStyle.SelectedIndex = .Style
                 vscCaptionShadowWidth.Value = Convert.ToDecimal(.ShadowWidth)
 
                 cmdCaptionBackFillStartColor.BackColor = .BackFillStartColor
                 vscCaptionBackFillStartColorAlpha.Value = Convert.ToDecimal(.BackFillStartColor.A)
                 cmdCaptionBackFillEndColor.BackColor = .BackFillEndColor
                 vscCaptionBackFillEndColorAlpha.Value = Convert.ToDecimal(.BackFillEndColor.A)
-                cmbCaptionBackGradientMode.SelectedIndex = Convert.ToInt32(.BackGradientMode)
+                cmbCaptionBackGradientMode.SelectedIndex = .BackGradientMode
                 vscCaptionBackShadowWidth.Value = Convert.ToDecimal(.BackShadowWidth)
 
                 vscCaptionBorderWidth.Value = Convert.ToDecimal(.BorderWidth)
