@@ -58,7 +58,7 @@ namespace ZALVAREX.Win.NumberLedComponent
         /// Draws a colon, comma or point in the gap after digit nColonIndex. Any text other than
         /// ":" or "," falls through to the point.
         /// </summary>
-        private void DrawColon(Graphics g, int nColonIndex, string nAlpha)
+        private void DrawColon(Graphics g, int nColonIndex, string sSeparator)
         {
             Rectangle rc = mi_Leds[0].rc;
             int nWidth, nWsep, nXOffset, nYOffset;
@@ -100,7 +100,7 @@ namespace ZALVAREX.Win.NumberLedComponent
                 nXa = (int)Math.Round(mi_Leds[nColonIndex].rc.Right + nWsep / 2D - nWidth / 2D - mi_Leds[nColonIndex].rc.Width / 20D + nXOffset);
             }
             nXb = nXa + nWidth;
-            if (Operators.CompareString(nAlpha, ":", false) == 0)
+            if (Operators.CompareString(sSeparator, ":", false) == 0)
             {
                 // The colon's two dots sit at one-third and two-thirds of the cell height.
                 nYa = (int)Math.Round(rc.Top + rc.Height / 3D - nWidth / 2D + nYOffset);
@@ -125,7 +125,7 @@ namespace ZALVAREX.Win.NumberLedComponent
                     g.FillEllipse(new SolidBrush(this.m_LedOnColor), nXa, nYa, nXb - nXa + 1, nYb - nYa + 1);
                 }
             }
-            else if (Operators.CompareString(nAlpha, ",", false) == 0)
+            else if (Operators.CompareString(sSeparator, ",", false) == 0)
             {
                 // The comma's head sits in the same place as the point, a tenth of the height
                 // above the cell bottom.
