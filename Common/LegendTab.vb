@@ -295,12 +295,8 @@ Partial Public Class frmPropertyPage
         dlg.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
         dlg.RestoreDirectory = True
         If dlg.ShowDialog() = DialogResult.OK AndAlso dlg.FileName <> "" Then
-            Dim aImage As Image
-            Try
-                aImage = Image.FromFile(dlg.FileName)
-            Catch ex As OutOfMemoryException
-                Exit Sub
-            End Try
+            Dim aImage As Image = LoadPicture(dlg.FileName)
+            If aImage Is Nothing Then Exit Sub
             If cmdLegendPicture.Image IsNot Nothing Then cmdLegendPicture.Image.Dispose()
             cmdLegendPicture.Image = aImage
             If m_LegendInitFlag = False Then

@@ -149,6 +149,19 @@ Friend Module Painter
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The picture in a file for a property page's picture button, or Nothing when GDI+ cannot
+    ''' read the file as an image (the pages' "All files" filter lets such a file be chosen).
+    ''' Image.FromFile keeps the file open while the picture lives.
+    ''' </summary>
+    Public Function LoadPicture(ByVal FileName As String) As Image
+        Try
+            Return Image.FromFile(FileName)
+        Catch ex As OutOfMemoryException
+            Return Nothing
+        End Try
+    End Function
+
     ''' <summary>A 3D line along a path: 1-Raised (light above, shadow below), 2-Lowed (the reverse).</summary>
     Private Sub Draw3DLine(ByVal g As Graphics, ByVal path As GraphicsPath, ByVal Style As Integer, ByVal LineWidth As Integer, ByVal Light As Color, ByVal Shadow As Color)
         If LineWidth <= 0 OrElse Style < 1 Then Exit Sub

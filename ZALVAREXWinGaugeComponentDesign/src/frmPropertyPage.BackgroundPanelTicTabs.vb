@@ -163,15 +163,11 @@ Partial Public Class frmPropertyPage
 
         If dlg.ShowDialog() = DialogResult.OK Then
             If dlg.FileName <> "" Then
-                ' Image.FromFile keeps the file locked until the image is disposed. It throws
-                ' OutOfMemoryException for a file that is not a readable image, which the "All
-                ' files" filter lets through.
-                Dim newImage As System.Drawing.Image
-                Try
-                    newImage = System.Drawing.Image.FromFile(dlg.FileName)
-                Catch ex As OutOfMemoryException
-                    Exit Sub
-                End Try
+                ' Image.FromFile keeps the file locked until the image is disposed. LoadPicture
+                ' gives Nothing for a file that is not a readable image, which the "All files"
+                ' filter lets through.
+                Dim newImage As Image = LoadPicture(dlg.FileName)
+                If newImage Is Nothing Then Exit Sub
                 Dim oldImage As System.Drawing.Image = cmdBackPicture.Image
                 cmdBackPicture.Image = newImage
                 If Not m_BackgroundInitFlag Then

@@ -34,11 +34,9 @@ Partial Public Class frmPropertyPage
         odf.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
         odf.RestoreDirectory = True
         If odf.ShowDialog() <> DialogResult.OK OrElse odf.FileName = "" Then Return False
-        Try
-            button.Image = Image.FromFile(odf.FileName)
-        Catch ex As OutOfMemoryException
-            Return False
-        End Try
+        Dim newPicture As Image = LoadPicture(odf.FileName)
+        If newPicture Is Nothing Then Return False
+        button.Image = newPicture
         Return True
     End Function
 

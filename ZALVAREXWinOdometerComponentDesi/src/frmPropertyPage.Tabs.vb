@@ -132,11 +132,9 @@ Partial Public Class frmPropertyPage
                 ' Image.FromFile keeps the file open until the image is disposed, and it
                 ' throws on a file it cannot read as an image.
                 Dim oldImage As Image = cmdBackPicture.Image
-                Try
-                    cmdBackPicture.Image = Bitmap.FromFile(dlg.FileName)
-                Catch ex As OutOfMemoryException
-                    Return
-                End Try
+                Dim newPicture As Image = LoadPicture(dlg.FileName)
+                If newPicture Is Nothing Then Return
+                cmdBackPicture.Image = newPicture
                 If m_BackgroundInitFlag = False Then
                     ' The control gets the same Image object as the button preview, not a
                     ' copy.
@@ -361,11 +359,9 @@ Partial Public Class frmPropertyPage
             If dlg.FileName <> "" Then
                 ' Same file rules as the background picture. The control then shares this
                 ' Image object with the button.
-                Try
-                    cmdResetPicture.Image = Bitmap.FromFile(dlg.FileName)
-                Catch ex As OutOfMemoryException
-                    Return
-                End Try
+                Dim newPicture As Image = LoadPicture(dlg.FileName)
+                If newPicture Is Nothing Then Return
+                cmdResetPicture.Image = newPicture
                 If m_GeneralInitFlag = False Then
                     defMyControl.ResetPicture = cmdResetPicture.Image
                 End If
@@ -587,11 +583,9 @@ Partial Public Class frmPropertyPage
             If dlg.FileName <> "" Then
                 ' Same file rules as the background picture. The control gets the same Image
                 ' object.
-                Try
-                    cmdWheelPicture.Image = Bitmap.FromFile(dlg.FileName)
-                Catch ex As OutOfMemoryException
-                    Return
-                End Try
+                Dim newPicture As Image = LoadPicture(dlg.FileName)
+                If newPicture Is Nothing Then Return
+                cmdWheelPicture.Image = newPicture
                 If m_WheelInitFlag = False Then
                     defMyControl.WheelPicture = cmdWheelPicture.Image
                 End If

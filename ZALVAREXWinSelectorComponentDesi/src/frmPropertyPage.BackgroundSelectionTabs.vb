@@ -133,11 +133,9 @@ Partial Public Class frmPropertyPage
             ' filter lets a file be chosen that is not a supported image, and FromFile throws for
             ' such a file.
             Dim oldImage As Image = cmdBackPicture.Image
-            Try
-                cmdBackPicture.Image = Image.FromFile(odf.FileName)
-            Catch ex As OutOfMemoryException
-                Exit Sub
-            End Try
+            Dim newPicture As Image = LoadPicture(odf.FileName)
+            If newPicture Is Nothing Then Exit Sub
+            cmdBackPicture.Image = newPicture
 
             If m_BackgroundInitFlag = False Then defMyControl.BackPicture = cmdBackPicture.Image
             If Not (oldImage Is Nothing) Then oldImage.Dispose()
@@ -744,11 +742,9 @@ Partial Public Class frmPropertyPage
                   odf.FileName <> "" Then
             ' This is the same FromFile call as for the background picture: the file stays open
             ' while the image exists.
-            Try
-                cmdSelectionPicture.Image = Image.FromFile(odf.FileName)
-            Catch ex As OutOfMemoryException
-                Exit Sub
-            End Try
+            Dim newPicture As Image = LoadPicture(odf.FileName)
+            If newPicture Is Nothing Then Exit Sub
+            cmdSelectionPicture.Image = newPicture
 
             If (m_SelectionInitFlag = False) Then
                 defMyControl.Selections(lstSelectionCollection.SelectedIndex).Picture = cmdSelectionPicture.Image

@@ -234,11 +234,9 @@ Private Sub cmdKnobPicture_Click(ByVal sender As Object, ByVal e As System.Event
     If OpenFileDialog1.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog1.FileName() <> "" Then
         ' Image.FromFile throws when the file is not an image it can read, and the file stays
         ' locked while the image is in use.
-        Try
-            cmdKnobPicture.Image() = Image.FromFile(OpenFileDialog1.FileName())
-        Catch ex As OutOfMemoryException
-            Exit Sub
-        End Try
+        Dim newPicture As Image = LoadPicture(OpenFileDialog1.FileName())
+        If newPicture Is Nothing Then Exit Sub
+        cmdKnobPicture.Image() = newPicture
         If Not m_KnobInitFlag Then
             defMyControl.KnobPicture() = cmdKnobPicture.Image()
         End If
@@ -527,11 +525,9 @@ Private Sub cmdMarkPicture_Click(ByVal sender As Object, ByVal e As System.Event
     OpenFileDialog1.Filter = "Image files(*.bmp;*.jpg;*.gif;*.ico;*.wmf)|*.bmp;*.jpg;*.gif;*.ico;*.wmf|All files (*.*)|*.*"
     OpenFileDialog1.RestoreDirectory = True
     If OpenFileDialog1.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog1.FileName() <> "" Then
-        Try
-            cmdMarkPicture.Image() = Image.FromFile(OpenFileDialog1.FileName())
-        Catch ex As OutOfMemoryException
-            Exit Sub
-        End Try
+        Dim newPicture As Image = LoadPicture(OpenFileDialog1.FileName())
+        If newPicture Is Nothing Then Exit Sub
+        cmdMarkPicture.Image() = newPicture
         If Not m_MarkInitFlag Then
             defMyControl.MarkPicture() = cmdMarkPicture.Image()
         End If

@@ -111,13 +111,11 @@ Partial Public Class frmPropertyPage
         If SelectPicture.ShowDialog() = DialogResult.OK Then
             If SelectPicture.FileName <> "" Then
                 ' FromFile keeps the file open until the image is disposed. A file that cannot be
-                ' read as an image throws here, before the button or the control has changed.
+                ' read as an image is refused here, before the button or the control has changed.
                 Dim OldBackPicture As Image = cmdBackPicture.Image
-                Try
-                    cmdBackPicture.Image = Image.FromFile(SelectPicture.FileName)
-                Catch ex As OutOfMemoryException
-                    Exit Sub
-                End Try
+                Dim newPicture As Image = LoadPicture(SelectPicture.FileName)
+                If newPicture Is Nothing Then Exit Sub
+                cmdBackPicture.Image = newPicture
 
                 If Not m_BackgroundInitFlag Then defMyControl.BackPicture = cmdBackPicture.Image
                 If Not OldBackPicture Is Nothing Then OldBackPicture.Dispose()
@@ -497,13 +495,11 @@ Partial Public Class frmPropertyPage
         If SelectPicture.ShowDialog() = DialogResult.OK Then
             If SelectPicture.FileName <> "" Then
                 ' Same as the background picture: the file stays open while the image lives, and
-                ' an unreadable file throws before anything changes.
+                ' an unreadable file is refused before anything changes.
                 Dim OldAlarmPicture As Image = cmdAlarmPicture.Image
-                Try
-                    cmdAlarmPicture.Image = Image.FromFile(SelectPicture.FileName)
-                Catch ex As OutOfMemoryException
-                    Exit Sub
-                End Try
+                Dim newPicture As Image = LoadPicture(SelectPicture.FileName)
+                If newPicture Is Nothing Then Exit Sub
+                cmdAlarmPicture.Image = newPicture
 
                 If Not m_AlarmInitFlag Then
                     ' The item receives the same Image object the button shows. That shared object

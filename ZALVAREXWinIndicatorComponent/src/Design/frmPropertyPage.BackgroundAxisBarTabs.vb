@@ -126,12 +126,8 @@ Partial Public Class frmPropertyPage
         If (aOpenFileDialog.ShowDialog = DialogResult.OK) AndAlso (aOpenFileDialog.FileName <> "") Then
             ' Image.FromFile keeps the file open until the image is disposed, and throws for a
             ' file GDI+ cannot read, which the "All files" filter allows.
-            Dim aImage As Image
-            Try
-                aImage = Image.FromFile(aOpenFileDialog.FileName)
-            Catch ex As OutOfMemoryException
-                Exit Sub
-            End Try
+            Dim aImage As Image = LoadPicture(aOpenFileDialog.FileName)
+            If aImage Is Nothing Then Exit Sub
             If cmdBackPicture.Image IsNot Nothing Then cmdBackPicture.Image.Dispose()
             cmdBackPicture.Image = aImage
             If m_BackgroundInitFlag = False Then
@@ -382,12 +378,8 @@ Partial Public Class frmPropertyPage
             "|All files (*.*)|*.*"
         aOpenFileDialog.RestoreDirectory = True
         If (aOpenFileDialog.ShowDialog() = DialogResult.OK) AndAlso (aOpenFileDialog.FileName <> "") Then
-            Dim aImage As Image
-            Try
-                aImage = Image.FromFile(aOpenFileDialog.FileName)
-            Catch ex As OutOfMemoryException
-                Exit Sub
-            End Try
+            Dim aImage As Image = LoadPicture(aOpenFileDialog.FileName)
+            If aImage Is Nothing Then Exit Sub
             If cmdAreaBackPicture.Image IsNot Nothing Then cmdAreaBackPicture.Image.Dispose()
             cmdAreaBackPicture.Image = aImage
             If m_GeneralInitFlag = False Then

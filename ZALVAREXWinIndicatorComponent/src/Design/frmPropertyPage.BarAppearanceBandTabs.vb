@@ -67,12 +67,8 @@ Partial Public Class frmPropertyPage
             "|All files (*.*)|*.*"
         aOpenFileDialog.RestoreDirectory = True
         If (aOpenFileDialog.ShowDialog() = DialogResult.OK) AndAlso (aOpenFileDialog.FileName <> "") Then
-            Dim aImage As Image
-            Try
-                aImage = Image.FromFile(aOpenFileDialog.FileName)
-            Catch ex As OutOfMemoryException
-                Exit Sub
-            End Try
+            Dim aImage As Image = LoadPicture(aOpenFileDialog.FileName)
+            If aImage Is Nothing Then Exit Sub
             If cmdBarPicture.Image IsNot Nothing Then cmdBarPicture.Image.Dispose()
             cmdBarPicture.Image = aImage
             If m_BarInitFlag = False Then
@@ -222,12 +218,8 @@ Partial Public Class frmPropertyPage
             "|All files (*.*)|*.*"
         aOpenFileDialog.RestoreDirectory = True
         If (aOpenFileDialog.ShowDialog() = DialogResult.OK) AndAlso (aOpenFileDialog.FileName <> "") Then
-            Dim aImage As Image
-            Try
-                aImage = Image.FromFile(aOpenFileDialog.FileName)
-            Catch ex As OutOfMemoryException
-                Exit Sub
-            End Try
+            Dim aImage As Image = LoadPicture(aOpenFileDialog.FileName)
+            If aImage Is Nothing Then Exit Sub
             If cmdBandPicture.Image IsNot Nothing Then cmdBandPicture.Image.Dispose()
             cmdBandPicture.Image = aImage
             If m_BandInitFlag = False Then

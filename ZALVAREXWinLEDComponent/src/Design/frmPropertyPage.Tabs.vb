@@ -140,11 +140,9 @@ Partial Public Class frmPropertyPage
                 ' object is handed to the control, so the button and the control share one
                 ' instance.
                 Dim pOldImage As Image = cmdBackPicture.Image
-                Try
-                    cmdBackPicture.Image = Image.FromFile(pDlg.FileName)
-                Catch ex As OutOfMemoryException
-                    Exit Sub
-                End Try
+                Dim newPicture As Image = LoadPicture(pDlg.FileName)
+                If newPicture Is Nothing Then Exit Sub
+                cmdBackPicture.Image = newPicture
                 If m_BackgroundInitFlag = False Then
                     defMyControl.BackPicture = cmdBackPicture.Image
                 End If
@@ -605,11 +603,9 @@ Partial Public Class frmPropertyPage
             If pDlg.FileName <> "" Then
                 ' The file stays locked while this image exists. The same Image object becomes the
                 ' style's OffPicture.
-                Try
-                    cmdLedStyleOffPicture.Image = Image.FromFile(pDlg.FileName)
-                Catch ex As OutOfMemoryException
-                    Exit Sub
-                End Try
+                Dim newPicture As Image = LoadPicture(pDlg.FileName)
+                If newPicture Is Nothing Then Exit Sub
+                cmdLedStyleOffPicture.Image = newPicture
                 If m_LEDStyleInitFlag = False Then
                     defMyControl.LedStyles(lstLedStyleCollection.SelectedIndex).OffPicture = cmdLedStyleOffPicture.Image
                     defMyControl.cstRedraw()
@@ -653,11 +649,9 @@ Partial Public Class frmPropertyPage
             If pDlg.FileName <> "" Then
                 ' The file stays locked while this image exists. The same Image object becomes the
                 ' style's OnPicture.
-                Try
-                    cmdLedStyleOnPicture.Image = Image.FromFile(pDlg.FileName)
-                Catch ex As OutOfMemoryException
-                    Exit Sub
-                End Try
+                Dim newPicture As Image = LoadPicture(pDlg.FileName)
+                If newPicture Is Nothing Then Exit Sub
+                cmdLedStyleOnPicture.Image = newPicture
                 If m_LEDStyleInitFlag = False Then
                     defMyControl.LedStyles(lstLedStyleCollection.SelectedIndex).OnPicture = cmdLedStyleOnPicture.Image
                     defMyControl.cstRedraw()

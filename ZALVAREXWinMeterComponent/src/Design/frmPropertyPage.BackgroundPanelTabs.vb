@@ -151,15 +151,13 @@ Partial Public Class frmPropertyPage
         ' A blank file name is treated the same as a cancel.
         If myOpenFileDialog.FileName = "" Then Exit Sub
 
-        ' Image.FromFile keeps the file locked until the image is disposed. It throws
-        ' OutOfMemoryException for a file GDI+ cannot decode, which the "All files" filter allows
-        ' the user to pick.
+        ' Image.FromFile keeps the file locked until the image is disposed. LoadPicture
+        ' gives Nothing for a file GDI+ cannot decode, which the "All files" filter allows the
+        ' user to pick.
         Dim OldPicture As System.Drawing.Image = cmdBackPicture.Image
-        Try
-            cmdBackPicture.Image = System.Drawing.Image.FromFile(myOpenFileDialog.FileName)
-        Catch ex As OutOfMemoryException
-            Exit Sub
-        End Try
+        Dim newPicture As Image = LoadPicture(myOpenFileDialog.FileName)
+        If newPicture Is Nothing Then Exit Sub
+        cmdBackPicture.Image = newPicture
         If m_BackgroundInitFlag = False Then
             ' The button and the gauge hold the same Image instance, so disposing it through one
             ' disposes it for the other.
@@ -529,11 +527,9 @@ Partial Public Class frmPropertyPage
         If myOpenFileDialog.FileName = "" Then Exit Sub
 
         Dim OldPanelPicture As System.Drawing.Image = cmdPanelBackPicture.Image
-        Try
-            cmdPanelBackPicture.Image = System.Drawing.Image.FromFile(myOpenFileDialog.FileName)
-        Catch ex As OutOfMemoryException
-            Exit Sub
-        End Try
+        Dim newPicture As Image = LoadPicture(myOpenFileDialog.FileName)
+        If newPicture Is Nothing Then Exit Sub
+        cmdPanelBackPicture.Image = newPicture
         If m_PanelInitFlag = False Then
             ' The panel receives the same Image object the button shows.
             defMyControl.Panels(lstPanelCollection.SelectedIndex).BackPicture = cmdPanelBackPicture.Image

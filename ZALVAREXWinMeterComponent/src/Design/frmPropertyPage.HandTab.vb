@@ -157,11 +157,9 @@ Partial Public Class frmPropertyPage
                 ' not a readable image makes FromFile throw, and the "All files" filter lets such
                 ' a file be chosen.
                 Dim OldPicture As Image = cmdHandPicture.Image
-                Try
-                    cmdHandPicture.Image = Image.FromFile(myOpenFileDialog.FileName)
-                Catch ex As OutOfMemoryException
-                    Exit Sub
-                End Try
+                Dim newPicture As Image = LoadPicture(myOpenFileDialog.FileName)
+                If newPicture Is Nothing Then Exit Sub
+                cmdHandPicture.Image = newPicture
                 ' The button shows the new picture even while m_HandInitFlag is set; only the
                 ' write into the hand and the redraw are gated.
                 If m_HandInitFlag = False Then
@@ -469,11 +467,9 @@ Partial Public Class frmPropertyPage
         If myOpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If myOpenFileDialog.FileName <> "" Then
                 Dim OldRotorPicture As Image = cmdHandRotorPicture.Image
-                Try
-                    cmdHandRotorPicture.Image = Image.FromFile(myOpenFileDialog.FileName)
-                Catch ex As OutOfMemoryException
-                    Exit Sub
-                End Try
+                Dim newPicture As Image = LoadPicture(myOpenFileDialog.FileName)
+                If newPicture Is Nothing Then Exit Sub
+                cmdHandRotorPicture.Image = newPicture
                 If m_HandInitFlag = False Then
                     Me.defMyControl.Hands(lstHandCollection.SelectedIndex).RotorPicture = cmdHandRotorPicture.Image
                     Me.defMyControl.cstRedraw()

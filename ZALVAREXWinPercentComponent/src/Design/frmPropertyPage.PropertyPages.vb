@@ -123,11 +123,9 @@ Partial Public Class frmPropertyPage
 				' Image.FromFile keeps the file open until the image is disposed. The same
 				' instance is handed to the control below.
 				Dim oldPicture As Image = Me.cmdBackPicture.Image
-				Try
-					Me.cmdBackPicture.Image = Image.FromFile(openPicture.FileName)
-				Catch ex As System.OutOfMemoryException
-					Exit Sub
-				End Try
+				Dim newPicture As Image = LoadPicture(openPicture.FileName)
+				If newPicture Is Nothing Then Exit Sub
+				Me.cmdBackPicture.Image = newPicture
 				If Not Me.m_BackgroundInitFlag Then
 					Me.defMyControl.BackPicture = Me.cmdBackPicture.Image
 				End If
@@ -488,11 +486,9 @@ Partial Public Class frmPropertyPage
 				' Image.FromFile keeps the file open until disposed. The button and the control
 				' share this instance.
 				Dim oldPicture As Image = Me.cmdFramePicture.Image
-				Try
-					Me.cmdFramePicture.Image = Image.FromFile(openPicture.FileName)
-				Catch ex As System.OutOfMemoryException
-					Exit Sub
-				End Try
+				Dim newPicture As Image = LoadPicture(openPicture.FileName)
+				If newPicture Is Nothing Then Exit Sub
+				Me.cmdFramePicture.Image = newPicture
 				If Not Me.m_FrameInitFlag Then
 					Me.defMyControl.FramePicture = Me.cmdFramePicture.Image
 				End If
@@ -777,11 +773,9 @@ Partial Public Class frmPropertyPage
 				' The button and the selected portion share this Image instance. The file stays
 				' open while it lives.
 				Dim oldPicture As Image = Me.cmdPortionPicture.Image
-				Try
-					Me.cmdPortionPicture.Image = Image.FromFile(openPicture.FileName)
-				Catch ex As System.OutOfMemoryException
-					Exit Sub
-				End Try
+				Dim newPicture As Image = LoadPicture(openPicture.FileName)
+				If newPicture Is Nothing Then Exit Sub
+				Me.cmdPortionPicture.Image = newPicture
 				If Not Me.m_PortionInitFlag Then
 					Me.defMyControl.Portions.Item(Me.lstPortionCollection.SelectedIndex).Picture = Me.cmdPortionPicture.Image
 					Me.defMyControl.cstRedraw()

@@ -148,14 +148,12 @@ Namespace Design
                 ' An empty file name leaves the current picture in place.
                 If (dlgFileOpen.FileName <> "") Then
                     ' Image.FromFile keeps the file open until the image is disposed. A file it
-                    ' cannot decode, which the All files filter allows, raises
-                    ' OutOfMemoryException, and the current picture is then kept.
+                    ' cannot decode, which the All files filter allows, gives
+                    ' no picture, and the current picture is then kept.
                     Dim oldImage As Image = cmdBackPicture.Image
-                    Try
-                        cmdBackPicture.Image = System.Drawing.Image.FromFile(dlgFileOpen.FileName)
-                    Catch ex As OutOfMemoryException
-                        Exit Sub
-                    End Try
+                    Dim newPicture As Image = LoadPicture(dlgFileOpen.FileName)
+                    If newPicture Is Nothing Then Exit Sub
+                    cmdBackPicture.Image = newPicture
 
                     If Not (m_BackgroundInitFlag) Then
                         ' The same Image object is shared by the button and the control.
@@ -480,11 +478,9 @@ Namespace Design
 
             If (dlgFileOpen.ShowDialog() = DialogResult.OK) Then
                 If (dlgFileOpen.FileName <> "") Then
-                    Try
-                        cmdBarOnPicture.Image = System.Drawing.Image.FromFile(dlgFileOpen.FileName)
-                    Catch ex As OutOfMemoryException
-                        Exit Sub
-                    End Try
+                    Dim newPicture As Image = LoadPicture(dlgFileOpen.FileName)
+                    If newPicture Is Nothing Then Exit Sub
+                    cmdBarOnPicture.Image = newPicture
 
                     If Not (m_BarInitFlag) Then
                         defMyControl.BarOnPicture = cmdBarOnPicture.Image
@@ -543,11 +539,9 @@ Namespace Design
 
             If (dlgFileOpen.ShowDialog() = DialogResult.OK) Then
                 If (dlgFileOpen.FileName <> "") Then
-                    Try
-                        cmdBarOffPicture.Image = System.Drawing.Image.FromFile(dlgFileOpen.FileName)
-                    Catch ex As OutOfMemoryException
-                        Exit Sub
-                    End Try
+                    Dim newPicture As Image = LoadPicture(dlgFileOpen.FileName)
+                    If newPicture Is Nothing Then Exit Sub
+                    cmdBarOffPicture.Image = newPicture
 
                     If Not (m_BarInitFlag) Then
                         defMyControl.BarOffPicture = cmdBarOffPicture.Image

@@ -352,11 +352,9 @@ Partial Public Class frmPropertyPage
             ' Image.FromFile keeps the file open until the image is disposed. The same Image
             ' instance is then handed to the control, so the button and the control share one
             ' object.
-            Try
-                Me.cmdKnobPicture.Image = System.Drawing.Image.FromFile(objOFD.FileName)
-            Catch ex As OutOfMemoryException
-                Exit Sub
-            End Try
+            Dim newPicture As Image = LoadPicture(objOFD.FileName)
+            If newPicture Is Nothing Then Exit Sub
+            Me.cmdKnobPicture.Image = newPicture
             If (m_KnobInitFlag = True) Then Exit Sub
             defMyControl.KnobPicture = Me.cmdKnobPicture.Image
         End If

@@ -290,13 +290,11 @@ Partial Public Class frmPropertyPage
             If d.FileName <> "" Then
                 ' Image.FromFile keeps the file open for the life of the image. It throws on a
                 ' file it cannot decode, which the "All files" filter permits.
-                Dim img As Image
-                Try
-                    img = Image.FromFile(d.FileName)
-                Catch ex As OutOfMemoryException
+                Dim img As Image = LoadPicture(d.FileName)
+                If img Is Nothing Then
                     MessageBox.Show("The selected file is not a valid image.")
                     Exit Sub
-                End Try
+                End If
                 Me.cmdOffPicture.Image = img
                 If Not m_OnOffInitFlag Then
                     ' The same Image instance is shown on the button and handed to the control.
@@ -351,13 +349,11 @@ Partial Public Class frmPropertyPage
 
         If d.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If d.FileName <> "" Then
-                Dim img As Image
-                Try
-                    img = Image.FromFile(d.FileName)
-                Catch ex As OutOfMemoryException
+                Dim img As Image = LoadPicture(d.FileName)
+                If img Is Nothing Then
                     MessageBox.Show("The selected file is not a valid image.")
                     Exit Sub
-                End Try
+                End If
                 Me.cmdOnPicture.Image = img
                 If Not m_OnOffInitFlag Then
                     defMyControl.OnPicture = Me.cmdOnPicture.Image
