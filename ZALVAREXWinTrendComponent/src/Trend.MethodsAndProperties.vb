@@ -75,8 +75,11 @@ Partial Public Class Trend
         End If
         If m_DataCursorMode = 1 Then
             ' Cursor before the first sample or past the latest one has no neighbour on that side,
-            ' so the nearest sample is held instead of extrapolating.
-            If (nIndex = 0 And mi_DataCursorX < nX) Then
+            ' so the nearest sample is held instead of extrapolating. In a full ring the first
+            ' sample is the oldest one, in the slot after the latest.
+            Dim nFirstIndex As Integer = 0
+            If m_Vars(nVarID).m_IsBufferFull Then nFirstIndex = m_Vars(nVarID).m_BufIndex Mod m_BufferSize
+            If (nIndex = nFirstIndex And mi_DataCursorX < nX) Then
                 nCursorY = nY
             ElseIf (nIndex = GetDispLatestBufIndex(nVarID) And mi_DataCursorX > nX) Then
                 nCursorY = nY
@@ -91,6 +94,7 @@ Partial Public Class Trend
                     If nIndex2 > m_BufferSize - 1 Then nIndex2 = 0
                 Else
                     nIndex2 = nIndex - 1
+                    If nIndex2 < 0 Then nIndex2 = m_BufferSize - 1
                 End If
                 Dim nY2 As Double
                 Dim nX2 As Double
